@@ -7,6 +7,7 @@ Partial Public Class frm温度データ入力
     ''' column offsets for block Pn.
     ''' </summary>
     Dim a, Pn, H, M As Integer
+    Dim グリッド行, 測点数 As Integer
 
     Private Sub 転圧TBox9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles 転圧TBox9.KeyPress
         ' These four lines run on every key press, not only Enter, and before On Error is set. A

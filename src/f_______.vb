@@ -10,6 +10,15 @@ Partial Public Class frm温度データ入力
     Dim ﾌｫﾝﾄ14MSPG, ﾌｫﾝﾄ10MSPG, ﾌｫﾝﾄ10MSPM, ﾌｫﾝﾄ6MSPG As Font
     Dim 鼠線05Dot As Pen
 
+    Public Sub New()
+        InitializeComponent()
+        黒線1 = New Pen(Color.Black, 1) : 赤線1 = New Pen(Color.Red, 1) : 青線1 = New Pen(Color.Blue, 1)
+        鼠線1 = New Pen(Color.Gray, 1) : 鼠線05 = New Pen(Color.Gray, 0.5) : 緑線1 = New Pen(Color.Green, 1)
+        ﾌｫﾝﾄ14MSPG = New Font("ＭＳ Ｐゴシック", 14) : ﾌｫﾝﾄ10MSPG = New Font("ＭＳ Ｐゴシック", 10)
+        ﾌｫﾝﾄ10MSPM = New Font("ＭＳ Ｐ明朝", 10) : ﾌｫﾝﾄ6MSPG = New Font("ＭＳ Ｐゴシック", 6)
+        鼠線05Dot = New Pen(Color.Gray, 0.5)
+    End Sub
+
     Friend WithEvents RB管理図3 As System.Windows.Forms.RadioButton
     Friend WithEvents RB管理図2 As System.Windows.Forms.RadioButton
     Friend WithEvents RB管理図1 As System.Windows.Forms.RadioButton

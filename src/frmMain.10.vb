@@ -595,10 +595,11 @@ ErrorHandle:
     End Sub
 
     ''' <summary>
-    ''' Every close of the main window runs the licence check and save prompt in 終了1_Click.
+    ''' Every close of the main window runs the licence check and save prompt in 終了1_Click, except
+    ''' the close that Application.Exit makes after that check has run.
     ''' </summary>
-    Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        終了1_Click(終了1, New System.EventArgs())
+    Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then 終了1_Click(終了1, New System.EventArgs())
     End Sub
 
     Private Sub 終了1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 終了1.Click
@@ -658,8 +659,10 @@ ErrorHandle:
             Else
                 Dim f購入手続 As New frm購入手続
                 f購入手続.ShowDialog()
-                ' Leaving here skips the save prompt and Application.Exit. The Closing event is
-                ' not cancelled by this.
+                ' Leaving here skips the save prompt. The dialog only closes itself (under Mono an
+                ' Application.Exit inside a modal loop ends that loop alone), so the program is
+                ' ended here.
+                Application.Exit()
                 Exit Sub
             End If
         End If

@@ -26,8 +26,8 @@ Public Class frm購入手続
     End Sub
 
     Private Sub 閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 閉じる.Click
-        ' This ends the whole application, not just this window.
-        Application.Exit()
+        ' 終了1_Click, which shows this dialog, ends the whole application once it closes.
+        Me.Close()
     End Sub
 
 

@@ -233,4 +233,22 @@ Partial Public Class frm温度シート
     ''' </summary>
     Private 鼠線05Dot As Pen
 
+    Public Sub New()
+        InitializeComponent()
+        黒線1 = New Pen(Color.Black, 1) : 黒線05 = New Pen(Color.Black, 0.5) : 赤線1 = New Pen(Color.Red, 1)
+        青線1 = New Pen(Color.Blue, 1) : 鼠線1 = New Pen(Color.Gray, 1) : 鼠線05 = New Pen(Color.Gray, 0.5)
+        緑線1 = New Pen(Color.Green, 1) : 茶線1 = New Pen(Color.Brown, 1)
+        黒線2 = New Pen(Color.Black, 2) : 赤線2 = New Pen(Color.Red, 2) : 青線2 = New Pen(Color.Blue, 2)
+        鼠線2 = New Pen(Color.Gray, 2) : 緑線2 = New Pen(Color.Green, 2) : 茶線2 = New Pen(Color.Brown, 2)
+        ﾌｫﾝﾄ16MSPG = New Font("ＭＳ Ｐゴシック", 16) : ﾌｫﾝﾄ16MSPM = New Font("ＭＳ Ｐ明朝", 16)
+        ﾌｫﾝﾄ14MSPG = New Font("ＭＳ Ｐゴシック", 14) : ﾌｫﾝﾄ14MSPM = New Font("ＭＳ Ｐ明朝", 14)
+        ﾌｫﾝﾄ12MSPG = New Font("ＭＳ Ｐゴシック", 12) : ﾌｫﾝﾄ12MSPM = New Font("ＭＳ Ｐ明朝", 12)
+        ﾌｫﾝﾄ11MSPG = New Font("ＭＳ Ｐゴシック", 11) : ﾌｫﾝﾄ11MSPM = New Font("ＭＳ Ｐ明朝", 11)
+        ﾌｫﾝﾄ10MSPG = New Font("ＭＳ Ｐゴシック", 10) : ﾌｫﾝﾄ10MSPM = New Font("ＭＳ Ｐ明朝", 10)
+        ﾌｫﾝﾄ9MSPG = New Font("ＭＳ Ｐゴシック", 9) : ﾌｫﾝﾄ9MSPM = New Font("ＭＳ Ｐ明朝", 9)
+        ﾌｫﾝﾄ8MSPG = New Font("ＭＳ Ｐゴシック", 8) : ﾌｫﾝﾄ8MSPM = New Font("ＭＳ Ｐ明朝", 8)
+        ﾌｫﾝﾄ6MSPG = New Font("ＭＳ Ｐゴシック", 6) : ﾌｫﾝﾄ6MSPM = New Font("ＭＳ Ｐ明朝", 6)
+        鼠線05Dot = New Pen(Color.Gray, 0.5)
+    End Sub
+
 End Class

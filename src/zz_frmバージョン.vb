@@ -1,0 +1,3 @@
+Public Class frmバージョン
+    Inherits System.Windows.Forms.Form
+End Class

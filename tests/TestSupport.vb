@@ -1,0 +1,93 @@
+Imports System.Threading
+Imports Microsoft.Win32
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a test's body on its own STA thread and answers the forms and message boxes that the
+''' program opens, from a Windows Forms timer on that thread (modal loops keep it ticking).
+''' </summary>
+Friend Class Ui
+    Implements IDisposable
+
+    Private ReadOnly answers As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
+    Private ReadOnly handled As New HashSet(Of Form)
+    Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 100}
+    ''' <summary>Caption and text of every message box seen, as "caption|text".</summary>
+    Friend ReadOnly Boxes As New List(Of String)
+
+    Shared Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    body()
+                                Catch ex As Exception
+                                    failure = ex
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("UI thread hung")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Deletes the program's own registry keys, as on a machine it never ran on.</summary>
+    Shared Sub FreshRegistry()
+        Registry.CurrentUser.DeleteSubKeyTree("Software\OBTARIX Office", False)
+        Registry.CurrentUser.DeleteSubKeyTree("Software\snd", False)
+    End Sub
+
+    Shared Function RegValue(ByVal key As String, ByVal name As String) As Object
+        Dim k = Registry.CurrentUser.OpenSubKey(key)
+        Return If(k Is Nothing, Nothing, k.GetValue(name))
+    End Function
+
+    Sub New()
+        timer.Start()
+    End Sub
+
+    ''' <summary>Once for each open form of type T, when it is shown.</summary>
+    Sub Answer(Of T As Form)(ByVal act As Action(Of T))
+        answers.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) TypeOf f Is T, Sub(f) act(DirectCast(f, T))))
+    End Sub
+
+    ''' <summary>Once for each message box with this caption: records it, then gives it the reply.</summary>
+    Sub AnswerBox(ByVal caption As String, Optional ByVal reply As DialogResult = DialogResult.OK)
+        answers.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
+            Function(f) IsBox(f) AndAlso f.Text = caption, Sub(f) f.DialogResult = reply))
+    End Sub
+
+    Private Shared Function IsBox(ByVal f As Form) As Boolean
+        Return f.GetType().FullName.Contains("MessageBox")
+    End Function
+
+    Private Shared Function BoxText(ByVal f As Form) As String
+        Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(fi Is Nothing, "", CStr(fi.GetValue(f)))
+    End Function
+
+    Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
+        Dim open As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        For i = 0 To open.Count - 1
+            Dim f = open(i)
+            If handled.Contains(f) OrElse Not f.Visible Then Continue For
+            ' A form waits while a later, non-child form (a modal dialog or box) is over it.
+            If open.Skip(i + 1).Any(Function(o) o.Visible AndAlso Not o.IsMdiChild) Then Continue For
+            If IsBox(f) AndAlso Not Boxes.Contains(f.Text & "|" & BoxText(f)) Then Boxes.Add(f.Text & "|" & BoxText(f))
+            For Each a In answers
+                If a.Key(f) Then
+                    handled.Add(f)
+                    ' Posted, so that a handler which opens a modal dialog leaves the timer ticking.
+                    Dim act = a.Value, target = f
+                    f.BeginInvoke(New MethodInvoker(Sub() act(target)))
+                    Exit For
+                End If
+            Next
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+        timer.Dispose()
+    End Sub
+End Class
