@@ -82,7 +82,7 @@ Public Class frmサポート
         strPass = (CInt(strKinou) / 5) * 4 + 250025 '仮パスワード
 
         _key = Registry.CurrentUser
-        _key = _key.OpenSubKey("Software\obrator\ond")
+        _key = _key.OpenSubKey("Software\snd\ond")
 
         Dim str As String = _key.GetValue("HPNO") '文字列として取得できる
 

@@ -1,3 +1,0 @@
-Public Class frmバージョン
-    Inherits System.Windows.Forms.Form
-End Class

@@ -1,3 +1,0 @@
-Public Class frm更新
-    Inherits System.Windows.Forms.Form
-End Class

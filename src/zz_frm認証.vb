@@ -1,3 +1,0 @@
-Public Class frm認証
-    Inherits System.Windows.Forms.Form
-End Class
