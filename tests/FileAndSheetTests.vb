@@ -1,0 +1,212 @@
+Imports System.IO
+
+Public Class FileAndSheetTests
+    Implements IDisposable
+
+    ''' <summary>A fresh folder for each test's files, removed after the test.</summary>
+    Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(dir, True)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program unlicensed, runs act in the main window once it is shown, then closes the
+    ''' main window (the exit path ends in the purchase dialog). A failure inside act is thrown here.
+    ''' </summary>
+    Private Shared Sub RunMain(ByVal act As Action(Of Ui, frmMain))
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   Dim failure As Exception = Nothing
+                   Using ui As New Ui
+                       ui.AnswerBox("ＨＳ舗装温度管理図")
+                       ui.Answer(Of frm認証)(Sub(f) f.Close())
+                       ui.Answer(Of frm操作説明)(Sub(f) f.Close())
+                       ui.Answer(Of frm購入手続)(Sub(f) f.閉じる.PerformClick())
+                       ui.Answer(Of frmMain)(Sub(f)
+                                               Try
+                                                   act(ui, f)
+                                               Catch ex As Exception
+                                                   failure = ex
+                                               End Try
+                                               f.Close()
+                                           End Sub)
+                       Module1.Main()
+                   End Using
+                   If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+               End Sub)
+    End Sub
+
+    ''' <summary>Every text of the sheet's record and chart lists, row by row.</summary>
+    Private Shared Function Records(ByVal s As frm温度シート) As List(Of String)
+        Dim all As New List(Of String)
+        For Each lv In {s.ListView1, s.LV到着座標, s.LV敷均座標, s.LV転圧座標}
+            For Each it As ListViewItem In lv.Items
+                all.Add(String.Join(",", it.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text)))
+            Next
+        Next
+        Return all
+    End Function
+
+    <Fact>
+    Sub NewSheetShowsSampleRecordAndEntryForm()
+        RunMain(Sub(ui, f)
+                    f.新規作成1.PerformClick()
+                    Assert.Contains("ＨＳ舗装温度管理図|「新規追加」ボタンよりデータ入力を始めて下さい" & vbCr & "  " & vbLf & "１行目のデータは見本ファイルです", ui.Boxes)
+                    Assert.Same(f温度, f.ActiveMdiChild)
+                    Assert.Equal("（見本ファイル）", f温度.ListView1.Items(0).SubItems(1).Text)
+                    Assert.Equal(259, f温度.ListView1.Items(0).SubItems.Count)
+                    Assert.True(Application.OpenForms.OfType(Of frm温度データ入力).Any(Function(x) x.Visible))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Sub SavedSheetReopensToTheSameRecords()
+        Dim file = Path.Combine(dir, "現場.hsn")
+        RunMain(Sub(ui, f)
+                    ui.AnswerFile("Save As", file) ' Mono's title for a save dialog given none
+                    ui.AnswerFile("ＡＳ温度管理ファイルを開く", file)
+                    ui.AnswerBox("ＨＳ舗装温度管理")
+                    ui.AnswerBox("保存確認", DialogResult.Yes)
+                    f.新規作成1.PerformClick()
+                    f.上書保存1.PerformClick()
+                    Assert.Equal(file, f温度.Label11.Text)
+                    f温度.ListView1.Items(0).SubItems(2).Text = "第二工区"
+                    f.上書保存1.PerformClick()
+                    Dim saved = Records(f温度), sheet = f温度
+                    f.ファイルを開く1.PerformClick()
+                    Assert.True(sheet.IsDisposed)
+                    Assert.Single(f.MdiChildren)
+                    Assert.Equal(saved, Records(f温度))
+                    Assert.Equal("第二工区", f.TB工事名2.Text)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Writes a two-point .hsd file as ファイルを開く1_Click reads it: the point count, then per point
+    ''' 256 fields (16 header and limit fields, 60 groups of four, readings in the first 20), then the
+    ''' arrival, spreading and rolling chart rows of 61 fields each. Opens it through the menu.
+    ''' </summary>
+    Private Function OpenHsd(ByVal ui As Ui, ByVal f As frmMain) As String
+        Dim file = Path.Combine(dir, "旧.hsd")
+        Dim q = Function(xs As IEnumerable(Of Object)) String.Join(",", xs.Select(Function(x) """" & CStr(x) & """"))
+        Dim lines As New List(Of String) From {q({2})}
+        For p = 1 To 2
+            Dim rec As New List(Of Object) From {p, "旧工区" & p, "二行目" & p, "表層工", "密粒度", 2008, 5, 1, "建設", "測定", 160, 150, 150, 140, 140, 130}
+            For k = 1 To 60
+                rec.AddRange(If(k <= 20, New Object() {k, 155, 145, 135}, New Object() {"", "", "", ""}))
+            Next
+            lines.Add(q(rec))
+        Next
+        For Each t In {155, 145, 135}
+            For p = 1 To 2
+                lines.Add(q(New Object() {p}.Concat(Enumerable.Range(1, 60).Select(Function(k) CObj(If(k <= 20, 950 - 3 * t, 0))))))
+            Next
+        Next
+        System.IO.File.WriteAllLines(file, lines)
+        ui.AnswerFile("ＡＳ温度管理ファイルを開く", file)
+        f.ファイルを開く1.PerformClick()
+        Return file
+    End Function
+
+    <Fact>
+    Sub OpenHsdShowsItsRecordsAndCloseHidesThem()
+        RunMain(Sub(ui, f)
+                    Dim file = OpenHsd(ui, f)
+                    Assert.Same(f温度, f.ActiveMdiChild)
+                    Assert.Equal(file, f温度.Label11.Text)
+                    Assert.True(f.Toolbar図番1.Visible And f.GBox管理図.Visible And f.Radio管理図1.Checked)
+                    Assert.Equal({"1", "2", "旧工区1", "二行目1"}, {f.TB番号1.Text, f.L図面数1.Text, f.TB工事名1.Text, f.TB工事名2.Text})
+                    Assert.Equal(2, f温度.LV転圧座標.Items.Count)
+                    Assert.Equal("転　圧　温　度", f温度.ListView1.Items(1).SubItems(258).Text)
+                    f.閉じる1.PerformClick()
+                    Assert.Empty(f.MdiChildren)
+                    Assert.False(f.Toolbar図番1.Visible Or f.GBox管理図.Visible)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Sub PageToolbarMovesBetweenRecords()
+        RunMain(Sub(ui, f)
+                    ui.AnswerBox("メッセージ")
+                    OpenHsd(ui, f)
+                    f.TB最前へ1.PerformClick()
+                    Assert.False(f.TB前へ1.Enabled)
+                    f.TB次へ1.PerformClick()
+                    Assert.Equal({"2", "旧工区2", "2"}, {f.TB番号1.Text, f.TB工事名1.Text, f温度.LV基本.Items(0).SubItems(2).Text})
+                    f.TB最終へ1.PerformClick()
+                    Assert.False(f.TB次へ1.Enabled)
+                    f.TB前へ1.PerformClick()
+                    Assert.Equal({"1", "旧工区1", "1"}, {f.TB番号1.Text, f.TB工事名1.Text, f温度.LV基本.Items(0).SubItems(2).Text})
+                    f.TB最終へ1.PerformClick()
+                    Assert.Equal("2", f.TB番号1.Text)
+                    Assert.Equal({"メッセージ|最前のページです", "メッセージ|最終のページです"}, ui.Boxes.Where(Function(b) b.StartsWith("メッセージ")))
+                End Sub)
+    End Sub
+
+    ''' <summary>Draws the sheet panel as the screen does; returns its count of red pixels in the plot area.</summary>
+    Private Shared Function RedInPlot() As Integer
+        Using bmp As New Bitmap(f温度.Panel1.Width, f温度.Panel1.Height)
+            f温度.Panel1.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+            Dim n = 0
+            For x = 240 To 1040 Step 4
+                For y = 380 To 620
+                    Dim c = bmp.GetPixel(x, y)
+                    If c.R > 200 And c.G < 100 And c.B < 100 Then n += 1
+                Next
+            Next
+            Return n
+        End Using
+    End Function
+
+    <Fact>
+    Sub SheetChartShowsPagesOneToThreeAndZoomToggles()
+        RunMain(Sub(ui, f)
+                    OpenHsd(ui, f)
+                    Assert.True(RedInPlot() > 0)
+                    Dim title = f温度.Text
+                    f.管理図21.PerformClick()
+                    Assert.True(f.Radio管理図2.Checked)
+                    Assert.Equal(0, RedInPlot())
+                    f.管理図31.PerformClick()
+                    Assert.Equal("3", f温度.LV基本.Items(0).SubItems(3).Text)
+                    Assert.Equal(0, RedInPlot())
+                    f.Radio管理図1.PerformClick()
+                    Assert.Equal("1", f温度.LV基本.Items(0).SubItems(3).Text)
+                    Dim click = Sub() GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                    Invoke(f温度.Panel1, {New MouseEventArgs(MouseButtons.Left, 1, 50, 50, 0)})
+                    click()
+                    Assert.Equal(CStr(f温度.Height / 820), f温度.LV基本.Items(0).SubItems(5).Text)
+                    RedInPlot()
+                    Assert.NotEqual(title, f温度.Text)
+                    click()
+                    Assert.Equal("1.0", f温度.LV基本.Items(0).SubItems(4).Text)
+                    RedInPlot()
+                    Assert.Equal(title, f温度.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Sub ExitWhileUnlicensedShowsPurchaseNumberAndAsksNoSave()
+        Dim shown As String = Nothing
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   Using ui As New Ui
+                       ui.AnswerBox("ＨＳ舗装温度管理図")
+                       ui.Answer(Of frm認証)(Sub(f) f.Close())
+                       ui.Answer(Of frm操作説明)(Sub(f) f.Close())
+                       ui.Answer(Of frm購入手続)(Sub(f)
+                                                 shown = f.Label4.Text
+                                                 f.閉じる.PerformClick()
+                                             End Sub)
+                       ui.Answer(Of frmMain)(Sub(f)
+                                               f.新規作成1.PerformClick()
+                                               f.終了1.PerformClick()
+                                           End Sub)
+                       Module1.Main()
+                       Assert.DoesNotContain(ui.Boxes, Function(b) b.Contains("保存しなくていいですね"))
+                   End Using
+               End Sub)
+        Assert.Equal(Ui.RegValue("Software\OBTARIX Office\ondo", "仮PassNO"), shown)
+    End Sub
+End Class
