@@ -60,6 +60,8 @@ ErrorHandle:
         PrintDocument1.DefaultPageSettings = PrintPageSettings
         ' The preview is always landscape, whatever orientation is in the page settings.
         PrintDocument1.DefaultPageSettings.Landscape = True
+        ' Mono's preview leaves its own controller on the document; it is put back after the preview.
+        Dim 印刷Controller As PrintController = PrintDocument1.PrintController
         With PrintPreviewDialog1
             '印刷ﾌﾟﾚﾋﾞｭｰ
             .Document = PrintDocument1
@@ -72,6 +74,7 @@ ErrorHandle:
             .PrintPreviewControl.Zoom = 0.5
             .ShowDialog()
         End With
+        PrintDocument1.PrintController = 印刷Controller
         Exit Sub
 
 ErrorHandle:
