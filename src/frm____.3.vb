@@ -41,8 +41,8 @@ Public Class frm購入手続
 
 
     Private Sub Vector_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Vector.Click
-        ' On .NET Framework, a URL passed here opens in the default browser.
-        System.Diagnostics.Process.Start( _
+        ' Mono's Process.Start opens no bare URL, so the URL goes to the desktop's opener, xdg-open.
+        System.Diagnostics.Process.Start("xdg-open", _
    "http://n.shop.vector.co.jp/service/servlet/Catalogue.Detail.Top?ITEM_NO=SR145320")
     End Sub
 
@@ -56,7 +56,7 @@ Public Class frm購入手続
     End Sub
 
     Private Sub Btn銀行振込_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn銀行振込.Click
-        System.Diagnostics.Process.Start( _
+        System.Diagnostics.Process.Start("xdg-open", _
   "http://www.shop.example/mail_v2/OnKoonyuMail.htm")
     End Sub
 

@@ -10,7 +10,7 @@ Public Class frmサポート
     End Sub
 
     Private Sub メール_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles メール.Click
-        System.Diagnostics.Process.Start("http://www.sample-soft.example/mail_v2/YoubouMail.htm")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.sample-soft.example/mail_v2/YoubouMail.htm")
     End Sub
 
 
@@ -23,7 +23,7 @@ Public Class frmサポート
     End Sub
 
     Private Sub ホームページ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ホームページ.Click
-        System.Diagnostics.Process.Start("http://www.sample-soft.example/")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.sample-soft.example/")
     End Sub
 
     Private Sub 閉じる_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 閉じる.MouseEnter
@@ -47,7 +47,7 @@ Public Class frmサポート
     End Sub
 
     Private Sub SaiPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaiPass.Click
-        System.Diagnostics.Process.Start("http://www.sample-soft.example/mail_v2/OnSaiPassMail.htm")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.sample-soft.example/mail_v2/OnSaiPassMail.htm")
     End Sub
 
 
@@ -60,7 +60,7 @@ Public Class frmサポート
     End Sub
 
     Private Sub ライセンス更新_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ライセンス更新.Click
-        System.Diagnostics.Process.Start("http://www.sample-soft.example/mail_v2/OnKoosinMail.htm")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.sample-soft.example/mail_v2/OnKoosinMail.htm")
     End Sub
 
     Private Sub ユーザー登録_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ユーザー登録.MouseEnter
@@ -82,14 +82,14 @@ Public Class frmサポート
         strPass = (CInt(strKinou) / 5) * 4 + 250025 '仮パスワード
 
         _key = Registry.CurrentUser
-        _key = _key.OpenSubKey("Software\obrator\ond")
+        _key = _key.OpenSubKey("Software\snd\ond")
 
         Dim str As String = _key.GetValue("HPNO") '文字列として取得できる
 
         '登録済み本パスワードと本パスワードを比較する
         If str = strPass Then
             '購入契約ページへ移動
-            Call System.Diagnostics.Process.Start("http://www.sample-soft.example/mail_v2/OnYuuzaMail.htm")
+            Call System.Diagnostics.Process.Start("xdg-open", "http://www.sample-soft.example/mail_v2/OnYuuzaMail.htm")
         Else
             MessageBox.Show("本パスワードが認証されていません 。", "ユーザー認証", _
           MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -105,6 +105,6 @@ L0:
 
     End Sub
     Private Sub ソフト購入_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ソフト購入.Click
-        System.Diagnostics.Process.Start("http://www.sample-soft.example/mail_v2/OnKoonyuMail.htm")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.sample-soft.example/mail_v2/OnKoonyuMail.htm")
     End Sub
 End Class
