@@ -136,7 +136,7 @@ L0:
     End Sub
 
     Private Sub ライセンス更新_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ライセンス更新.Click
-        System.Diagnostics.Process.Start("http://www.sample-soft.example/mail_v2/OnKoosinMail.htm")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.sample-soft.example/mail_v2/OnKoosinMail.htm")
     End Sub
 
     Private Sub 閉じる_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 閉じる.MouseEnter
