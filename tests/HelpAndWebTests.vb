@@ -57,11 +57,17 @@ Public Class HelpAndWebTests
     End Sub
 
     <Fact>
-    Sub SupportAndShopButtonsHandTheirPagesToTheUrlOpener()
+    Sub SupportRenewalAndShopButtonsHandTheirPagesToTheUrlOpener()
         Dim dir = Recorder("xdg-open")
         Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
         Dim boxes As List(Of String) = Nothing
-        RunProgram(Sub(f) f.サポート1.PerformClick(),
+        RunProgram(Sub(f)
+                       Using renewal As New frm更新
+                           renewal.Show()
+                           renewal.ライセンス更新.PerformClick()
+                       End Using
+                       f.サポート1.PerformClick()
+                   End Sub,
                    Sub(ui)
                        boxes = ui.Boxes
                        ui.AnswerBox("ユーザー認証")
@@ -80,8 +86,8 @@ Public Class HelpAndWebTests
         ' Unlicensed, user registration opens no page but says the key is not registered.
         Assert.Contains("ユーザー認証|本パスワードが認証されていません 。", boxes)
         Dim site = "http://www.sample-soft.example/"
-        Assert.Equal({site, site & "mail_v2/OnKoonyuMail.htm", site & "mail_v2/OnKoosinMail.htm", site & "mail_v2/OnSaiPassMail.htm", site & "mail_v2/YoubouMail.htm",
+        Assert.Equal({site, site & "mail_v2/OnKoonyuMail.htm", site & "mail_v2/OnKoosinMail.htm", site & "mail_v2/OnKoosinMail.htm", site & "mail_v2/OnSaiPassMail.htm", site & "mail_v2/YoubouMail.htm",
                       "http://n.shop.vector.co.jp/service/servlet/Catalogue.Detail.Top?ITEM_NO=SR145320", "http://www.shop.example/mail_v2/OnKoonyuMail.htm"}.OrderBy(Function(s) s),
-                     Recorded(dir, 7))
+                     Recorded(dir, 8))
     End Sub
 End Class
