@@ -478,7 +478,7 @@ L0:
     '-------------------------------------------------------------
     ' 「閉じる」ボタン
     '--------------------------------------------------------------
-    Private Sub frm温度データ入力_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub frm温度データ入力_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         fMain.Toolbar図番1.Visible = True
         fMain.GBox管理図.Visible = True
@@ -497,15 +497,15 @@ L0:
         閉じる_Click(閉じる, New EventArgs())
     End Sub
     '--------------------------------------------------------------
-    Private Sub 閉じる_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 閉じる_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 閉じる.MouseEnter
         Me.閉じる.BackColor = Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(218, Byte), Integer), CType(CType(255, Byte), Integer))
     End Sub
 
-    Private Sub 閉じる_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 閉じる_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 閉じる.MouseLeave
         Me.閉じる.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
     End Sub
     '--------------------------------------------------------------
-    Private Sub 閉じる_Click(sender As Object, e As EventArgs)
+    Private Sub 閉じる_Click(sender As Object, e As EventArgs) Handles 閉じる.Click
         fMain.Toolbar図番1.Visible = True
         fMain.GBox管理図.Visible = True
         fMain.TB番号1.Text = f温度.LV基本.Items(0).SubItems(2).Text
@@ -521,7 +521,7 @@ L0:
     End Sub
 #End Region
 
-    Private Sub RB管理図1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RB管理図1_CheckedChanged(sender As Object, e As EventArgs) Handles RB管理図1.CheckedChanged
         On Error GoTo L0
         'ダンプトラック
         f温度.LV基本.Items(0).SubItems(3).Text = 1
@@ -548,7 +548,7 @@ L0:
 L0:
     End Sub
 
-    Private Sub RB管理図2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RB管理図2_CheckedChanged(sender As Object, e As EventArgs) Handles RB管理図2.CheckedChanged
         On Error GoTo L0
         f温度.LV基本.Items(0).SubItems(3).Text = 2
 
@@ -570,7 +570,7 @@ L0:
 L0:
     End Sub
 
-    Private Sub RB管理図3_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RB管理図3_CheckedChanged(sender As Object, e As EventArgs) Handles RB管理図3.CheckedChanged
         On Error GoTo L0
         f温度.LV基本.Items(0).SubItems(3).Text = 3
 

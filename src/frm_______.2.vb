@@ -21,7 +21,7 @@ Partial Public Class frm温度データ入力
     ''' Fills the form from the clicked record. It reads the page number first, because the twenty
     ''' points shown depend on it. The header and target values do not depend on the page.
     ''' </summary>
-    Private Sub ListView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.Click
 
         ' The page comes from column 3 of the first row of f温度.LV基本, not from the clicked record.
         ' The text is converted to Integer on assignment, so it must be numeric.
@@ -175,9 +175,9 @@ Partial Public Class frm温度データ入力
 
 
     ''' <summary>
-    ''' Hovering over the second add button highlights only the record-header group.
+    ''' Hovering over the second add or insert button highlights only the record-header group.
     ''' </summary>
-    Private Sub TB新規追加2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB新規追加2.MouseEnter
+    Private Sub TB新規追加2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB新規追加2.MouseEnter, TB１行挿入2.MouseEnter
         GBox件名.BackColor = Color.LightGreen
     End Sub
 
@@ -185,15 +185,15 @@ Partial Public Class frm温度データ入力
     ''' The group is reset to WhiteSmoke rather than to a saved earlier colour. Its resting colour
     ''' has to be WhiteSmoke for the reset to look unchanged.
     ''' </summary>
-    Private Sub TB新規追加2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB新規追加2.MouseLeave
+    Private Sub TB新規追加2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB新規追加2.MouseLeave, TB１行挿入2.MouseLeave
         GBox件名.BackColor = Color.WhiteSmoke
     End Sub
 
     ''' <summary>
-    ''' Hovering over the third add button highlights the header group and the target group
-    ''' together.
+    ''' Hovering over the third add or insert button highlights the header group and the target
+    ''' group together.
     ''' </summary>
-    Private Sub TB新規追加3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB新規追加3.MouseEnter
+    Private Sub TB新規追加3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB新規追加3.MouseEnter, TB１行挿入3.MouseEnter
         GBox件名.BackColor = Color.LightGreen
         Frame目標.BackColor = Color.LightGreen
     End Sub
@@ -201,7 +201,7 @@ Partial Public Class frm温度データ入力
     ''' <summary>
     ''' Both groups are reset to the fixed WhiteSmoke, the same as for the second button.
     ''' </summary>
-    Private Sub TB新規追加3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB新規追加3.MouseLeave
+    Private Sub TB新規追加3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB新規追加3.MouseLeave, TB１行挿入3.MouseLeave
         GBox件名.BackColor = Color.WhiteSmoke
         Frame目標.BackColor = Color.WhiteSmoke
     End Sub

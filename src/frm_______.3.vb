@@ -29,11 +29,12 @@ Partial Public Class frm温度データ入力
                 ' Example: with 5 rows (n = 5) and the third row selected (a = 2), the new row
                 ' goes in at index 2 and the old third row moves to index 3.
                 Dim item = ListView1.Items.Insert(a, CStr(a))
-                ' The row is built as "（新規）", then 253 blank cells, then the three temperature
-                ' labels. The labels end up in SubItems(255) to SubItems(257). Adding or removing
+                ' The row is built as "（新規）", then 254 blank cells, then the three temperature
+                ' labels. The labels end up in SubItems(256) to SubItems(258). Adding or removing
                 ' a blank line moves the labels into other columns, so the count must match the
                 ' column layout of the rows already in this list.
                 item.SubItems.Add("（新規）")
+                item.SubItems.Add("")
                 item.SubItems.Add("")
                 item.SubItems.Add("")
                 item.SubItems.Add("")
@@ -297,22 +298,9 @@ Partial Public Class frm温度データ入力
                 ' least a rows. Inserting past the end of a ListView item collection throws
                 ' ArgumentOutOfRangeException.
                 item = f温度.ListView1.Items.Insert(a, CStr(a))
-                ' This row has 266 blank cells, 13 more than the row made for this form's list.
-                ' Its labels therefore land in SubItems(268) to SubItems(270). Each list keeps its
-                ' own column layout, so the two blocks are not interchangeable.
+                ' This row has the same 254 blank cells as the row made for this form's list, so
+                ' its labels also land in SubItems(256) to SubItems(258).
                 item.SubItems.Add("（新規）")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
-                item.SubItems.Add("")
                 item.SubItems.Add("")
                 item.SubItems.Add("")
                 item.SubItems.Add("")

@@ -40,7 +40,7 @@ Partial Public Class frm温度データ入力
             ' empty one. With 5 rows and index 2 selected, the new item takes index 2 with the
             ' text "3", and the picked row moves to index 3.
             LVitem = ListView1.Items.Insert(a, (a + 1))
-            ' Source columns 1 to 9 are copied text for text. This list gets 242 empty columns
+            ' Source columns 1 to 9 are copied text for text. This list gets 246 empty columns
             ' after them, and the f温度.ListView1 row below gets the same layout.
             LVitem.SubItems.Add(ListView1.Items(a + 1).SubItems(1).Text)
             LVitem.SubItems.Add(ListView1.Items(a + 1).SubItems(2).Text)
@@ -51,6 +51,10 @@ Partial Public Class frm温度データ入力
             LVitem.SubItems.Add(ListView1.Items(a + 1).SubItems(7).Text)
             LVitem.SubItems.Add(ListView1.Items(a + 1).SubItems(8).Text)
             LVitem.SubItems.Add(ListView1.Items(a + 1).SubItems(9).Text)
+            LVitem.SubItems.Add("")
+            LVitem.SubItems.Add("")
+            LVitem.SubItems.Add("")
+            LVitem.SubItems.Add("")
             LVitem.SubItems.Add("")
             LVitem.SubItems.Add("")
             LVitem.SubItems.Add("")
@@ -313,6 +317,10 @@ Partial Public Class frm温度データ入力
             LVitem.SubItems.Add(ListView1.Items(a + 1).SubItems(7).Text)
             LVitem.SubItems.Add(ListView1.Items(a + 1).SubItems(8).Text)
             LVitem.SubItems.Add(ListView1.Items(a + 1).SubItems(9).Text)
+            LVitem.SubItems.Add("")
+            LVitem.SubItems.Add("")
+            LVitem.SubItems.Add("")
+            LVitem.SubItems.Add("")
             LVitem.SubItems.Add("")
             LVitem.SubItems.Add("")
             LVitem.SubItems.Add("")

@@ -52,8 +52,9 @@ Partial Public Class frm温度データ入力
                     .SubItems.Add(ListView1.Items(a + 1).SubItems(14).Text)
                     .SubItems.Add(ListView1.Items(a + 1).SubItems(15).Text)
 
-                    ' 239 empty subitems follow. They give the new row its full width without
+                    ' 240 empty subitems follow. They give the new row its full width without
                     ' copying these columns from the source row.
+                    .SubItems.Add("")
                     .SubItems.Add("")
                     .SubItems.Add("")
                     .SubItems.Add("")
@@ -322,6 +323,7 @@ Partial Public Class frm温度データ入力
                     .SubItems.Add(ListView1.Items(a + 1).SubItems(14).Text)
                     .SubItems.Add(ListView1.Items(a + 1).SubItems(15).Text)
 
+                    .SubItems.Add("")
                     .SubItems.Add("")
                     .SubItems.Add("")
                     .SubItems.Add("")

@@ -55,6 +55,9 @@ Partial Public Class frm温度データ入力
 
                     f温度.LV転圧座標.Items.Item(i).Text = CStr(i + 1) '転圧座標行
                 Next i
+                '図面数総Ｐ
+                f温度.LV基本.Items.Item(0).SubItems(1).Text = CStr(測点数 - 1)
+                L図面数.Text = CStr(測点数 - 1)
                 ' Deleting the last row selects the new last row; otherwise the row that moved up
                 ' into the slot is selected. Example: with 5 rows, deleting row 5 selects index 3,
                 ' and deleting row 2 selects index 1.
@@ -76,7 +79,7 @@ ERROR_P:
     ''' moves focus on. The chain runs TextBox1 to TextBox9, then the three TB temperature boxes,
     ''' then TextBox10 to TextBox15, then 到着TBox1.
     ''' </summary>
-    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         ' The handler is set after グリッド行 is computed, so a non-numeric TB番号 raises out. Later
         ' errors, such as no selected item, end the routine silently and keep any write already
@@ -93,7 +96,7 @@ ERROR_P:
     ''' <summary>
     ''' Same as TextBox1_KeyPress, for column 2. Each TextBoxN writes column N.
     ''' </summary>
-    Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -104,7 +107,7 @@ ERROR_P:
         End If
 ERROR_P:
     End Sub
-    Private Sub TextBox3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -116,7 +119,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -129,7 +132,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox5_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox5_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -141,7 +144,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox6_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox6_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox6.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -153,7 +156,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox7_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox7_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -166,7 +169,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox8_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox8_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -178,7 +181,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox9_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox9_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox9.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -237,7 +240,7 @@ ERROR_P:
 
     End Sub
 
-    Private Sub TextBox10_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox10_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox10.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -249,7 +252,7 @@ ERROR_P:
 
 ERROR_P:
     End Sub
-    Private Sub TextBox11_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox11_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox11.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -262,7 +265,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox12_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox12_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox12.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -275,7 +278,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox13_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox13_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox13.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -288,7 +291,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox14_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox14_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox14.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 
@@ -301,7 +304,7 @@ ERROR_P:
 ERROR_P:
 
     End Sub
-    Private Sub TextBox15_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox15_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox15.KeyPress
         グリッド行 = CInt(TB番号.Text) - 1
         On Error GoTo ERROR_P
 

@@ -9,7 +9,7 @@ Partial Public Class frm温度データ入力
     ''' the drawing named in LV基本 row 0, and shows the chart option and counts. LV基本 must hold at
     ''' least one row with columns 1 to 3, or the reads below throw.
     ''' </summary>
-    Private Sub frm温度データ入力_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frm温度データ入力_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' n is read once, before copying. Rows added to the source list after this point are not
         ' copied, and the field keeps the copied row count after Load returns.
         n = f温度.ListView1.Items.Count          '既存温度データ入力フォームのリストビュー行数
