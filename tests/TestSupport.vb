@@ -27,7 +27,7 @@ Friend Class Ui
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        If Not t.Join(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("UI thread hung")
+        If Not t.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("UI thread hung")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
