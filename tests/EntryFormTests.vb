@@ -8,35 +8,16 @@ Public Class EntryFormTests
 
     ''' <summary>Runs act on the entry form that 新規作成 opens, then closes it and the program.</summary>
     Private Shared Sub OnNewSheet(ByVal act As Action(Of Ui, frm温度データ入力))
-        Ui.Run(Sub()
-                   Ui.FreshRegistry()
-                   Dim failure As Exception = Nothing, started As Boolean
-                   Using ui As New Ui
-                       For Each caption In {"ＨＳ舗装温度管理図", "ＨＳ舗装温度管理", "HS舗装温度管理", "メッセージ"}
+        Ui.Program(Sub(ui, m)
+                       For Each caption In {"ＨＳ舗装温度管理", "HS舗装温度管理", "メッセージ"}
                            ui.AnswerBox(caption)
                        Next
-                       ui.Answer(Of frm認証)(Sub(f) f.Close())
-                       ui.Answer(Of frm操作説明)(Sub(f) f.Close())
-                       ui.Answer(Of frmMain)(Sub(f) f.新規作成1.PerformClick())
-                       ui.Answer(Of frm温度データ入力)(Sub(f)
-                                                    If started Then Return
-                                                    started = True
-                                                    Try
-                                                        act(ui, f)
-                                                    Catch ex As Exception
-                                                        failure = ex
-                                                    End Try
-                                                    For Each g In Application.OpenForms.OfType(Of frm温度データ入力)().ToList()
-                                                        g.Close()
-                                                    Next
-                                                    fMain.Close()
-                                                End Sub)
-                       ui.Answer(Of frm購入手続)(Sub(f) f.閉じる.PerformClick())
-                       Module1.Main()
-                   End Using
-                   Assert.True(started)
-                   If failure IsNot Nothing Then Throw failure
-               End Sub)
+                       m.新規作成1.PerformClick()
+                       act(ui, Application.OpenForms.OfType(Of frm温度データ入力)().Single(Function(x) x.Visible))
+                       For Each g In Application.OpenForms.OfType(Of frm温度データ入力)().ToList()
+                           g.Close()
+                       Next
+                   End Sub)
     End Sub
 
     ''' <summary>Raises a control's event as a user's action does, through its protected On… method.</summary>

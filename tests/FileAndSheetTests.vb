@@ -10,33 +10,6 @@ Public Class FileAndSheetTests
         Directory.Delete(dir, True)
     End Sub
 
-    ''' <summary>
-    ''' Starts the program unlicensed, runs act in the main window once it is shown, then closes the
-    ''' main window (the exit path ends in the purchase dialog). A failure inside act is thrown here.
-    ''' </summary>
-    Private Shared Sub RunMain(ByVal act As Action(Of Ui, frmMain))
-        Ui.Run(Sub()
-                   Ui.FreshRegistry()
-                   Dim failure As Exception = Nothing
-                   Using ui As New Ui
-                       ui.AnswerBox("ＨＳ舗装温度管理図")
-                       ui.Answer(Of frm認証)(Sub(f) f.Close())
-                       ui.Answer(Of frm操作説明)(Sub(f) f.Close())
-                       ui.Answer(Of frm購入手続)(Sub(f) f.閉じる.PerformClick())
-                       ui.Answer(Of frmMain)(Sub(f)
-                                               Try
-                                                   act(ui, f)
-                                               Catch ex As Exception
-                                                   failure = ex
-                                               End Try
-                                               f.Close()
-                                           End Sub)
-                       Module1.Main()
-                   End Using
-                   If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
-               End Sub)
-    End Sub
-
     ''' <summary>Every text of the sheet's record and chart lists, row by row.</summary>
     Private Shared Function Records(ByVal s As frm温度シート) As List(Of String)
         Dim all As New List(Of String)
@@ -50,7 +23,7 @@ Public Class FileAndSheetTests
 
     <Fact>
     Sub NewSheetShowsSampleRecordAndEntryForm()
-        RunMain(Sub(ui, f)
+        Ui.Program(Sub(ui, f)
                     f.新規作成1.PerformClick()
                     Assert.Contains("ＨＳ舗装温度管理図|「新規追加」ボタンよりデータ入力を始めて下さい" & vbCr & "  " & vbLf & "１行目のデータは見本ファイルです", ui.Boxes)
                     Assert.Same(f温度, f.ActiveMdiChild)
@@ -63,7 +36,7 @@ Public Class FileAndSheetTests
     <Fact>
     Sub SavedSheetReopensToTheSameRecords()
         Dim file = Path.Combine(dir, "現場.hsn")
-        RunMain(Sub(ui, f)
+        Ui.Program(Sub(ui, f)
                     ui.AnswerFile("Save As", file) ' Mono's title for a save dialog given none
                     ui.AnswerFile("ＡＳ温度管理ファイルを開く", file)
                     ui.AnswerBox("ＨＳ舗装温度管理")
@@ -111,7 +84,7 @@ Public Class FileAndSheetTests
 
     <Fact>
     Sub OpenHsdShowsItsRecordsAndCloseHidesThem()
-        RunMain(Sub(ui, f)
+        Ui.Program(Sub(ui, f)
                     Dim file = OpenHsd(ui, f)
                     Assert.Same(f温度, f.ActiveMdiChild)
                     Assert.Equal(file, f温度.Label11.Text)
@@ -127,7 +100,7 @@ Public Class FileAndSheetTests
 
     <Fact>
     Sub PageToolbarMovesBetweenRecords()
-        RunMain(Sub(ui, f)
+        Ui.Program(Sub(ui, f)
                     ui.AnswerBox("メッセージ")
                     OpenHsd(ui, f)
                     f.TB最前へ1.PerformClick()
@@ -161,7 +134,7 @@ Public Class FileAndSheetTests
 
     <Fact>
     Sub SheetChartShowsPagesOneToThreeAndZoomToggles()
-        RunMain(Sub(ui, f)
+        Ui.Program(Sub(ui, f)
                     OpenHsd(ui, f)
                     Assert.True(RedInPlot() > 0)
                     Dim title = f温度.Text
@@ -192,18 +165,14 @@ Public Class FileAndSheetTests
         Ui.Run(Sub()
                    Ui.FreshRegistry()
                    Using ui As New Ui
-                       ui.AnswerBox("ＨＳ舗装温度管理図")
-                       ui.Answer(Of frm認証)(Sub(f) f.Close())
-                       ui.Answer(Of frm操作説明)(Sub(f) f.Close())
                        ui.Answer(Of frm購入手続)(Sub(f)
                                                  shown = f.Label4.Text
                                                  f.閉じる.PerformClick()
                                              End Sub)
-                       ui.Answer(Of frmMain)(Sub(f)
-                                               f.新規作成1.PerformClick()
-                                               f.終了1.PerformClick()
-                                           End Sub)
-                       Module1.Main()
+                       ui.RunProgram(Sub(f)
+                                         f.新規作成1.PerformClick()
+                                         f.終了1.PerformClick()
+                                     End Sub)
                        Assert.DoesNotContain(ui.Boxes, Function(b) b.Contains("保存しなくていいですね"))
                    End Using
                End Sub)

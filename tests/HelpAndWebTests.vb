@@ -21,35 +21,15 @@ Public Class HelpAndWebTests
         Return If(File.Exists(log), File.ReadAllLines(log).OrderBy(Function(s) s).ToArray(), {})
     End Function
 
-    ''' <summary>Starts the program unlicensed; main is answered once the main window shows, and the purchase dialog at exit by shop.</summary>
-    Private Shared Sub RunProgram(ByVal main As Action(Of frmMain), Optional ByVal more As Action(Of Ui) = Nothing, Optional ByVal shop As Action(Of frm購入手続) = Nothing)
-        Ui.Run(Sub()
-                   Ui.FreshRegistry()
-                   Using ui As New Ui
-                       ui.AnswerBox("ＨＳ舗装温度管理図")
-                       ui.Answer(Of frm認証)(Sub(f) f.Close())
-                       ui.Answer(Of frm操作説明)(Sub(f) f.Close())
-                       ui.Answer(Of frmMain)(main)
-                       ui.Answer(Of frm購入手続)(Sub(f)
-                                                If shop IsNot Nothing Then shop(f)
-                                                f.閉じる.PerformClick()
-                                            End Sub)
-                       If more IsNot Nothing Then more(ui)
-                       Module1.Main()
-                   End Using
-               End Sub)
-    End Sub
-
     <Fact>
     Sub HelpMenuHandsTheViewerOndoChmFromTheProgramFolder()
         Dim dir = Recorder("viewer")
         Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Path.Combine(dir, "viewer"))
         Dim folder = Path.GetDirectoryName(New Uri(GetType(frmMain).Assembly.CodeBase).LocalPath)
-        RunProgram(Sub(f)
+        Ui.Program(Sub(ui, f)
                        ' Main stores Application.StartupPath as appPass: the test host's folder here, so AlsaTra.exe's folder stands in.
                        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\OBTARIX Office\ondo").SetValue("appPass", folder)
                        f.ヘルプファイル1.PerformClick()
-                       f.Close()
                    End Sub)
         Dim chm = Path.Combine(folder, "ondo.chm")
         Assert.Equal({chm}, Recorded(dir, 1))
@@ -60,29 +40,23 @@ Public Class HelpAndWebTests
     Sub SupportRenewalAndShopButtonsHandTheirPagesToTheUrlOpener()
         Dim dir = Recorder("xdg-open")
         Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
-        Dim boxes As List(Of String) = Nothing
-        RunProgram(Sub(f)
-                       Using renewal As New frm更新
-                           renewal.Show()
-                           renewal.ライセンス更新.PerformClick()
-                       End Using
-                       f.サポート1.PerformClick()
-                   End Sub,
-                   Sub(ui)
-                       boxes = ui.Boxes
-                       ui.AnswerBox("ユーザー認証")
-                       ui.Answer(Of frmサポート)(Sub(f)
-                                                 For Each b In {f.メール, f.ホームページ, f.SaiPass, f.ライセンス更新, f.ユーザー登録, f.ソフト購入}
-                                                     b.PerformClick()
-                                                 Next
-                                                 f.Close()
-                                                 fMain.Close()
-                                             End Sub)
-                   End Sub,
-                   Sub(f)
-                       f.Vector.PerformClick()
-                       f.Btn銀行振込.PerformClick()
-                   End Sub)
+        Dim boxes = Ui.Program(Sub(ui, f)
+                                   ui.AnswerBox("ユーザー認証")
+                                   ui.Answer(Of frm購入手続)(Sub(p)
+                                                             p.Vector.PerformClick()
+                                                             p.Btn銀行振込.PerformClick()
+                                                             p.閉じる.PerformClick()
+                                                         End Sub)
+                                   Using renewal As New frm更新
+                                       renewal.Show()
+                                       renewal.ライセンス更新.PerformClick()
+                                   End Using
+                                   f.サポート1.PerformClick()
+                                   Dim s = Application.OpenForms.OfType(Of frmサポート).Single()
+                                   For Each b In {s.メール, s.ホームページ, s.SaiPass, s.ライセンス更新, s.ユーザー登録, s.ソフト購入}
+                                       b.PerformClick()
+                                   Next
+                               End Sub)
         ' Unlicensed, user registration opens no page but says the key is not registered.
         Assert.Contains("ユーザー認証|本パスワードが認証されていません 。", boxes)
         Dim site = "http://www.sample-soft.example/"

@@ -6,7 +6,6 @@ Public Class LicenceDialogTests
                    Ui.FreshRegistry()
                    Dim shown As String = Nothing
                    Using ui As New Ui
-                       ui.AnswerBox("ＨＳ舗装温度管理図")
                        ui.AnswerBox("ライセンス認証")
                        ui.Answer(Of frm認証)(Sub(f)
                                                shown = f.Label3.Text
@@ -15,10 +14,7 @@ Public Class LicenceDialogTests
                                                f.認証.PerformClick()
                                                f.閉じる.PerformClick()
                                            End Sub)
-                       ui.Answer(Of frm操作説明)(Sub(f) f.Close())
-                       ui.Answer(Of frmMain)(Sub(f) f.Close())
-                       ui.Answer(Of frm購入手続)(Sub(f) f.閉じる.PerformClick())
-                       Module1.Main()
+                       ui.RunProgram(Sub(f) Return)
                        Assert.Contains("ライセンス認証|本パスワードを入力してください。", ui.Boxes)
                        Assert.Contains("ライセンス認証|本パスワードが正しくありません。", ui.Boxes)
                    End Using
@@ -33,31 +29,16 @@ Public Class LicenceDialogTests
     End Sub
 
     <Fact>
-    Sub HelpMenuDialogsShowTheUnlicensedRegistry()
-        Ui.Run(Sub()
-                   Ui.FreshRegistry()
-                   Dim shown As String() = Nothing, version As String = Nothing
-                   Using ui As New Ui
-                       ui.AnswerBox("ＨＳ舗装温度管理図")
-                       ui.AnswerBox("ユーザー認証")
-                       ui.Answer(Of frm認証)(Sub(f) f.Close())
-                       ui.Answer(Of frm操作説明)(Sub(f) f.Close())
-                       ui.Answer(Of frmMain)(Sub(f)
-                                               f.パスワードの確認1.PerformClick()
-                                               f.バージョン1.PerformClick()
-                                               Dim r = Application.OpenForms.OfType(Of frm登録情報).Single()
-                                               shown = {r.LPassID.Text, r.L仮PassNO.Text, r.L本PassNO.Text, r.L使用期限.Text}
-                                               version = Application.OpenForms.OfType(Of frmバージョン).Single().Label2.Text
-                                               f.サポート1.PerformClick()
-                                               Application.OpenForms.OfType(Of frmサポート).Single().ユーザー登録.PerformClick()
-                                               f.Close()
-                                           End Sub)
-                       ui.Answer(Of frm購入手続)(Sub(f) f.閉じる.PerformClick())
-                       Module1.Main()
-                       Assert.Contains("ユーザー認証|本パスワードが認証されていません 。", ui.Boxes)
-                   End Using
-                   Assert.Equal({CStr(Ui.RegValue("Software\OBTARIX Office", "PassID")), CStr(Ui.RegValue("Software\OBTARIX Office\ondo", "仮PassNO")), "", ""}, shown)
-                   Assert.Equal("バージョン " & GetType(frmMain).Assembly.GetName().Version.ToString(), version)
-               End Sub)
+    Sub RegistrationAndVersionDialogsShowTheUnlicensedRegistry()
+        Dim shown As String() = Nothing, version As String = Nothing
+        Ui.Program(Sub(ui, f)
+                       f.パスワードの確認1.PerformClick()
+                       f.バージョン1.PerformClick()
+                       Dim r = Application.OpenForms.OfType(Of frm登録情報).Single()
+                       shown = {r.LPassID.Text, r.L仮PassNO.Text, r.L本PassNO.Text, r.L使用期限.Text}
+                       version = Application.OpenForms.OfType(Of frmバージョン).Single().Label2.Text
+                   End Sub)
+        Assert.Equal({CStr(Ui.RegValue("Software\OBTARIX Office", "PassID")), CStr(Ui.RegValue("Software\OBTARIX Office\ondo", "仮PassNO")), "", ""}, shown)
+        Assert.Equal("バージョン " & GetType(frmMain).Assembly.GetName().Version.ToString(), version)
     End Sub
 End Class

@@ -7,27 +7,13 @@ Imports System.Drawing.Printing
 ''' </summary>
 Public Class PrintAndViewTests
 
-    ''' <summary>Runs the program, calls act in the main window, closes it, and
-    ''' returns the number that the purchase dialog at the exit shows (then closed with 閉じる).
-    ''' dialog answers the other forms (Print, Page Setup, preview) by their caption.</summary>
-    Private Shared Function 起動(ByVal ui As Ui, ByVal act As Action(Of frmMain), Optional ByVal dialog As Action(Of Form) = Nothing) As String
-        Dim 仮Pass As String = Nothing
+    ''' <summary>Runs the program (Ui.RunProgram) with act in the main window; the entry form that 新規作成
+    ''' opens is closed, and dialog answers the other forms (Print, Page Setup, preview) by their caption.</summary>
+    Private Shared Sub 起動(ByVal ui As Ui, ByVal act As Action(Of frmMain), Optional ByVal dialog As Action(Of Form) = Nothing)
         ui.AnswerBox("ＨＳ舗装温度管理図", DialogResult.Yes)
-        ui.Answer(Of frm認証)(Sub(f) f.Close())
-        ui.Answer(Of frm操作説明)(Sub(f) f.Close())
         ui.Answer(Of frm温度データ入力)(Sub(f) f.Close())
-        ui.Answer(Of frmMain)(Sub(f)
-                                act(f)
-                                f.Close()
-                            End Sub)
-        ui.Answer(Of frm購入手続)(Sub(f)
-                                  仮Pass = f.Label4.Text
-                                  f.閉じる.PerformClick()
-                              End Sub)
-        If dialog IsNot Nothing Then ui.Answer(Of Form)(dialog)
-        Module1.Main()
-        Return 仮Pass
-    End Function
+        ui.RunProgram(act, dialog)
+    End Sub
 
     Private Shared Function 全部(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(全部(x)))
@@ -123,17 +109,12 @@ Public Class PrintAndViewTests
     End Sub
 
     <Fact>
-    Sub LicenceEndDateSaysNotRegisteredAndPurchaseDialogShowsTheNumber()
-        Dim 番号 As String = Nothing
-        Ui.Run(Sub()
-                   Ui.FreshRegistry()
-                   Using ui As New Ui
-                       ui.AnswerBox("ライセンス期限")
-                       番号 = 起動(ui, Sub(f) f.ライセンス期限1.PerformClick())
-                       Assert.Contains(ui.Boxes, Function(b) b.StartsWith("ライセンス期限|") AndAlso b.Contains("ライセンス登録がされていません。"))
-                   End Using
-               End Sub)
-        Assert.Equal(CStr(Ui.RegValue("Software\OBTARIX Office\ondo", "仮PassNO")), 番号)
+    Sub LicenceEndDateSaysNotRegistered()
+        Dim boxes = Ui.Program(Sub(ui, f)
+                                   ui.AnswerBox("ライセンス期限")
+                                   f.ライセンス期限1.PerformClick()
+                               End Sub)
+        Assert.Contains(boxes, Function(b) b.StartsWith("ライセンス期限|") AndAlso b.Contains("ライセンス登録がされていません。"))
     End Sub
 
     <Fact>

@@ -11,6 +11,7 @@ Friend Class Ui
     Implements IDisposable
 
     Private ReadOnly answers As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
+    Private ReadOnly fallbacks As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private ReadOnly handled As New HashSet(Of Form)
     Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 100}
     ''' <summary>Caption and text of every message box seen, as "caption|text".</summary>
@@ -46,6 +47,46 @@ Friend Class Ui
         timer.Start()
     End Sub
 
+    ''' <summary>
+    ''' Runs the program (Module1.Main) as a user starts it: the start's message box, licence dialog
+    ''' and guide are closed, act runs in the main window once it shows, then the main window is
+    ''' closed and the purchase dialog at the exit closed with 閉じる. Answers set by the test, before
+    ''' or inside act, come first; others answers any form left. A failure inside act is thrown here.
+    ''' </summary>
+    Sub RunProgram(ByVal act As Action(Of frmMain), Optional ByVal others As Action(Of Form) = Nothing)
+        Dim failure As Exception = Nothing, mine = answers.Count
+        AnswerBox("ＨＳ舗装温度管理図")
+        Answer(Of frm認証)(Sub(f) f.Close())
+        Answer(Of frm操作説明)(Sub(f) f.Close())
+        Answer(Of frm購入手続)(Sub(f) f.閉じる.PerformClick())
+        Answer(Of frmMain)(Sub(f)
+                               Try
+                                   act(f)
+                               Catch ex As Exception
+                                   failure = ex
+                               End Try
+                               If Not f.IsDisposed Then f.Close()
+                           End Sub)
+        If others IsNot Nothing Then Answer(Of Form)(others)
+        fallbacks.AddRange(answers.Skip(mine))
+        answers.RemoveRange(mine, answers.Count - mine)
+        Module1.Main()
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    ''' <summary>RunProgram on a fresh (unlicensed) registry, on its own UI thread; returns the message boxes seen.</summary>
+    Shared Function Program(ByVal act As Action(Of Ui, frmMain)) As List(Of String)
+        Dim seen As List(Of String) = Nothing
+        Run(Sub()
+                FreshRegistry()
+                Using ui As New Ui
+                    seen = ui.Boxes
+                    ui.RunProgram(Sub(f) act(ui, f))
+                End Using
+            End Sub)
+        Return seen
+    End Function
+
     ''' <summary>Once for each open form of type T, when it is shown.</summary>
     Sub Answer(Of T As Form)(ByVal act As Action(Of T))
         answers.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) TypeOf f Is T, Sub(f) act(DirectCast(f, T))))
@@ -74,7 +115,7 @@ Friend Class Ui
             ' A form waits while a later, non-child form (a modal dialog or box) is over it.
             If open.Skip(i + 1).Any(Function(o) o.Visible AndAlso Not o.IsMdiChild) Then Continue For
             If IsBox(f) AndAlso Not Boxes.Contains(f.Text & "|" & BoxText(f)) Then Boxes.Add(f.Text & "|" & BoxText(f))
-            For Each a In answers
+            For Each a In answers.Concat(fallbacks)
                 If a.Key(f) Then
                     handled.Add(f)
                     ' Posted, so that a handler which opens a modal dialog leaves the timer ticking.
