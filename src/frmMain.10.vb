@@ -60,8 +60,11 @@ ErrorHandle:
         PrintDocument1.DefaultPageSettings = PrintPageSettings
         ' The preview is always landscape, whatever orientation is in the page settings.
         PrintDocument1.DefaultPageSettings.Landscape = True
-        ' Mono's preview leaves its own controller on the document; it is put back after the preview.
+        ' Mono's preview puts in its own controller only where the document has no status-dialog one
+        ' (which the Print dialog leaves), and leaves its own there: a plain one goes in for the
+        ' preview, and the kept one is put back after it.
         Dim 印刷Controller As PrintController = PrintDocument1.PrintController
+        PrintDocument1.PrintController = New StandardPrintController()
         With PrintPreviewDialog1
             '印刷ﾌﾟﾚﾋﾞｭｰ
             .Document = PrintDocument1

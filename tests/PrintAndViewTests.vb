@@ -59,6 +59,8 @@ Public Class PrintAndViewTests
                    Using ui As New Ui
                        起動(ui, Sub(f)
                                       f.新規作成1.PerformClick()
+                                      ' A print first leaves the Print dialog's controller on the document.
+                                      f.印刷1.PerformClick()
                                       Dim 元 = f.PrintDocument1.PrintController
                                       f.印刷プレビュー1.PerformClick()
                                       横 = f.PrintDocument1.DefaultPageSettings.Landscape
@@ -66,6 +68,7 @@ Public Class PrintAndViewTests
                                       同じ = f.PrintDocument1.PrintController Is 元
                                   End Sub,
                               Sub(d)
+                                  If d.Text = "Print" Then 全部(d).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
                                   If Not TypeOf d Is PrintPreviewDialog Then Return
                                   Dim c = DirectCast(d, PrintPreviewDialog).PrintPreviewControl
                                   Dim 絵 As New Bitmap(c.Width, c.Height)
