@@ -657,6 +657,7 @@ Partial Class frmMain
         Me.TB番号1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TB番号1.Name = "TB番号1"
         Me.TB番号1.Size = New System.Drawing.Size(20, 23)
+        Me.TB番号1.TextBox.MinimumSize = Me.TB番号1.Size
         '
         'TB工事名1
         '
@@ -664,6 +665,7 @@ Partial Class frmMain
         Me.TB工事名1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TB工事名1.Name = "TB工事名1"
         Me.TB工事名1.Size = New System.Drawing.Size(150, 23)
+        Me.TB工事名1.TextBox.MinimumSize = Me.TB工事名1.Size
         '
         'TB工事名2
         '
@@ -671,6 +673,7 @@ Partial Class frmMain
         Me.TB工事名2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TB工事名2.Name = "TB工事名2"
         Me.TB工事名2.Size = New System.Drawing.Size(150, 23)
+        Me.TB工事名2.TextBox.MinimumSize = Me.TB工事名2.Size
         '
         'ToolStripLabel4
         '

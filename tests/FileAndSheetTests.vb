@@ -103,6 +103,9 @@ Public Class FileAndSheetTests
         Ui.Program(Sub(ui, f)
                     ui.AnswerBox("メッセージ")
                     OpenHsd(ui, f)
+                    ' The record number and project name boxes keep their designer widths (Mono sizes a
+                    ' hosted text box by its text, down to nothing while empty).
+                    Assert.Equal({20, 150, 150}, {f.TB番号1.Control.Width, f.TB工事名1.Control.Width, f.TB工事名2.Control.Width})
                     f.TB最前へ1.PerformClick()
                     Assert.False(f.TB前へ1.Enabled)
                     f.TB次へ1.PerformClick()
