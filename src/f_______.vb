@@ -482,12 +482,12 @@ L0:
 
         fMain.Toolbar図番1.Visible = True
         fMain.GBox管理図.Visible = True
-        ' Copies the current drawing number, drawing count and the two header fields back to the
-        ' main window, as 閉じる_Click does.
+        ' Copies the current drawing number, drawing count and that record's two project names back
+        ' to the main window, as 閉じる_Click does.
         fMain.TB番号1.Text = f温度.LV基本.Items(0).SubItems(2).Text
         fMain.L図面数1.Text = f温度.LV基本.Items(0).SubItems(1).Text
-        fMain.TB工事名1.Text = f温度.ListView1.Items(0).SubItems(1).Text
-        fMain.TB工事名2.Text = f温度.ListView1.Items(0).SubItems(2).Text ' AA, BBではなくあえて住所、工事場所に変えた
+        fMain.TB工事名1.Text = f温度.ListView1.Items(CInt(fMain.TB番号1.Text) - 1).SubItems(1).Text
+        fMain.TB工事名2.Text = f温度.ListView1.Items(CInt(fMain.TB番号1.Text) - 1).SubItems(2).Text ' AA, BBではなくあえて住所、工事場所に変えた
 
         f温度.Panel1.Visible = False
         f温度.Panel1.Visible = True
@@ -510,8 +510,8 @@ L0:
         fMain.GBox管理図.Visible = True
         fMain.TB番号1.Text = f温度.LV基本.Items(0).SubItems(2).Text
         fMain.L図面数1.Text = f温度.LV基本.Items(0).SubItems(1).Text
-        fMain.TB工事名1.Text = f温度.ListView1.Items(0).SubItems(1).Text
-        fMain.TB工事名2.Text = f温度.ListView1.Items(0).SubItems(2).Text ' AA, BBではなくあえて住所、工事場所に変えた
+        fMain.TB工事名1.Text = f温度.ListView1.Items(CInt(fMain.TB番号1.Text) - 1).SubItems(1).Text
+        fMain.TB工事名2.Text = f温度.ListView1.Items(CInt(fMain.TB番号1.Text) - 1).SubItems(2).Text ' AA, BBではなくあえて住所、工事場所に変えた
 
         f温度.Panel1.Visible = False
         f温度.Panel1.Visible = True

@@ -156,9 +156,11 @@ Public Class EntryFormTests
                        Assert.Equal("2", f温度.LV基本.Items(0).SubItems(3).Text)
                        Assert.True(fMain.Radio管理図2.Checked)
                        Assert.Equal("", f.到着TBox1.Text)
+                       f.TB次へ.PerformClick()
                        f.Close()
                        Assert.True(fMain.Toolbar図番1.Visible)
-                       Assert.Equal({"1", "2", "（見本ファイル）"}, {fMain.TB番号1.Text, fMain.L図面数1.Text, fMain.TB工事名1.Text})
+                       ' The main window shows the current (added) record's names, not the first's.
+                       Assert.Equal({"2", "2", "（新規）"}, {fMain.TB番号1.Text, fMain.L図面数1.Text, fMain.TB工事名1.Text})
                    End Sub)
     End Sub
 End Class
