@@ -455,11 +455,10 @@ Partial Public Class frm温度シート
             e.Graphics.DrawString(f温度.ListView1.Items(list).SubItems(256).Text & "    N= " & site1, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 670)
             e.Graphics.DrawString("Ｍax= " & site2 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 670)
             e.Graphics.DrawString("Ｍin= " & site3 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 670)
-            ' The average divides the sum by the shared N, not by how many values were summed, and
-            ' CInt rounds half to even. For example, 150, 160 and 171 with N = 3 give 481 / 3 =
-            ' 160.33, shown as 160. If N is 0 the division gives Infinity or NaN and CInt throws
-            ' an OverflowException.
-            e.Graphics.DrawString("平均= " & CInt(site4 / site1) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 670)
+            ' The sum scan stops at the first empty field (site past the last field when none is
+            ' empty), so (site - 17) \ 4 is how many values were summed; CInt rounds half to even.
+            ' For example, 150, 160 and 171 give 481 / 3 = 160.33, shown as 160.
+            e.Graphics.DrawString("平均= " & CInt(site4 / ((site - 17) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 670)
         End If
 
         If (f温度.ListView1.Items(list).SubItems(18).Text = "") Then
@@ -528,12 +527,12 @@ Partial Public Class frm温度シート
 
             Next
 
-            ' site1 is set only in the field-16 block, so the second and third series print and
-            ' divide by the same N as the first.
+            ' site1 is set only in the field-16 block, so the second and third series print the
+            ' same N as the first; each average divides by its own count of summed values.
             e.Graphics.DrawString(f温度.ListView1.Items(list).SubItems(257).Text & "    N= " & site1, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 685)
             e.Graphics.DrawString("Ｍax= " & site2 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 685)
             e.Graphics.DrawString("Ｍin= " & site3 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 685)
-            e.Graphics.DrawString("平均= " & CInt(site4 / site1) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 685)
+            e.Graphics.DrawString("平均= " & CInt(site4 / ((site - 18) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 685)
         End If
 
         If (f温度.ListView1.Items(list).SubItems(19).Text = "") Then
@@ -604,13 +603,14 @@ Partial Public Class frm温度シート
             e.Graphics.DrawString(f温度.ListView1.Items(list).SubItems(258).Text & "    N= " & site1, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 700)
             e.Graphics.DrawString("Ｍax= " & site2 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 700)
             e.Graphics.DrawString("Ｍin= " & site3 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 700)
-            e.Graphics.DrawString("平均= " & CInt(site4 / site1) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 700)
+            e.Graphics.DrawString("平均= " & CInt(site4 / ((site - 19) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 700)
         End If
 
 
         e.Graphics.ResetTransform()
 
         e.Graphics.ScaleTransform(n培率, Rate)
+        myStringFormat.Dispose()
 
     End Sub
 

@@ -42,6 +42,7 @@ Partial Public Class frm温度シート
             Panel1.Visible = True
 
         End If
+        frm温度.Dispose()
 
     End Sub
 End Class

@@ -30,6 +30,7 @@ Partial Public Class frm温度シート
         Panel1.Visible = True
 
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub CMenu温度１_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -135,11 +135,28 @@ Public Class FileAndSheetTests
         End Using
     End Function
 
+    ''' <summary>Whether the sheet panel shows text at (x, y) as its 10 pt Mincho font draws it (a few edge pixels may differ).</summary>
+    Private Shared Function Shows(ByVal text As String, ByVal x As Integer, ByVal y As Integer) As Boolean
+        Using bmp As New Bitmap(f温度.Panel1.Width, f温度.Panel1.Height), ref As New Bitmap(120, 16), g = Graphics.FromImage(ref), font As New Font("ＭＳ Ｐ明朝", 10)
+            f温度.Panel1.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+            g.Clear(Color.White)
+            g.DrawString(text, font, Brushes.Black, 0, 0)
+            Return Enumerable.Range(0, 120 * 16).Count(Function(i) (bmp.GetPixel(x + i Mod 120, y + i \ 120).R < 128) <> (ref.GetPixel(i Mod 120, i \ 120).R < 128)) < 20
+        End Using
+    End Function
+
     <Fact>
     Sub SheetChartShowsPagesOneToThreeAndZoomToggles()
         Ui.Program(Sub(ui, f)
                     OpenHsd(ui, f)
                     Assert.True(RedInPlot() > 0)
+                    ' Rolling temperatures of trucks 11-20 and the first truck number left empty: the
+                    ' rolling average is over its own 10 readings, and no average divides by N = 0.
+                    For k = 10 To 19
+                        f温度.ListView1.Items(0).SubItems(19 + 4 * k).Text = ""
+                    Next
+                    f温度.ListView1.Items(0).SubItems(16).Text = ""
+                    Assert.True(Shows("平均= 135 ℃", 640, 700))
                     Dim title = f温度.Text
                     f.管理図21.PerformClick()
                     Assert.True(f.Radio管理図2.Checked)
