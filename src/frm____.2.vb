@@ -133,8 +133,9 @@ Public Class frm操作説明
         Else
             nM = nM - 1
             LblMカウント.Text = nM
-            PictureBox1.Visible = True
-            GroupBoxM1.Visible = False
+            ' Back from page 1 returns to the overview (step 0).
+            PictureBox1.Visible = nM <> 0
+            GroupBoxM1.Visible = nM = 0
 
         End If
 

@@ -129,8 +129,9 @@ Public Class PrintAndViewTests
                        ui.Answer(Of frm操作説明)(Sub(g)
                                                 For i = 1 To 8 : g.ButtonM1.PerformClick() : Next
                                                 題 = g.Labelタイトル.Text
-                                                For i = 1 To 8 : g.ButtonM2.PerformClick() : Next
-                                                一覧 = g.GroupBoxM1.Visible
+                                                For i = 1 To 7 : g.ButtonM2.PerformClick() : Next
+                                                一覧 = g.GroupBoxM1.Visible And Not g.PictureBox1.Visible
+                                                g.ButtonM2.PerformClick()
                                                 g.CheckBox1.Checked = True
                                                 g.BtnOK.PerformClick()
                                             End Sub)
