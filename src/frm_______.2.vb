@@ -155,11 +155,11 @@ Partial Public Class frm温度データ入力
             Lb到着温度.Text = ListView1.SelectedItems(0).SubItems(256).Text
             Lb敷均温度.Text = ListView1.SelectedItems(0).SubItems(257).Text
             Lb転圧温度.Text = ListView1.SelectedItems(0).SubItems(258).Text
-        End If
 
-        ' Writes the selected record number into column 2 of the first row of f温度.LV基本. This keeps
-        ' the other form pointing at the same record.
-        f温度.LV基本.Items(0).SubItems(2).Text = ListView1.SelectedItems(0).Text
+            ' Writes the selected record number into column 2 of the first row of f温度.LV基本. This
+            ' keeps the other form pointing at the same record.
+            f温度.LV基本.Items(0).SubItems(2).Text = ListView1.SelectedItems(0).Text
+        End If
 
         ' Hiding and then reshowing the panel redraws it and its child controls with the values
         ' just loaded.

@@ -8,10 +8,10 @@ Partial Public Class frm温度データ入力
     ''' selected.
     ''' </summary>
     Private Sub TB１行挿入1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB１行挿入1.Click
-        ' A value of "0" or an empty box means no point has been chosen. In VB, comparing a string
-        ' to Nothing with = is also True for "", so both cases stop here, before any list is
-        ' touched.
-        If TB番号.Text = "0" Or TB番号.Text = Nothing Then
+        ' A value of "0", an empty box or no selected row means no point has been chosen. In VB,
+        ' comparing a string to Nothing with = is also True for "", so all these cases stop here,
+        ' before any list is touched.
+        If TB番号.Text = "0" Or TB番号.Text = Nothing Or ListView1.SelectedItems.Count = 0 Then
             MessageBox.Show("挿入する行（測点）を指定してください !", "HS舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Exit Sub
         End If

@@ -12,9 +12,9 @@ Partial Public Class frm温度データ入力
     Private Sub TB１行挿入3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB１行挿入3.Click
         '選択した場所に一行挿入
         '温度３　ｷｰ到着110　敷均200　転圧300　追加5600以上
-        If TB番号.Text = "0" Or TB番号.Text = Nothing Then
+        If TB番号.Text = "0" Or TB番号.Text = Nothing Or ListView1.SelectedItems.Count = 0 Then
             ' VB string comparison treats Nothing as an empty string, so an empty box is rejected
-            ' here as well as "0". The check reads the text box, not the list selection.
+            ' here as well as "0". A list with no selected row is rejected too.
             MessageBox.Show("挿入する行（測点）を指定してください !", "HS舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If

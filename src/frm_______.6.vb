@@ -197,11 +197,12 @@ ERROR_P:
 
     ''' <summary>
     ''' Enter writes the arrival temperature to column 256 on both forms and shows it in Lb到着温度.
-    ''' There is no range check and no error handler, so a bad row number or a missing selection
-    ''' raises out.
+    ''' There is no range check. As in TextBox1_KeyPress, a non-numeric TB番号 raises out, and later
+    ''' errors, such as no selected item, end the routine silently.
     ''' </summary>
     Private Sub TB到着温度_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB到着温度.KeyPress
         グリッド行 = CInt(Me.TB番号.Text) - 1
+        On Error GoTo ERROR_P
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then
             Me.Lb到着温度.Text = Me.TB到着温度.Text
             Me.ListView1.SelectedItems(0).SubItems(256).Text = Me.TB到着温度.Text
@@ -209,7 +210,7 @@ ERROR_P:
             Me.TB敷均温度.Focus()
 
         End If
-
+ERROR_P:
     End Sub
 
     ''' <summary>
@@ -217,13 +218,14 @@ ERROR_P:
     ''' </summary>
     Private Sub TB敷均温度_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB敷均温度.KeyPress
         グリッド行 = CInt(Me.TB番号.Text) - 1
+        On Error GoTo ERROR_P
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then
             Me.Lb敷均温度.Text = Me.TB敷均温度.Text
             Me.ListView1.SelectedItems(0).SubItems(257).Text = Me.TB敷均温度.Text
             f温度.ListView1.Items(グリッド行).SubItems(257).Text = Me.TB敷均温度.Text
             Me.TB転圧温度.Focus()
         End If
-
+ERROR_P:
     End Sub
 
     ''' <summary>
@@ -231,13 +233,14 @@ ERROR_P:
     ''' </summary>
     Private Sub TB転圧温度_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB転圧温度.KeyPress
         グリッド行 = CInt(Me.TB番号.Text) - 1
+        On Error GoTo ERROR_P
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then
             Me.Lb転圧温度.Text = Me.TB転圧温度.Text
             Me.ListView1.SelectedItems(0).SubItems(258).Text() = Me.TB転圧温度.Text
             f温度.ListView1.Items(グリッド行).SubItems(258).Text = Me.TB転圧温度.Text
             Me.TextBox10.Focus()
         End If
-
+ERROR_P:
     End Sub
 
     Private Sub TextBox10_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox10.KeyPress

@@ -12,7 +12,7 @@ Partial Public Class frm温度データ入力
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             ' An empty box is stored as "0" in the coordinate list instead of a chart position.
             If 到着TBox13.Text = "" Then
@@ -33,12 +33,13 @@ Partial Public Class frm温度データ入力
                 Lbl13.Text = 13 + H
                 ' The chart position falls as the temperature rises. 190 gives 380, 100 gives 650,
                 ' and 150 gives 380 + 40 * 3 = 500. The box text is converted implicitly for the
-                ' arithmetic.
+                ' arithmetic; text that Val accepts but that is no number, such as "150a", fails
+                ' here and goes to L1.
                 f温度.LV到着座標.Items(a).SubItems(13 + H).Text = 380 + (190 - 到着TBox13.Text) * 3
             End If
             ' ListView1 holds four columns per point: label, arrival, spreading, compaction. Point
             ' 13 uses 64 to 67 plus M. The label is copied after it is set above, so this order
-            ' matters. A selected item is required here, or SelectedItems(0) throws.
+            ' matters. A selected item is required here, or SelectedItems(0) fails and goes to L1.
             ListView1.SelectedItems(0).SubItems(64 + M).Text = Lbl13.Text
             ListView1.SelectedItems(0).SubItems(65 + M).Text = Me.到着TBox13.Text
             ' The same two values go to the list on f温度. There the row comes from TB番号, not from
@@ -66,7 +67,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 敷均TBox13.Text = "" Then
                 f温度.LV敷均座標.Items(a).SubItems(13 + H).Text = "0"
@@ -101,7 +102,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 転圧TBox13.Text = "" Then
                 f温度.LV転圧座標.Items(a).SubItems(13 + H).Text = "0"
@@ -138,7 +139,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 到着TBox14.Text = "" Then
                 f温度.LV到着座標.Items(a).SubItems(14 + H).Text = "0"
@@ -171,7 +172,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 敷均TBox14.Text = "" Then
                 f温度.LV敷均座標.Items(a).SubItems(14 + H).Text = "0"
@@ -203,7 +204,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 転圧TBox14.Text = "" Then
                 f温度.LV転圧座標.Items(a).SubItems(14 + H).Text = "0"
@@ -239,7 +240,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 到着TBox15.Text = "" Then
                 f温度.LV到着座標.Items(a).SubItems(15 + H).Text = "0"
@@ -271,7 +272,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 敷均TBox15.Text = "" Then
                 f温度.LV敷均座標.Items(a).SubItems(15 + H).Text = "0"
@@ -306,7 +307,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 転圧TBox15.Text = "" Then
                 f温度.LV転圧座標.Items(a).SubItems(15 + H).Text = "0"
@@ -343,7 +344,7 @@ L1:
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
-        'On Error GoTo L1
+        On Error GoTo L1
         If e.KeyChar = ChrW(13) Then
             If 到着TBox16.Text = "" Then
                 f温度.LV到着座標.Items(a).SubItems(16 + H).Text = "0"

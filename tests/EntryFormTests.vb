@@ -78,6 +78,10 @@ Public Class EntryFormTests
                        Dim r = Row(f, 0)
                        Assert.Equal({"○○工区", "125", "165"}, {r(2), r(15), r(256)})
                        Assert.Equal("165", f.Lb到着温度.Text)
+                       ' With no record selected, a click on the list and Enter in a target box throw nothing.
+                       f.ListView1.SelectedItems.Clear()
+                       Raise(f.ListView1, "OnClick", EventArgs.Empty)
+                       Enter(f.TB到着温度, "170")
                    End Sub)
     End Sub
 
@@ -88,9 +92,10 @@ Public Class EntryFormTests
                        Assert.Equal("470", f温度.LV到着座標.Items(0).SubItems(1).Text)
                        Enter(f.敷均TBox1, "95")
                        Enter(f.転圧TBox1, "abc")
+                       Enter(f.到着TBox13, "150a")
                        Dim r = Row(f, 0)
                        Assert.Equal({"1", "160", "144", "136"}, r.Skip(16).Take(4))
-                       Assert.Equal("", f.敷均TBox1.Text & f.転圧TBox1.Text)
+                       Assert.Equal("", f.敷均TBox1.Text & f.転圧TBox1.Text & f.到着TBox13.Text)
                        Assert.Contains("ＨＳ舗装温度管理|入力にミスがあります。再入力してください !", ui.Boxes)
                    End Sub)
     End Sub
@@ -125,6 +130,13 @@ Public Class EntryFormTests
                        Assert.Equal({"第２", "表層工", "", "転　圧　温　度"}, {r2(1), r2(3), r2(10), r2(258)})
                        Assert.Equal({"第２", "表層工", "160", "130", ""}, {r3(1), r3(3), r3(10), r3(15), r3(17)})
                        Assert.Equal("第２", Row(f, 4)(1))
+                       Assert.All({r2, r3}, Sub(r) Assert.Equal(Row(f, 4).Skip(256), r.Skip(256)))
+                       ' With no record selected, inserting asks for one and inserts nothing.
+                       f.ListView1.SelectedItems.Clear()
+                       f.TB１行挿入1.PerformClick()
+                       f.TB１行挿入3.PerformClick()
+                       Counts(f, 5)
+                       Assert.Contains("HS舗装温度管理|挿入する行（測点）を指定してください !", ui.Boxes)
                    End Sub)
     End Sub
 
