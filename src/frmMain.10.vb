@@ -57,7 +57,8 @@ ErrorHandle:
         End If
 
         '印刷ﾌﾟﾚﾋﾞｭｰ（A3横）
-        PrintDocument1.DefaultPageSettings = PrintPageSettings
+        ' A copy, so that the page settings chosen in page setup stay as they are for printing.
+        PrintDocument1.DefaultPageSettings = PrintPageSettings.Clone()
         ' The preview is always landscape, whatever orientation is in the page settings.
         PrintDocument1.DefaultPageSettings.Landscape = True
         ' Mono's preview puts in its own controller only where the document has no status-dialog one

@@ -23,6 +23,7 @@ Partial Public Class frmMain
         Dim 最大Z As Integer
         Dim 最小Z As Integer
         Dim 合計Z As Integer
+        Dim 件数 As Integer '平均の読み数
 
 
         Dim 最大温度 As Integer
@@ -373,9 +374,8 @@ Partial Public Class frmMain
             ' This is the same row index as rc - 1, taken again from LV基本.
             g = CInt(f温度.LV基本.Items(0).SubItems(2).Text) - 1
 
-            ' The largest value among the 16+4k fields is printed as N and is also the divisor of
-            ' every average below. The scan stops at the first blank slot, so later trucks are
-            ' ignored.
+            ' The largest value among the 16+4k fields is printed as N. The scan stops at the first
+            ' blank slot, so later trucks are ignored.
             If f温度.ListView1.Items(g).SubItems(16).Text <> "" Then
                 For r = 16 To 252 Step 4
                     If r = 16 Then  '初回
@@ -400,13 +400,13 @@ Partial Public Class frmMain
 
             If f温度.ListView1.Items(g).SubItems(17).Text <> "" Then
                 ' The statistics run over all 60 slots of the row, not only the 20 trucks on this
-                ' page. A blank slot ends the scan, and slot 17 seeds the max, min and total.
+                ' page. A blank slot is skipped, and slot 17 seeds the max, min and total.
                 For r = 17 To 253 Step 4
                     If r = 17 Then  '初回
                         最大X = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             If 最大X <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最大X = f温度.ListView1.Items(g).SubItems(r).Text
@@ -420,7 +420,7 @@ Partial Public Class frmMain
                         最小X = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             If 最小X >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最小X = f温度.ListView1.Items(g).SubItems(r).Text
@@ -431,11 +431,13 @@ Partial Public Class frmMain
                 For r = 17 To 253 Step 4
                     If r = 17 Then  '初回
                         合計X = f温度.ListView1.Items(g).SubItems(r).Text
+                        件数 = 1
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             合計X = 合計X + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
+                            件数 = 件数 + 1
                         End If
                     End If
                 Next
@@ -443,9 +445,10 @@ Partial Public Class frmMain
                 e.Graphics.DrawString(f温度.ListView1.Items(g).SubItems(256).Text & "    N= " & 最大温度, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 670.0F)
                 e.Graphics.DrawString("Ｍax= " & 最大X & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 670.0F)
                 e.Graphics.DrawString("Ｍin= " & 最小X & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 670.0F)
-                ' The average is total divided by N, rounded by CInt to the nearest even value on
-                ' a tie. For example 150+160+170 = 480 with N = 3 gives 160, and 160.5 gives 160.
-                e.Graphics.DrawString("平均= " & CInt(合計X / 最大温度) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 670.0F)
+                ' The average is the total divided by the number of readings summed, rounded by
+                ' CInt to the nearest even value on a tie. For example 150+160+170 = 480 gives 160,
+                ' and 160.5 gives 160.
+                e.Graphics.DrawString("平均= " & CInt(合計X / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 670.0F)
             End If
             '\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\
             'No.2 (左中)
@@ -457,7 +460,7 @@ Partial Public Class frmMain
                         最大Y = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             If 最大Y <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最大Y = f温度.ListView1.Items(g).SubItems(r).Text
@@ -471,7 +474,7 @@ Partial Public Class frmMain
                         最小Y = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             If 最小Y >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最小Y = f温度.ListView1.Items(g).SubItems(r).Text
@@ -483,11 +486,13 @@ Partial Public Class frmMain
                 For r = 18 To 254 Step 4
                     If r = 18 Then  '初回
                         合計Y = f温度.ListView1.Items(g).SubItems(r).Text
+                        件数 = 1
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             合計Y = 合計Y + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
+                            件数 = 件数 + 1
                         End If
                     End If
                 Next
@@ -495,7 +500,7 @@ Partial Public Class frmMain
                 e.Graphics.DrawString(f温度.ListView1.Items(g).SubItems(257).Text & "    N= " & 最大温度, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 685.0F)
                 e.Graphics.DrawString("Ｍax= " & 最大Y & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 685.0F)
                 e.Graphics.DrawString("Ｍin= " & 最小Y & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 685.0F)
-                e.Graphics.DrawString("平均= " & CInt(合計Y / 最大温度) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 685.0F)
+                e.Graphics.DrawString("平均= " & CInt(合計Y / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 685.0F)
             End If
             '\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\
             'No.3 (左下)
@@ -506,7 +511,7 @@ Partial Public Class frmMain
                         最大Z = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             If 最大Z <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最大Z = f温度.ListView1.Items(g).SubItems(r).Text
@@ -520,7 +525,7 @@ Partial Public Class frmMain
                         最小Z = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             If 最小Z >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最小Z = f温度.ListView1.Items(g).SubItems(r).Text
@@ -532,18 +537,20 @@ Partial Public Class frmMain
                 For r = 19 To 255 Step 4
                     If r = 19 Then  '初回
                         合計Z = f温度.ListView1.Items(g).SubItems(r).Text
+                        件数 = 1
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Exit For
+                            Continue For
                         Else
                             合計Z = 合計Z + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
+                            件数 = 件数 + 1
                         End If
                     End If
                 Next
                 e.Graphics.DrawString(f温度.ListView1.Items(g).SubItems(258).Text & "    N= " & 最大温度, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 700.0F)
                 e.Graphics.DrawString("Ｍax= " & 最大Z & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 700.0F)
                 e.Graphics.DrawString("Ｍin= " & 最小Z & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 700.0F)
-                e.Graphics.DrawString("平均= " & CInt(合計Z / 最大温度) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 700.0F)
+                e.Graphics.DrawString("平均= " & CInt(合計Z / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 700.0F)
             End If
 
             e.Graphics.ResetTransform()
