@@ -606,7 +606,7 @@ ErrorHandle:
     ''' the close that Application.Exit makes after that check has run.
     ''' </summary>
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason <> CloseReason.ApplicationExitCall Then 終了1_Click(終了1, New System.EventArgs())
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then 終了1_Click(終了1, e)
     End Sub
 
     Private Sub 終了1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 終了1.Click
@@ -683,7 +683,7 @@ ErrorHandle:
 
         Dim result As DialogResult
         ' The question asks whether it is fine not to save. Yes therefore closes the sheet without
-        ' saving, and No runs save-as before closing.
+        ' saving, and No runs save-as and closes once it has saved.
         result = MessageBox.Show("【" & f温度.Label11.Text & "】を保存しなくていいですね？", "ＨＳ舗装温度管理図", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
 
@@ -693,6 +693,11 @@ ErrorHandle:
         ElseIf result = DialogResult.No Then
             '名前を付けて保存
             名前保存1_Click(名前保存1, New System.EventArgs())
+            ' A cancelled or failed save-as keeps the sheet, and the window when it is closing.
+            If Not 名前保存済 Then
+                If TypeOf e Is FormClosingEventArgs Then CType(e, FormClosingEventArgs).Cancel = True
+                Exit Sub
+            End If
             ActiveMdiChild.Close()
         End If
 

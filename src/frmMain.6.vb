@@ -494,9 +494,8 @@ Error_Renamed:
             FFORM1.Show()
         Else
             MessageBox.Show("現在開いているファイルを閉じてから新規ファイルを開いて下さい", "ＨＳ舗装温度管理図", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
         End If
-        ' This line is reached after either branch, so the prompt and the entry form appear
-        ' whether or not a new sheet was shown.
         MessageBox.Show("「新規追加」ボタンよりデータ入力を始めて下さい" & vbCr & "  " & vbLf & "１行目のデータは見本ファイルです", "ＨＳ舗装温度管理図", MessageBoxButtons.OK, MessageBoxIcon.Information)
         frm.Show()
         Exit Sub

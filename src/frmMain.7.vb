@@ -12,16 +12,16 @@ Partial Public Class frmMain
         ' sheet.
         frmSheet.MdiParent = Me
         fMain = Me
-        ' From here on, any run-time error jumps to L1 and the handler returns with no message.
-        ' This covers a short or malformed file, a header cell that is missing, and a non-numeric
-        ' value given to CInt. The steps after the failing one do not run.
+        ' From here on, any run-time error jumps to L1, which closes file number 1 and the new sheet
+        ' and tells the user. This covers a short or malformed file, a header cell that is missing,
+        ' and a non-numeric value given to CInt. The steps after the failing one do not run.
         On Error GoTo L1
         If ActiveMdiChild IsNot Nothing Then
 
             OpenFileDialog1.FileName = Nothing
             ' The question asks whether it is fine NOT to save. Yes means discard and close. No
-            ' means run save-as first and then close. Only the active child is asked about; other
-            ' open children are left as they are.
+            ' means run save-as first and close once it has saved. Only the active child is asked
+            ' about; other open children are left as they are.
             Select Case MessageBox.Show("【" & ActiveMdiChild.Name & "】を保存しなくていいですね？", _
                     "保存確認", _
                     MessageBoxButtons.YesNo, _
@@ -34,8 +34,11 @@ Partial Public Class frmMain
                 Case DialogResult.No
                     '名前を付けて保存
                     名前保存1_Click(名前保存1, New EventArgs())
-                    ' ActiveMdiChild is read again after the save-as handler returns, so this
-                    ' closes whichever child is active at that moment.
+                    ' A cancelled or failed save-as leaves the child open and opens nothing.
+                    If Not 名前保存済 Then
+                        frmSheet.Close()
+                        Exit Sub
+                    End If
                     ActiveMdiChild.Close()
                     'ファイルを開く
 
@@ -61,14 +64,13 @@ Partial Public Class frmMain
                                                                     MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Exit Sub
             End If
-            拡張子 = Strings.Right(.FileName, 3)
+            拡張子 = LCase(Strings.Right(.FileName, 3))
             With frmSheet
                 ' The sheet is shown before reading starts, so its rows appear as they are added.
                 .Show()
-                ' File number 1 is fixed. It must not already be open when this runs, or FileOpen
-                ' raises an error and the handler ends through L1. Input reads one comma-separated
-                ' field per call, in file order. Every Input below must therefore stay in the same
-                ' order the file was written in, or all later fields shift.
+                ' File number 1 is fixed; L1 closes it after an error. Input reads one
+                ' comma-separated field per call, in file order. Every Input below must therefore
+                ' stay in the same order the file was written in, or all later fields shift.
                 FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
 
                 If 拡張子 = "hsn" Then
@@ -1122,10 +1124,12 @@ Partial Public Class frmMain
         ' The sheet panel is made visible last, so it appears only when every earlier step has
         ' succeeded.
         frmSheet.Panel1.Visible = True
-' This is the error target from the On Error line. Normal flow also passes through it and simply
-' ends the handler.
+        Exit Sub
+' This is the error target from the On Error line.
 L1:
-
+        FileClose(1)
+        frmSheet.Close()
+        MessageBox.Show("ファイルを読み込めませんでした", "ＨＳ舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
     End Sub
 

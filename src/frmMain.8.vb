@@ -2,11 +2,11 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     Private Sub TSB入力_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSB入力.Click
-        ' Any runtime error jumps to the label and ends the handler without a message.
         On Error GoTo TSB入力クリックError
         データ入力1_Click(データ入力1, New System.EventArgs())
         Exit Sub
 TSB入力クリックError:
+        MessageBox.Show("データ入力画面を開けませんでした", "ＨＳ舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
     Private Sub データ入力1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles データ入力1.Click
         Dim NewMDIChild As New frm温度データ入力()
@@ -22,12 +22,14 @@ TSB入力クリックError:
         MessageBox.Show("データシートは選択されていません", "メッセージ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Exit Sub
 データ入力クリックError:
+        MessageBox.Show("データ入力画面を開けませんでした", "ＨＳ舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
     Private Sub TSB保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSB保存.Click
         On Error GoTo TSB保存クリックError
         上書保存1_Click(上書保存1, New System.EventArgs())
         Exit Sub
 TSB保存クリックError:
+        MessageBox.Show("データシートを保存できませんでした", "ＨＳ舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
     Private Sub 上書保存1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上書保存1.Click
         Dim str As String
@@ -56,8 +58,11 @@ TSB保存クリックError:
         End If
         MessageBox.Show("保存するデータシートは選択されていません", "ＨＳ舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
+    ''' <summary>True once 名前保存1_Click has saved; False after a cancelled or failed save-as.</summary>
+    Dim 名前保存済 As Boolean
     Private Sub 名前保存1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 名前保存1.Click
         Dim str As String
+        名前保存済 = False
         If (ActiveMdiChild Is Nothing) Then
         Else
             On Error GoTo 名前保存クリックError
@@ -66,7 +71,7 @@ TSB保存クリックError:
                 .Filter = "ＡＳ温度管理ファイル (*.hsn)|*.hsn"
                 .RestoreDirectory = True
                 .InitialDirectory = "c:\HS温度データ"
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
             End With
             If (Strings.Right(SaveFileDialog1.FileName, 4) = ".hsn") Then
                 str = Strings.Left(SaveFileDialog1.FileName, Len(SaveFileDialog1.FileName) - 4)
@@ -75,11 +80,13 @@ TSB保存クリックError:
             End If
             ファイル名 = str & ".hsn"
             保存()
+            名前保存済 = True
             Exit Sub
         End If
         MessageBox.Show("保存するデータシートは選択されていません", "メッセージ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Exit Sub
 名前保存クリックError:
+        MessageBox.Show("データシートを保存できませんでした", "ＨＳ舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
 End Class

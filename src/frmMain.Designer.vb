@@ -184,7 +184,7 @@ Partial Class frmMain
         '
         Me.閉じる1.Image = CType(resources.GetObject("閉じる1.Image"), System.Drawing.Image)
         Me.閉じる1.Name = "閉じる1"
-        Me.閉じる1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.閉じる1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F4), System.Windows.Forms.Keys)
         Me.閉じる1.Size = New System.Drawing.Size(218, 22)
         Me.閉じる1.Text = "ファイルを閉じる(&C)"
         '
@@ -218,7 +218,7 @@ Partial Class frmMain
         '
         Me.終了1.Image = CType(resources.GetObject("終了1.Image"), System.Drawing.Image)
         Me.終了1.Name = "終了1"
-        Me.終了1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.終了1.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.F4), System.Windows.Forms.Keys)
         Me.終了1.Size = New System.Drawing.Size(218, 22)
         Me.終了1.Text = "終了(&X)"
         '

@@ -30,6 +30,10 @@ Public Class FileAndSheetTests
                     Assert.Equal("（見本ファイル）", f温度.ListView1.Items(0).SubItems(1).Text)
                     Assert.Equal(259, f温度.ListView1.Items(0).SubItems.Count)
                     Assert.True(Application.OpenForms.OfType(Of frm温度データ入力).Any(Function(x) x.Visible))
+                    ' A second new sheet while one is open is refused, with no second entry form.
+                    f.新規作成1.PerformClick()
+                    Assert.Contains("ＨＳ舗装温度管理図|現在開いているファイルを閉じてから新規ファイルを開いて下さい", ui.Boxes)
+                    Assert.Single(Application.OpenForms.OfType(Of frm温度データ入力))
                 End Sub)
     End Sub
 
@@ -37,21 +41,32 @@ Public Class FileAndSheetTests
     Sub SavedSheetReopensToTheSameRecords()
         Dim file = Path.Combine(dir, "現場.hsn")
         Ui.Program(Sub(ui, f)
-                    ui.AnswerFile("Save As", file) ' Mono's title for a save dialog given none
+                    ui.AnswerFile("Save As", Nothing, file, Nothing, Path.Combine(dir, "控.hsn"), Path.Combine(dir, "現場")) ' Mono's title for a save dialog given none
                     ui.AnswerFile("ＡＳ温度管理ファイルを開く", file)
                     ui.AnswerBox("ＨＳ舗装温度管理")
-                    ui.AnswerBox("保存確認", DialogResult.Yes)
+                    ui.AnswerBox("保存確認", DialogResult.No)
                     f.新規作成1.PerformClick()
+                    f.上書保存1.PerformClick() ' Cancel saves nothing
+                    Assert.Equal("新規ファイル", f温度.Label11.Text)
                     f.上書保存1.PerformClick()
                     Assert.Equal(file, f温度.Label11.Text)
                     f温度.ListView1.Items(0).SubItems(2).Text = "第二工区"
                     f.上書保存1.PerformClick()
                     Dim saved = Records(f温度), sheet = f温度
+                    f.ファイルを開く1.PerformClick() ' No (save first), then Cancel: the sheet stays
+                    Assert.Same(sheet, f.ActiveMdiChild)
                     f.ファイルを開く1.PerformClick()
                     Assert.True(sheet.IsDisposed)
                     Assert.Single(f.MdiChildren)
                     Assert.Equal(saved, Records(f温度))
                     Assert.Equal("第二工区", f.TB工事名2.Text)
+                    ' Saves that cannot write (the file has become a folder) say so.
+                    System.IO.File.Delete(file) : Directory.CreateDirectory(file)
+                    For Each m In {f.TSB保存, f.名前保存1}
+                        ui.Boxes.Clear()
+                        m.PerformClick()
+                        Assert.Contains("ＨＳ舗装温度管理|データシートを保存できませんでした", ui.Boxes)
+                    Next
                 End Sub)
     End Sub
 
@@ -85,12 +100,24 @@ Public Class FileAndSheetTests
     <Fact>
     Sub OpenHsdShowsItsRecordsAndCloseHidesThem()
         Ui.Program(Sub(ui, f)
+                    ' A short file is reported, and file number 1 is free again for the next open.
+                    Dim bad = Path.Combine(dir, "短.hsd")
+                    System.IO.File.WriteAllText(bad, """2"",""1""")
+                    ui.AnswerBox("ＨＳ舗装温度管理")
+                    ui.AnswerFile("ＡＳ温度管理ファイルを開く", bad)
+                    f.ファイルを開く1.PerformClick()
+                    Assert.Contains("ＨＳ舗装温度管理|ファイルを読み込めませんでした", ui.Boxes)
+                    Assert.Empty(f.MdiChildren)
                     Dim file = OpenHsd(ui, f)
                     Assert.Same(f温度, f.ActiveMdiChild)
                     Assert.Equal(file, f温度.Label11.Text)
                     Assert.True(f.Toolbar図番1.Visible And f.GBox管理図.Visible And f.Radio管理図1.Checked)
                     Assert.Equal({"1", "2", "旧工区1", "二行目1"}, {f.TB番号1.Text, f.L図面数1.Text, f.TB工事名1.Text, f.TB工事名2.Text})
                     Assert.Equal(2, f温度.LV転圧座標.Items.Count)
+                    ' Cut and copy in the toolbar's name box run no menu item (exit, close).
+                    Dim 鍵 = Function(k As Keys) CBool(GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                 Invoke(f.TB工事名1.TextBox, {Message.Create(f.TB工事名1.TextBox.Handle, &H100, IntPtr.Zero, IntPtr.Zero), Keys.Control Or k}))
+                    Assert.Equal({False, False}, {鍵(Keys.X), 鍵(Keys.C)})
                     Assert.Equal("転　圧　温　度", f温度.ListView1.Items(1).SubItems(258).Text)
                     f.閉じる1.PerformClick()
                     Assert.Empty(f.MdiChildren)

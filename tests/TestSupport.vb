@@ -132,14 +132,15 @@ Friend Class Ui
         timer.Dispose()
     End Sub
 
-    ''' <summary>Each time a file dialog with this title is shown: types the next path as its file name and presses its OK button.</summary>
+    ''' <summary>Each time a file dialog with this title is shown: types the next path as its file name and presses its OK button (for Nothing, its Cancel button).</summary>
     Sub AnswerFile(ByVal title As String, ByVal ParamArray paths() As String)
         Dim queue As New Queue(Of String)(paths)
         answers.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
             Function(f) Not IsBox(f) AndAlso f.Text = title AndAlso queue.Count > 0,
             Sub(f)
-                f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = queue.Dequeue()
-                DirectCast(f.AcceptButton, Button).PerformClick()
+                Dim p = queue.Dequeue()
+                f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = p
+                Call If(p Is Nothing, f.CancelButton, f.AcceptButton).PerformClick()
                 handled.Remove(f)
             End Sub))
     End Sub
