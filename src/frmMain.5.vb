@@ -400,13 +400,13 @@ Partial Public Class frmMain
 
             If f温度.ListView1.Items(g).SubItems(17).Text <> "" Then
                 ' The statistics run over all 60 slots of the row, not only the 20 trucks on this
-                ' page. A blank slot is skipped, and slot 17 seeds the max, min and total.
+                ' page. A blank slot ends the scan, and slot 17 seeds the max, min and total.
                 For r = 17 To 253 Step 4
                     If r = 17 Then  '初回
                         最大X = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             If 最大X <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最大X = f温度.ListView1.Items(g).SubItems(r).Text
@@ -420,7 +420,7 @@ Partial Public Class frmMain
                         最小X = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             If 最小X >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最小X = f温度.ListView1.Items(g).SubItems(r).Text
@@ -434,7 +434,7 @@ Partial Public Class frmMain
                         件数 = 1
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             合計X = 合計X + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
                             件数 = 件数 + 1
@@ -460,7 +460,7 @@ Partial Public Class frmMain
                         最大Y = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             If 最大Y <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最大Y = f温度.ListView1.Items(g).SubItems(r).Text
@@ -474,7 +474,7 @@ Partial Public Class frmMain
                         最小Y = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             If 最小Y >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最小Y = f温度.ListView1.Items(g).SubItems(r).Text
@@ -489,7 +489,7 @@ Partial Public Class frmMain
                         件数 = 1
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             合計Y = 合計Y + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
                             件数 = 件数 + 1
@@ -511,7 +511,7 @@ Partial Public Class frmMain
                         最大Z = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             If 最大Z <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最大Z = f温度.ListView1.Items(g).SubItems(r).Text
@@ -525,7 +525,7 @@ Partial Public Class frmMain
                         最小Z = f温度.ListView1.Items(g).SubItems(r).Text
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             If 最小Z >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
                                 最小Z = f温度.ListView1.Items(g).SubItems(r).Text
@@ -540,7 +540,7 @@ Partial Public Class frmMain
                         件数 = 1
                     Else
                         If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
-                            Continue For
+                            Exit For
                         Else
                             合計Z = 合計Z + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
                             件数 = 件数 + 1

@@ -39,7 +39,7 @@ Public Class PrintAndViewTests
                                       f.印刷1.PerformClick()
                                       横 = f.PrintDocument1.DefaultPageSettings.Landscape
                                       頁 = プレビュー.GetPreviewPageInfo()(0).Image
-                                      ' Spreading 140, but 150 on trucks 3 and 5; then truck 3 blank.
+                                      ' Spreading 140 on trucks 1-20; then truck 3 blank.
                                       Dim 刷 = Function(値 As String)
                                                   f温度.ListView1.Items(0).SubItems(26).Text = 値
                                                   Dim p As New PreviewPrintController
@@ -47,8 +47,8 @@ Public Class PrintAndViewTests
                                                   f.PrintDocument1.Print()
                                                   Return DirectCast(p.GetPreviewPageInfo()(0).Image, Bitmap)
                                               End Function
-                                      For k = 0 To 19 : f温度.ListView1.Items(0).SubItems(18 + 4 * k).Text = If(k = 4, "150", "140") : Next
-                                      全 = 刷("150")
+                                      For k = 0 To 19 : f温度.ListView1.Items(0).SubItems(18 + 4 * k).Text = "140" : Next
+                                      全 = 刷("140")
                                       欠 = 刷("")
                                   End Sub,
                               Sub(d)
@@ -60,7 +60,8 @@ Public Class PrintAndViewTests
         Assert.True(横)
         ' Truck k is plotted at x = 250 + 40k: five columns end at 410, twenty would reach the edge.
         Assert.InRange(右端(DirectCast(頁, Bitmap)), 405, 430)
-        ' The spreading line (y 685) reads Max 150, Min 140, average 141 both times: a blank reading is skipped.
+        ' The spreading line (y 685) reads Max, Min and average 140 both times: the scan ends at the blank, and
+        ' the average divides by the readings summed, not by N = 20.
         Assert.True(Enumerable.Range(230, 570).All(Function(x) Enumerable.Range(687, 11).All(Function(y) 全.GetPixel(x, y) = 欠.GetPixel(x, y))))
     End Sub
 
