@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The data entry form (J10–J16) as the program opens it: Module1.Main, then ファイル > 新規作成 on the
+''' The data entry form as the program opens it: Module1.Main, then ファイル > 新規作成 on the
 ''' main window, which shows the sample sheet and the entry form for it.
 ''' </summary>
 Public Class EntryFormTests
@@ -49,7 +49,7 @@ Public Class EntryFormTests
     End Sub
 
     <Fact>
-    Sub J10_DataEntryMenuOpensTheFormForTheActiveSheet()
+    Sub DataEntryMenuOpensTheFormForTheActiveSheet()
         OnNewSheet(Sub(ui, f)
                        f.閉じる.PerformClick()
                        Assert.True(fMain.Toolbar図番1.Visible)
@@ -63,7 +63,7 @@ Public Class EntryFormTests
     End Sub
 
     <Fact>
-    Sub J11_SelectingARecordFillsTheBoxes_EnterWritesHeaderAndTarget()
+    Sub SelectingARecordFillsTheBoxes_EnterWritesHeaderAndTarget()
         OnNewSheet(Sub(ui, f)
                        Assert.Equal(1, f.ListView1.Items.Count)
                        Assert.Equal("表層工", f.TextBox3.Text)
@@ -86,7 +86,7 @@ Public Class EntryFormTests
     End Sub
 
     <Fact>
-    Sub J12_TemperatureWithEnterLandsInTheListsAndCoordinates_WrongValueIsRefused()
+    Sub TemperatureWithEnterLandsInTheListsAndCoordinates_WrongValueIsRefused()
         OnNewSheet(Sub(ui, f)
                        Enter(f.到着TBox1, "160")
                        Assert.Equal("470", f温度.LV到着座標.Items(0).SubItems(1).Text)
@@ -101,7 +101,7 @@ Public Class EntryFormTests
     End Sub
 
     <Fact>
-    Sub J13_AddAppendsRecordsOfEachKind()
+    Sub AddAppendsRecordsOfEachKind()
         OnNewSheet(Sub(ui, f)
                        f.TB新規追加3.PerformClick()
                        f.TB新規追加2.PerformClick()
@@ -116,7 +116,7 @@ Public Class EntryFormTests
     End Sub
 
     <Fact>
-    Sub J14_InsertPutsRecordsOfEachKindAboveTheSelectedOne()
+    Sub InsertPutsRecordsOfEachKindAboveTheSelectedOne()
         OnNewSheet(Sub(ui, f)
                        f.TB新規追加3.PerformClick()
                        Enter(f.TextBox1, "第２")
@@ -141,14 +141,14 @@ Public Class EntryFormTests
     End Sub
 
     <Fact>
-    Sub J15_DeleteLeavesConsistentCountsAndASheetThatSaves()
+    Sub DeleteLeavesConsistentCountsAndASheetThatSaves()
         OnNewSheet(Sub(ui, f)
                        ui.AnswerBox("確認", DialogResult.Yes)
                        f.TB新規追加1.PerformClick()
                        f.TB１行削除.PerformClick()
                        Counts(f, 1)
                        Assert.Equal("（見本ファイル）", f.TextBox1.Text)
-                       Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "entry-j15")
+                       Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "entry-delete")
                        f温度.Label11.Text = path
                        fMain.上書保存1.PerformClick()
                        Dim lines = IO.File.ReadAllLines(path & ".hsn")
@@ -159,7 +159,7 @@ Public Class EntryFormTests
     End Sub
 
     <Fact>
-    Sub J16_MoveSwitchPageAndCloseUpdateTheMainWindow()
+    Sub MoveSwitchPageAndCloseUpdateTheMainWindow()
         OnNewSheet(Sub(ui, f)
                        f.TB新規追加1.PerformClick()
                        f.TB前へ.PerformClick()

@@ -1,8 +1,8 @@
 Imports System.Drawing.Printing
 
 ''' <summary>
-''' Print, preview and page setup of the sheet, view toggles and window layouts, licence end date,
-''' operation guide and purchase dialog, through the main window's menu items. Printing needs a
+''' Print, preview and page setup of the sheet, view toggles and window layouts, licence end date
+''' and operation guide, through the main window's menu items. Printing needs a
 ''' CUPS printer (README), even when the test catches the page with a PreviewPrintController.
 ''' </summary>
 Public Class PrintAndViewTests
