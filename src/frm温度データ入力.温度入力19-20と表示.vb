@@ -40,7 +40,7 @@ Partial Public Class frm温度データ入力
 
         ' Only errors raised after this line reach L1.
         On Error GoTo L1
-        If e.KeyChar = CChar(ChrW(Keys.Enter)) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 転圧TBox19.Text = "" Then
                 ' Zero means "no reading"; Panel1_Paint skips zero points and any segment touching
                 ' them.
@@ -100,7 +100,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = CChar(ChrW(Keys.Enter)) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 到着TBox20.Text = "" Then
                 ' For truck 20 on a page the slot is 20 + H, matching SubItems(j + 1) read in
                 ' Panel1_Paint for j = 19 + H.
@@ -145,7 +145,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = CChar(ChrW(Keys.Enter)) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 敷均TBox20.Text = "" Then
                 f温度.LV敷均座標.Items(a).SubItems(20 + H).Text = 0
                 If 到着TBox20.Text = "" And 敷均TBox20.Text = "" And 転圧TBox20.Text = "" Then
@@ -186,7 +186,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = CChar(ChrW(Keys.Enter)) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 転圧TBox20.Text = "" Then
                 f温度.LV転圧座標.Items(a).SubItems(20 + H).Text = 0
                 If 到着TBox20.Text = "" And 敷均TBox20.Text = "" And 転圧TBox20.Text = "" Then
@@ -498,11 +498,11 @@ L0:
     End Sub
     '--------------------------------------------------------------
     Private Sub 閉じる_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 閉じる.MouseEnter
-        Me.閉じる.BackColor = Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(218, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.閉じる.BackColor = Color.FromArgb(181, 218, 255)
     End Sub
 
     Private Sub 閉じる_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 閉じる.MouseLeave
-        Me.閉じる.BackColor = Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.閉じる.BackColor = Color.FromArgb(240, 240, 240)
     End Sub
     '--------------------------------------------------------------
     Private Sub 閉じる_Click(sender As Object, e As EventArgs) Handles 閉じる.Click

@@ -336,7 +336,7 @@ ERROR_P:
             ' An empty box stores coordinate "0". Lbl1 is cleared only when all three temperatures
             ' of point 1 are empty; otherwise it keeps its column number.
             If 到着TBox1.Text = "" Then
-                f温度.LV到着座標.Items(グリッド行).SubItems(1 + H).Text = CType(0, String)
+                f温度.LV到着座標.Items(グリッド行).SubItems(1 + H).Text = "0"
                 If 到着TBox1.Text = "" And 敷均TBox1.Text = "" And 転圧TBox1.Text = "" Then
                     Lbl1.Text = ""
                 End If
@@ -383,7 +383,7 @@ ERROR_P:
         M = 80 * (Pn - 1)
         If e.KeyChar = ChrW(Keys.Return) Then
             If 敷均TBox1.Text = "" Then
-                f温度.LV敷均座標.Items(グリッド行).SubItems(1 + H).Text = CType(0, String)
+                f温度.LV敷均座標.Items(グリッド行).SubItems(1 + H).Text = "0"
                 If 到着TBox1.Text = "" And 敷均TBox1.Text = "" And 転圧TBox1.Text = "" Then
                     Lbl1.Text = ""
                 End If
@@ -421,7 +421,7 @@ ERROR_P:
         On Error GoTo ERROR_P
         If e.KeyChar = ChrW(Keys.Return) Then
             If 転圧TBox1.Text = "" Then
-                f温度.LV転圧座標.Items(グリッド行).SubItems(1 + H).Text = CType(0, String)
+                f温度.LV転圧座標.Items(グリッド行).SubItems(1 + H).Text = "0"
                 If 到着TBox1.Text = "" And 敷均TBox1.Text = "" And 転圧TBox1.Text = "" Then
                     Lbl1.Text = ""
                 End If
@@ -461,7 +461,7 @@ ERROR_P:
         On Error GoTo ERROR_P
         If e.KeyChar = ChrW(Keys.Return) Then
             If 到着TBox2.Text = "" Then
-                f温度.LV到着座標.Items(グリッド行).SubItems(2 + H).Text = CType(0, String)
+                f温度.LV到着座標.Items(グリッド行).SubItems(2 + H).Text = "0"
                 ' Lbl2 is cleared only when all three temperatures of point 2 are empty.
                 If 到着TBox2.Text = "" And 敷均TBox2.Text = "" And 転圧TBox2.Text = "" Then
                     Lbl2.Text = ""
@@ -499,7 +499,7 @@ ERROR_P:
         On Error GoTo ERROR_P
         If e.KeyChar = ChrW(Keys.Return) Then
             If 敷均TBox2.Text = "" Then
-                f温度.LV敷均座標.Items(グリッド行).SubItems(2 + H).Text = CType(0, String)
+                f温度.LV敷均座標.Items(グリッド行).SubItems(2 + H).Text = "0"
                 If 到着TBox2.Text = "" And 敷均TBox2.Text = "" And 転圧TBox2.Text = "" Then
                     Lbl2.Text = ""
                 End If
@@ -538,7 +538,7 @@ ERROR_P:
         On Error GoTo ERROR_P
         If e.KeyChar = ChrW(Keys.Return) Then
             If 転圧TBox2.Text = "" Then
-                f温度.LV転圧座標.Items(グリッド行).SubItems(2 + H).Text = CType(0, String)
+                f温度.LV転圧座標.Items(グリッド行).SubItems(2 + H).Text = "0"
                 If 到着TBox2.Text = "" And 敷均TBox2.Text = "" And 転圧TBox2.Text = "" Then
                     Lbl2.Text = ""
                 End If

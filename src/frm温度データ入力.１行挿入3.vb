@@ -20,7 +20,7 @@ Partial Public Class frm温度データ入力
         End If
         ' a is the index of the first selected row. The same index is used for all five lists
         ' below.
-        a = ListView1.SelectedItems(0).Index + 0
+        a = ListView1.SelectedItems(0).Index
         ' n must be read before any Insert. After the insert each list holds n + 1 rows, and both
         ' the renumbering loop and the displayed point count rely on this older value.
         n = ListView1.Items.Count

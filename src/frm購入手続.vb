@@ -18,11 +18,11 @@ Public Class frm購入手続
     Private Sub 閉じる_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 閉じる.MouseEnter
         ' Each button pairs this hover colour with a fixed grey on MouseLeave; keep the pair
         ' consistent across all three buttons.
-        Me.閉じる.BackColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(218, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.閉じる.BackColor = System.Drawing.Color.FromArgb(181, 218, 255)
     End Sub
 
     Private Sub 閉じる_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 閉じる.MouseLeave
-        Me.閉じる.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.閉じる.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
     End Sub
 
     Private Sub 閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 閉じる.Click
@@ -32,11 +32,11 @@ Public Class frm購入手続
 
 
     Private Sub Vector_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Vector.MouseEnter
-        Me.Vector.BackColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(218, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Vector.BackColor = System.Drawing.Color.FromArgb(181, 218, 255)
     End Sub
 
     Private Sub Vector_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Vector.MouseLeave
-        Me.Vector.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.Vector.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
     End Sub
 
 
@@ -48,11 +48,11 @@ Public Class frm購入手続
 
 
     Private Sub btn銀行振込_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn銀行振込.MouseEnter
-        Me.Btn銀行振込.BackColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(218, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Btn銀行振込.BackColor = System.Drawing.Color.FromArgb(181, 218, 255)
     End Sub
 
     Private Sub btn銀行振込_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn銀行振込.MouseLeave
-        Me.Btn銀行振込.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.Btn銀行振込.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
     End Sub
 
     Private Sub Btn銀行振込_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn銀行振込.Click
