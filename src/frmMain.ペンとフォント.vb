@@ -4,12 +4,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Created together with the main form, so a single data-entry window lives as long as this
-    ''' form. Field initializers like this one run before InitializeComponent in the constructor.
-    ''' </summary>
-    Dim frm温度入力 As New frm温度データ入力
-
     'Windows フォーム デザイナーで必要です。
 
     ' ページの設定

@@ -25,9 +25,7 @@ ErrorHandle:
 
             ' The document prints only when the user confirms with OK. Print errors are shown as a
             ' message.
-            Dim dr As DialogResult = PrintDialog1.ShowDialog()
-
-            If dr = Windows.Forms.DialogResult.OK Then
+            If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.Print()
             End If
         Catch ex As Exception

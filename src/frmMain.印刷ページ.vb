@@ -9,7 +9,6 @@ Partial Public Class frmMain
         Dim rc As Integer 'LV1の行
         Dim f温度管理図行数 As Integer
 
-        Dim kk As Integer
         Dim YY As Integer
         Dim XX As Integer
         Dim 最大X As Integer
@@ -56,7 +55,6 @@ Partial Public Class frmMain
             Dim fH As Single
 
             Dim StartX As Integer
-            Dim OndoCnt As Integer '温度記録回数
 
 
             fW = 1
@@ -292,7 +290,6 @@ Partial Public Class frmMain
             ' 59 ends at 255 and the stage labels sit at 256 to 258.
             StartX = (20 * (施工範囲 - 1))   'グラフ開始座標設定
 
-            OndoCnt = 80 * (施工範囲 - 1)
 
 
             '条件読出し（温度登録時の台数条件）
@@ -317,7 +314,6 @@ Partial Public Class frmMain
             'LV①
             '座標を記録する都度、LV温度管理図へもデータをポスト
             ' 1(項目)×200(行)  
-            kk = f温度.ListView1.Items.Count
             For i = StartX To (f温度管理図行数 + StartX)
                 ' The cell holds the precomputed page Y of the point, and 0 means no reading. It
                 ' must be numeric, because blank text fails the implicit conversion and triggers

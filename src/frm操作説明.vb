@@ -26,7 +26,6 @@ Public Class frm操作説明
         PictureBoxM3.Visible = False
         PictureBoxM4.Visible = False
         PictureBoxM5.Visible = False
-        PictureBoxM5.Visible = False
         PictureBoxM6.Visible = False
         PictureBoxM7.Visible = False
 
@@ -71,8 +70,6 @@ Public Class frm操作説明
         ButtonM1.BackColor = Color.FromArgb(240, 240, 240)
     End Sub
     Private Sub ButtonM1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonM1.Click
-        Dim frmM As New frmMain
-
         GroupBoxM1.Visible = False
         PictureBox1.Visible = True
 

@@ -1,7 +1,4 @@
 Imports AlsaTra.Module1
-Imports AlsaTra.HS.Excel
-Imports AlsaTra.HS.LV.Properties
-Imports HS.AE.AppEx
 
 Partial Public Class frm温度シート
     Inherits System.Windows.Forms.Form

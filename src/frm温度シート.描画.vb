@@ -16,7 +16,6 @@ Partial Public Class frm温度シート
 
 
         Dim site, site1, prevY, TeendX As Integer
-        Dim Teend As Single
 
         Dim list As Integer
         Dim i As Integer
@@ -30,15 +29,11 @@ Partial Public Class frm温度シート
         ' Each page shows 20 readings; for example, page 2 shows readings 20 to 39.
         site = 20 * (page - 1)
 
-        'サブリストの先頭位置をを取得
-        Dim subfirst As Integer
-        subfirst = 80 * (page - 1)
 
 
         鼠線05Dot.DashStyle = Drawing2D.DashStyle.Dash
 
 
-        Dim nStringWidth As Integer, nStringHeight As Integer
         Dim i1, i2 As Integer
         Dim myStringFormat As StringFormat
         Dim n培率 As Single
@@ -265,7 +260,6 @@ Partial Public Class frm温度シート
         Next
 
         'プロットの表示
-        TeendX = f温度.ListView1.Items.Count
 
         For i2 = site To site + 19
 

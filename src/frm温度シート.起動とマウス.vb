@@ -2,7 +2,6 @@ Partial Public Class frm温度シート
     Inherits System.Windows.Forms.Form
 
     Private Sub frm温度シート_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim frmMain As New frmMain
         ' Point f温度 at this form first, because the next line and the click handler read its
         ' controls through f温度.
         f温度 = Me
@@ -10,11 +9,9 @@ Partial Public Class frm温度シート
     End Sub
 
     Private Sub Panel1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
-        Dim w As Double
         Dim w2 As Double
         Dim frm温度 As frm温度データ入力
 
-        w = f温度.Width '幅を取得
         w2 = f温度.Height '高さを取得
         frm温度 = New frm温度データ入力
 
