@@ -9,12 +9,12 @@ TSB入力クリックError:
         MessageBox.Show("データ入力画面を開けませんでした", "ＨＳ舗装温度管理", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
     Private Sub データ入力1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles データ入力1.Click
-        Dim NewMDIChild As New frm温度データ入力()
+        Dim frm入力 As New frm温度データ入力()
 
         On Error GoTo データ入力クリックError
         If (ActiveMdiChild Is Nothing) Then
         ElseIf (ActiveMdiChild.Name = "frm温度シート") Then
-            NewMDIChild.Show()
+            frm入力.Show()
             Exit Sub
         End If
         ' Reached when no child window is active, or when the active one is not "frm温度シート". The

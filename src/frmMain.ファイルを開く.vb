@@ -1080,18 +1080,18 @@ Partial Public Class frmMain
         GBox管理図.Visible = True
 
 
-        Dim I1 As Integer
+        Dim iNO As Integer
         ' The header row number counts from 1, and list indices count from 0. Row number "3"
         ' selects ListView1 row 2, whose subitems 1 and 2 hold the two project name lines. A row
         ' number of 0 or one past the point count gives an index with no row, which raises an
         ' error and ends the handler.
-        I1 = CInt(frmSheet.LV基本.Items.Item(0).SubItems(2).Text) - 1
+        iNO = CInt(frmSheet.LV基本.Items.Item(0).SubItems(2).Text) - 1
         ' TB番号1 shows the row number and L図面数1 shows the point count, both taken as text from the
         ' header row.
         TB番号1.Text = frmSheet.LV基本.Items.Item(0).SubItems(2).Text
         L図面数1.Text = frmSheet.LV基本.Items.Item(0).SubItems(1).Text
-        TB工事名1.Text = frmSheet.ListView1.Items(I1).SubItems(1).Text
-        TB工事名2.Text = frmSheet.ListView1.Items(I1).SubItems(2).Text
+        TB工事名1.Text = frmSheet.ListView1.Items(iNO).SubItems(1).Text
+        TB工事名2.Text = frmSheet.ListView1.Items(iNO).SubItems(2).Text
         ' Page value "1" selects chart 1 and "2" selects chart 2. Any other value, including an
         ' empty cell, selects chart 3. Exactly one radio button in each set is left checked.
         If frmSheet.LV基本.Items.Item(0).SubItems(3).Text = "1" Then

@@ -149,8 +149,8 @@ ErrorHandle:
     Private Sub バージョン1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン1.Click
         On Error GoTo ErrorHandle
 
-        Dim fバージョン登録情報 As New frmバージョン
-        fバージョン登録情報.Show()
+        Dim fバージョン As New frmバージョン
+        fバージョン.Show()
 
         Exit Sub
 
@@ -589,14 +589,14 @@ ErrorHandle:
     End Sub
 
     Private Sub ヘルプファイル1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヘルプファイル1.Click
-        Dim sType As String
+        Dim インストール先 As String
         Dim myKey As Microsoft.Win32.RegistryKey
         myKey = Registry.CurrentUser
         myKey = myKey.OpenSubKey("Software\OBTARIX Office\ondo")
 
-        sType = myKey.GetValue("appPass")
+        インストール先 = myKey.GetValue("appPass")
         ' The help file is looked up in the install folder stored as appPass.
-        Help.ShowHelp(Me, sType + "\ondo.chm")
+        Help.ShowHelp(Me, インストール先 + "\ondo.chm")
     End Sub
 
     ''' <summary>

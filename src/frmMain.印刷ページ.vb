@@ -10,22 +10,22 @@ Partial Public Class frmMain
         Dim f温度管理図行数 As Integer
 
         Dim YY As Integer
-        Dim XX As Integer
-        Dim 最大X As Integer
-        Dim 最小X As Integer
-        Dim 合計X As Integer
+        Dim prevY As Integer
+        Dim 到着最大 As Integer
+        Dim 到着最小 As Integer
+        Dim 到着合計 As Integer
 
-        Dim 最大Y As Integer
-        Dim 最小Y As Integer
-        Dim 合計Y As Integer
+        Dim 敷均最大 As Integer
+        Dim 敷均最小 As Integer
+        Dim 敷均合計 As Integer
 
-        Dim 最大Z As Integer
-        Dim 最小Z As Integer
-        Dim 合計Z As Integer
+        Dim 転圧最大 As Integer
+        Dim 転圧最小 As Integer
+        Dim 転圧合計 As Integer
         Dim 件数 As Integer '平均の読み数
 
 
-        Dim 最大温度 As Integer
+        Dim 最大台数 As Integer
 
         Dim r As Integer
         Dim i As Integer
@@ -34,7 +34,7 @@ Partial Public Class frmMain
         ' Any runtime error, such as a missing registry key, a blank or non-numeric cell, or an
         ' index past the row, jumps to the end and leaves the page half drawn. HasMorePages is
         ' never set, so one call prints one page.
-        On Error GoTo Err_Renamed
+        On Error GoTo PrintPage_Error
 
         ' This is the 1-based number of the row in ListView1, and every lookup uses rc - 1.
         rc = f温度.LV基本.Items(0).SubItems(2).Text
@@ -46,7 +46,7 @@ Partial Public Class frmMain
         Dim endday As Date
         Dim display_day As Long
         Dim reg As Microsoft.Win32.RegistryKey
-        Dim g As Integer
+        Dim iNO As Integer
 
         鼠線05Dot.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
 
@@ -61,8 +61,8 @@ Partial Public Class frmMain
             fH = 1
 
 
-            Dim format16 As System.Drawing.StringFormat = New System.Drawing.StringFormat()
-            format16.Alignment = StringAlignment.Center
+            Dim 中央揃え As System.Drawing.StringFormat = New System.Drawing.StringFormat()
+            中央揃え.Alignment = StringAlignment.Center
             '++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
             '           印刷 フォームサイズを設定してください
             '++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
@@ -158,11 +158,11 @@ Partial Public Class frmMain
             '++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
 
             If f温度.LV基本.Items(0).SubItems(3).Text = "1" Then
-                e.Graphics.DrawString("温　度　管　理　図 （１）", ﾌｫﾝﾄ16MSPG, System.Drawing.Brushes.Black, 570, 90, format16)
+                e.Graphics.DrawString("温　度　管　理　図 （１）", ﾌｫﾝﾄ16MSPG, System.Drawing.Brushes.Black, 570, 90, 中央揃え)
             ElseIf f温度.LV基本.Items(0).SubItems(3).Text = "2" Then
-                e.Graphics.DrawString("温　度　管　理　図 （２）", ﾌｫﾝﾄ16MSPG, System.Drawing.Brushes.Black, 570, 90, format16)
+                e.Graphics.DrawString("温　度　管　理　図 （２）", ﾌｫﾝﾄ16MSPG, System.Drawing.Brushes.Black, 570, 90, 中央揃え)
             ElseIf f温度.LV基本.Items(0).SubItems(3).Text = "3" Then
-                e.Graphics.DrawString("温　度　管　理　図 （３）", ﾌｫﾝﾄ16MSPG, System.Drawing.Brushes.Black, 570, 90, format16)
+                e.Graphics.DrawString("温　度　管　理　図 （３）", ﾌｫﾝﾄ16MSPG, System.Drawing.Brushes.Black, 570, 90, 中央揃え)
             End If
 
 
@@ -199,16 +199,16 @@ Partial Public Class frmMain
             e.Graphics.DrawString("120", ﾌｫﾝﾄ8MSPG, System.Drawing.Brushes.Black, 205.0F, 585.0F)    '120
             e.Graphics.DrawString("110", ﾌｫﾝﾄ8MSPG, System.Drawing.Brushes.Black, 205.0F, 615.0F)    '110
 
-            e.Graphics.DrawString("温", ﾌｫﾝﾄ14MSPG, System.Drawing.Brushes.Black, 160.0F, 440.0F, format16)    '温
-            e.Graphics.DrawString("度", ﾌｫﾝﾄ14MSPG, System.Drawing.Brushes.Black, 160.0F, 500.0F, format16)    '度
-            e.Graphics.DrawString("（℃）", ﾌｫﾝﾄ14MSPG, System.Drawing.Brushes.Black, 160.0F, 560.0F, format16)    '（℃）
+            e.Graphics.DrawString("温", ﾌｫﾝﾄ14MSPG, System.Drawing.Brushes.Black, 160.0F, 440.0F, 中央揃え)    '温
+            e.Graphics.DrawString("度", ﾌｫﾝﾄ14MSPG, System.Drawing.Brushes.Black, 160.0F, 500.0F, 中央揃え)    '度
+            e.Graphics.DrawString("（℃）", ﾌｫﾝﾄ14MSPG, System.Drawing.Brushes.Black, 160.0F, 560.0F, 中央揃え)    '（℃）
 
 
             ' A stage's legend appears only when that stage has a value for the first truck slot.
             ' Its label is the same text as SubItems 256 to 258.
             If f温度.ListView1.Items(rc - 1).SubItems(17).Text <> "" Then
                 e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(256).Text, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 445.0F, 350.0F)
-                e.Graphics.DrawString("□", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Red, 420.0F, 350.0F, format16)
+                e.Graphics.DrawString("□", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Red, 420.0F, 350.0F, 中央揃え)
                 ' The legend line is split around the symbol, so it matches a plotted point with
                 ' its connecting line.
                 e.Graphics.DrawLine(赤線1, 400, 354, 417, 354)
@@ -217,14 +217,14 @@ Partial Public Class frmMain
 
             If f温度.ListView1.Items(rc - 1).SubItems(18).Text <> "" Then
                 e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(257).Text, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 595.0F, 350.0F)
-                e.Graphics.DrawString("▲", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Blue, 570.0F, 350.0F, format16)
+                e.Graphics.DrawString("▲", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Blue, 570.0F, 350.0F, 中央揃え)
                 e.Graphics.DrawLine(青線1, 550, 354, 567, 354)
                 e.Graphics.DrawLine(青線1, 573, 354, 590, 354)
             End If
 
             If f温度.ListView1.Items(rc - 1).SubItems(19).Text <> "" Then
                 e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(258).Text, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 745.0F, 350.0F)
-                e.Graphics.DrawString("○", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Green, 720.0F, 350.0F, format16)
+                e.Graphics.DrawString("○", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Green, 720.0F, 350.0F, 中央揃え)
                 e.Graphics.DrawLine(緑線1, 700, 354, 717, 354)
                 e.Graphics.DrawLine(緑線1, 723, 354, 740, 354)
             End If
@@ -242,9 +242,9 @@ Partial Public Class frmMain
             e.Graphics.DrawString("試験年月日 西暦", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 790.0F, 165.0F)
             e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(5).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 900.0F, 165.0F)
             e.Graphics.DrawString("年", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 936.0F, 165.0F)
-            e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(6).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 962.0F, 165.0F, format16)
+            e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(6).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 962.0F, 165.0F, 中央揃え)
             e.Graphics.DrawString("月", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 973.0F, 165.0F)
-            e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(7).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 1000.0F, 165.0F, format16)
+            e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(7).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 1000.0F, 165.0F, 中央揃え)
             e.Graphics.DrawString("日", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 1010.0F, 165.0F)
 
             e.Graphics.DrawString("請　 負　 者", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 790.0F, 185.0F)
@@ -296,19 +296,19 @@ Partial Public Class frmMain
             For i = 0 To 1
                 ' The target limits come in upper/lower pairs, 10/11, 12/13 and 14/15, for the
                 ' three stages. The two cells are centred at 250 and 290.
-                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(10 + i).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * i, 163, format16)
-                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(12 + i).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * i, 183, format16)
-                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(14 + i).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * i, 203, format16)
+                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(10 + i).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * i, 163, 中央揃え)
+                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(12 + i).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * i, 183, 中央揃え)
+                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(14 + i).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * i, 203, 中央揃え)
             Next
 
             For i = StartX To (f温度管理図行数 + StartX)
                 ' The truck field is printed in the table and again under the chart at y=625. Each
                 ' value is centred at 250+40k, the middle of the 40-wide cell starting at 230+40k.
-                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(16 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 243, format16)
-                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(16 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 625, format16)
-                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(17 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 263, format16)
-                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(18 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 283, format16)
-                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(19 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 303, format16)
+                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(16 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 243, 中央揃え)
+                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(16 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 625, 中央揃え)
+                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(17 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 263, 中央揃え)
+                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(18 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 283, 中央揃え)
+                e.Graphics.DrawString(f温度.ListView1.Items(rc - 1).SubItems(19 + (i * 4)).Text, ﾌｫﾝﾄ10MSPG, System.Drawing.Brushes.Black, 250 + (40) * (i - StartX), 303, 中央揃え)
             Next
 
             'LV①
@@ -322,16 +322,16 @@ Partial Public Class frmMain
                 If YY <> 0 Then
                     ' The Y is moved up by 4 because the string is drawn from its top edge. This
                     ' makes the 6-point symbol sit on the point instead of below it.
-                    e.Graphics.DrawString("□", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Red, 250 + (40) * (i - StartX), YY - 4, format16)
+                    e.Graphics.DrawString("□", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Red, 250 + (40) * (i - StartX), YY - 4, 中央揃え)
                 End If
 
                 ' The first column on a page draws no line, so a segment never joins the previous
                 ' page's last truck. A line is also skipped when either end is 0, which leaves a
                 ' gap at missing readings.
                 If i <> StartX Then
-                    XX = f温度.LV到着座標.Items(rc - 1).SubItems(i).Text
-                    If YY = 0 Or XX = 0 Then Continue For
-                    e.Graphics.DrawLine(赤線1, 250 + (40) * (i - (1 + StartX)), XX, 250 + (40) * (i - StartX), YY)
+                    prevY = f温度.LV到着座標.Items(rc - 1).SubItems(i).Text
+                    If YY = 0 Or prevY = 0 Then Continue For
+                    e.Graphics.DrawLine(赤線1, 250 + (40) * (i - (1 + StartX)), prevY, 250 + (40) * (i - StartX), YY)
                 End If
             Next
 
@@ -340,13 +340,13 @@ Partial Public Class frmMain
             For i = StartX To (f温度管理図行数 + StartX)
                 YY = f温度.LV敷均座標.Items(rc - 1).SubItems(i + 1).Text
                 If YY <> 0 Then
-                    e.Graphics.DrawString("▲", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Blue, 250 + (40) * (i - StartX), YY - 4, format16)
+                    e.Graphics.DrawString("▲", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Blue, 250 + (40) * (i - StartX), YY - 4, 中央揃え)
                 End If
 
                 If i <> StartX Then
-                    XX = f温度.LV敷均座標.Items(rc - 1).SubItems(i).Text
-                    If YY = 0 Or XX = 0 Then Continue For
-                    e.Graphics.DrawLine(青線1, 250 + (40) * (i - (1 + StartX)), XX, 250 + (40) * (i - StartX), YY)
+                    prevY = f温度.LV敷均座標.Items(rc - 1).SubItems(i).Text
+                    If YY = 0 Or prevY = 0 Then Continue For
+                    e.Graphics.DrawLine(青線1, 250 + (40) * (i - (1 + StartX)), prevY, 250 + (40) * (i - StartX), YY)
                 End If
             Next
 
@@ -356,34 +356,34 @@ Partial Public Class frmMain
             For i = StartX To (f温度管理図行数 + StartX)
                 YY = f温度.LV転圧座標.Items(rc - 1).SubItems(i + 1).Text
                 If YY <> 0 Then
-                    e.Graphics.DrawString("○", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Green, 250 + (40) * (i - StartX), YY - 4, format16)
+                    e.Graphics.DrawString("○", ﾌｫﾝﾄ6MSPG, System.Drawing.Brushes.Green, 250 + (40) * (i - StartX), YY - 4, 中央揃え)
                 End If
 
                 If i <> StartX Then
-                    XX = f温度.LV転圧座標.Items(rc - 1).SubItems(i).Text
-                    If YY = 0 Or XX = 0 Then Continue For
-                    e.Graphics.DrawLine(緑線1, 250 + (40) * (i - (1 + StartX)), XX, 250 + (40) * (i - StartX), YY)
+                    prevY = f温度.LV転圧座標.Items(rc - 1).SubItems(i).Text
+                    If YY = 0 Or prevY = 0 Then Continue For
+                    e.Graphics.DrawLine(緑線1, 250 + (40) * (i - (1 + StartX)), prevY, 250 + (40) * (i - StartX), YY)
                 End If
             Next
 
 
             ' This is the same row index as rc - 1, taken again from LV基本.
-            g = CInt(f温度.LV基本.Items(0).SubItems(2).Text) - 1
+            iNO = CInt(f温度.LV基本.Items(0).SubItems(2).Text) - 1
 
             ' The largest value among the 16+4k fields is printed as N. The scan stops at the first
             ' blank slot, so later trucks are ignored.
-            If f温度.ListView1.Items(g).SubItems(16).Text <> "" Then
+            If f温度.ListView1.Items(iNO).SubItems(16).Text <> "" Then
                 For r = 16 To 252 Step 4
                     If r = 16 Then  '初回
-                        最大温度 = f温度.ListView1.Items(g).SubItems(r).Text
+                        最大台数 = f温度.ListView1.Items(iNO).SubItems(r).Text
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
                             ' A value equal to the current maximum also replaces it. This does not
                             ' change the result.
-                            If 最大温度 <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
-                                最大温度 = f温度.ListView1.Items(g).SubItems(r).Text
+                            If 最大台数 <= CInt(f温度.ListView1.Items(iNO).SubItems(r).Text) Then
+                                最大台数 = f温度.ListView1.Items(iNO).SubItems(r).Text
                             End If
                         End If
                     End If
@@ -394,18 +394,18 @@ Partial Public Class frmMain
             'No.1 (左上)
             '\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\
 
-            If f温度.ListView1.Items(g).SubItems(17).Text <> "" Then
+            If f温度.ListView1.Items(iNO).SubItems(17).Text <> "" Then
                 ' The statistics run over all 60 slots of the row, not only the 20 trucks on this
                 ' page. A blank slot ends the scan, and slot 17 seeds the max, min and total.
                 For r = 17 To 253 Step 4
                     If r = 17 Then  '初回
-                        最大X = f温度.ListView1.Items(g).SubItems(r).Text
+                        到着最大 = f温度.ListView1.Items(iNO).SubItems(r).Text
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            If 最大X <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
-                                最大X = f温度.ListView1.Items(g).SubItems(r).Text
+                            If 到着最大 <= CInt(f温度.ListView1.Items(iNO).SubItems(r).Text) Then
+                                到着最大 = f温度.ListView1.Items(iNO).SubItems(r).Text
                             End If
                         End If
                     End If
@@ -413,53 +413,53 @@ Partial Public Class frmMain
 
                 For r = 17 To 253 Step 4
                     If r = 17 Then  '初回
-                        最小X = f温度.ListView1.Items(g).SubItems(r).Text
+                        到着最小 = f温度.ListView1.Items(iNO).SubItems(r).Text
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            If 最小X >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
-                                最小X = f温度.ListView1.Items(g).SubItems(r).Text
+                            If 到着最小 >= CInt(f温度.ListView1.Items(iNO).SubItems(r).Text) Then
+                                到着最小 = f温度.ListView1.Items(iNO).SubItems(r).Text
                             End If
                         End If
                     End If
                 Next
                 For r = 17 To 253 Step 4
                     If r = 17 Then  '初回
-                        合計X = f温度.ListView1.Items(g).SubItems(r).Text
+                        到着合計 = f温度.ListView1.Items(iNO).SubItems(r).Text
                         件数 = 1
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            合計X = 合計X + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
+                            到着合計 = 到着合計 + CInt(f温度.ListView1.Items(iNO).SubItems(r).Text)
                             件数 = 件数 + 1
                         End If
                     End If
                 Next
 
-                e.Graphics.DrawString(f温度.ListView1.Items(g).SubItems(256).Text & "    N= " & 最大温度, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 670.0F)
-                e.Graphics.DrawString("Ｍax= " & 最大X & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 670.0F)
-                e.Graphics.DrawString("Ｍin= " & 最小X & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 670.0F)
+                e.Graphics.DrawString(f温度.ListView1.Items(iNO).SubItems(256).Text & "    N= " & 最大台数, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 670.0F)
+                e.Graphics.DrawString("Ｍax= " & 到着最大 & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 670.0F)
+                e.Graphics.DrawString("Ｍin= " & 到着最小 & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 670.0F)
                 ' The average is the total divided by the number of readings summed, rounded by
                 ' CInt to the nearest even value on a tie. For example 150+160+170 = 480 gives 160,
                 ' and 160.5 gives 160.
-                e.Graphics.DrawString("平均= " & CInt(合計X / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 670.0F)
+                e.Graphics.DrawString("平均= " & CInt(到着合計 / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 670.0F)
             End If
             '\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\
             'No.2 (左中)
             '\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\
 
-            If f温度.ListView1.Items(g).SubItems(18).Text <> "" Then
+            If f温度.ListView1.Items(iNO).SubItems(18).Text <> "" Then
                 For r = 18 To 254 Step 4
                     If r = 18 Then  '初回
-                        最大Y = f温度.ListView1.Items(g).SubItems(r).Text
+                        敷均最大 = f温度.ListView1.Items(iNO).SubItems(r).Text
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            If 最大Y <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
-                                最大Y = f温度.ListView1.Items(g).SubItems(r).Text
+                            If 敷均最大 <= CInt(f温度.ListView1.Items(iNO).SubItems(r).Text) Then
+                                敷均最大 = f温度.ListView1.Items(iNO).SubItems(r).Text
                             End If
                         End If
                     End If
@@ -467,13 +467,13 @@ Partial Public Class frmMain
 
                 For r = 18 To 254 Step 4
                     If r = 18 Then  '初回
-                        最小Y = f温度.ListView1.Items(g).SubItems(r).Text
+                        敷均最小 = f温度.ListView1.Items(iNO).SubItems(r).Text
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            If 最小Y >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
-                                最小Y = f温度.ListView1.Items(g).SubItems(r).Text
+                            If 敷均最小 >= CInt(f温度.ListView1.Items(iNO).SubItems(r).Text) Then
+                                敷均最小 = f温度.ListView1.Items(iNO).SubItems(r).Text
                             End If
                         End If
                     End If
@@ -481,36 +481,36 @@ Partial Public Class frmMain
 
                 For r = 18 To 254 Step 4
                     If r = 18 Then  '初回
-                        合計Y = f温度.ListView1.Items(g).SubItems(r).Text
+                        敷均合計 = f温度.ListView1.Items(iNO).SubItems(r).Text
                         件数 = 1
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            合計Y = 合計Y + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
+                            敷均合計 = 敷均合計 + CInt(f温度.ListView1.Items(iNO).SubItems(r).Text)
                             件数 = 件数 + 1
                         End If
                     End If
                 Next
 
-                e.Graphics.DrawString(f温度.ListView1.Items(g).SubItems(257).Text & "    N= " & 最大温度, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 685.0F)
-                e.Graphics.DrawString("Ｍax= " & 最大Y & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 685.0F)
-                e.Graphics.DrawString("Ｍin= " & 最小Y & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 685.0F)
-                e.Graphics.DrawString("平均= " & CInt(合計Y / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 685.0F)
+                e.Graphics.DrawString(f温度.ListView1.Items(iNO).SubItems(257).Text & "    N= " & 最大台数, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 685.0F)
+                e.Graphics.DrawString("Ｍax= " & 敷均最大 & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 685.0F)
+                e.Graphics.DrawString("Ｍin= " & 敷均最小 & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 685.0F)
+                e.Graphics.DrawString("平均= " & CInt(敷均合計 / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 685.0F)
             End If
             '\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\
             'No.3 (左下)
             '\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\\
-            If f温度.ListView1.Items(g).SubItems(19).Text <> "" Then
+            If f温度.ListView1.Items(iNO).SubItems(19).Text <> "" Then
                 For r = 19 To 255 Step 4
                     If r = 19 Then  '初回
-                        最大Z = f温度.ListView1.Items(g).SubItems(r).Text
+                        転圧最大 = f温度.ListView1.Items(iNO).SubItems(r).Text
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            If 最大Z <= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
-                                最大Z = f温度.ListView1.Items(g).SubItems(r).Text
+                            If 転圧最大 <= CInt(f温度.ListView1.Items(iNO).SubItems(r).Text) Then
+                                転圧最大 = f温度.ListView1.Items(iNO).SubItems(r).Text
                             End If
                         End If
                     End If
@@ -518,13 +518,13 @@ Partial Public Class frmMain
 
                 For r = 19 To 255 Step 4
                     If r = 19 Then  '初回
-                        最小Z = f温度.ListView1.Items(g).SubItems(r).Text
+                        転圧最小 = f温度.ListView1.Items(iNO).SubItems(r).Text
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            If 最小Z >= CInt(f温度.ListView1.Items(g).SubItems(r).Text) Then
-                                最小Z = f温度.ListView1.Items(g).SubItems(r).Text
+                            If 転圧最小 >= CInt(f温度.ListView1.Items(iNO).SubItems(r).Text) Then
+                                転圧最小 = f温度.ListView1.Items(iNO).SubItems(r).Text
                             End If
                         End If
                     End If
@@ -532,21 +532,21 @@ Partial Public Class frmMain
 
                 For r = 19 To 255 Step 4
                     If r = 19 Then  '初回
-                        合計Z = f温度.ListView1.Items(g).SubItems(r).Text
+                        転圧合計 = f温度.ListView1.Items(iNO).SubItems(r).Text
                         件数 = 1
                     Else
-                        If f温度.ListView1.Items(g).SubItems(r).Text = "" Then
+                        If f温度.ListView1.Items(iNO).SubItems(r).Text = "" Then
                             Exit For
                         Else
-                            合計Z = 合計Z + CInt(f温度.ListView1.Items(g).SubItems(r).Text)
+                            転圧合計 = 転圧合計 + CInt(f温度.ListView1.Items(iNO).SubItems(r).Text)
                             件数 = 件数 + 1
                         End If
                     End If
                 Next
-                e.Graphics.DrawString(f温度.ListView1.Items(g).SubItems(258).Text & "    N= " & 最大温度, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 700.0F)
-                e.Graphics.DrawString("Ｍax= " & 最大Z & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 700.0F)
-                e.Graphics.DrawString("Ｍin= " & 最小Z & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 700.0F)
-                e.Graphics.DrawString("平均= " & CInt(合計Z / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 700.0F)
+                e.Graphics.DrawString(f温度.ListView1.Items(iNO).SubItems(258).Text & "    N= " & 最大台数, ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 230.0F, 700.0F)
+                e.Graphics.DrawString("Ｍax= " & 転圧最大 & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 400.0F, 700.0F)
+                e.Graphics.DrawString("Ｍin= " & 転圧最小 & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 520.0F, 700.0F)
+                e.Graphics.DrawString("平均= " & CInt(転圧合計 / 件数) & " ℃", ﾌｫﾝﾄ10MSPM, System.Drawing.Brushes.Black, 640.0F, 700.0F)
             End If
 
             e.Graphics.ResetTransform()
@@ -554,7 +554,7 @@ Partial Public Class frmMain
 
         End With
 
-Err_Renamed:
+PrintPage_Error:
 
     End Sub
 

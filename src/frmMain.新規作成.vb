@@ -4,26 +4,26 @@ Partial Public Class frmMain
     Private Sub TSB新規_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSB新規.Click
         ' Errors from the menu handler are caught here and dropped. The label is also reached by
         ' falling through, and both paths simply exit.
-        On Error GoTo Error_Renamed
+        On Error GoTo ErrorHandle
         新規作成1_Click(新規作成1, New System.EventArgs())
-Error_Renamed:
+ErrorHandle:
         Exit Sub
     End Sub
     Private Sub 新規作成1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規作成1.Click
-        Dim frm As New frm温度データ入力
-        Dim FFORM1 As New frm温度シート
-        FFORM1.MdiParent = Me
+        Dim frm入力 As New frm温度データ入力
+        Dim frmSheet As New frm温度シート
+        frmSheet.MdiParent = Me
         Dim item As System.Windows.Forms.ListViewItem
-        ' Any error from here on jumps straight to the exit. That skips FFORM1.Show, the prompt
-        ' and frm.Show, so nothing appears and no message is given.
-        On Error GoTo Error_Renamed
+        ' Any error from here on jumps straight to the exit. That skips frmSheet.Show, the prompt
+        ' and frm入力.Show, so nothing appears and no message is given.
+        On Error GoTo ErrorHandle
         ' Only one chart can be open at a time: the sample sheet is filled and shown only when no
         ' MDI child is active. The entry form is never given an MdiParent here, so it does not
         ' count toward this check.
         If ActiveMdiChild Is Nothing Then
             ' The text "1" fills the first column. Every sub-item after it lands in a fixed column
             ' by position, so inserting or dropping one shifts every later column.
-            item = FFORM1.ListView1.Items.Add("1")
+            item = frmSheet.ListView1.Items.Add("1")
             item.SubItems.Add("（見本ファイル）")
             item.SubItems.Add("")
             item.SubItems.Add("表層工")
@@ -297,7 +297,7 @@ Error_Renamed:
             ' filled value equals 950 minus 3 times the matching arrival reading. For example,
             ' reading 157 gives 950 − 471 = 479, and 160 gives 470. Changing a sample temperature
             ' therefore needs the matching coordinate changed too.
-            item = FFORM1.LV到着座標.Items.Add("1")
+            item = frmSheet.LV到着座標.Items.Add("1")
             item.SubItems.Add("479")
             item.SubItems.Add("488")
             item.SubItems.Add("485")
@@ -361,7 +361,7 @@ Error_Renamed:
 
             ' Spreading coordinates follow the same rule as arrival. Reading 144 gives 950 − 432 =
             ' 518, and 154 gives 488.
-            item = FFORM1.LV敷均座標.Items.Add("1")
+            item = frmSheet.LV敷均座標.Items.Add("1")
             item.SubItems.Add("518")
             item.SubItems.Add("524")
             item.SubItems.Add("515")
@@ -425,7 +425,7 @@ Error_Renamed:
 
             ' Compaction coordinates follow the same rule. Reading 136 gives 950 − 408 = 542, and
             ' 132 gives 554.
-            item = FFORM1.LV転圧座標.Items.Add("1")
+            item = frmSheet.LV転圧座標.Items.Add("1")
             item.SubItems.Add("542")
             item.SubItems.Add("548")
             item.SubItems.Add("554")
@@ -488,27 +488,27 @@ Error_Renamed:
             item.SubItems.Add("0")
             ' This indexes Items(0), so LV基本 must already hold a row when the sheet is created.
             ' This method adds none, and a missing row would fall into the error exit above.
-            FFORM1.LV基本.Items(0).SubItems(1).Text = "1"
-            FFORM1.LV基本.Items(0).SubItems(2).Text = "1"
-            FFORM1.LV基本.Items(0).SubItems(3).Text = "1"
-            FFORM1.Show()
+            frmSheet.LV基本.Items(0).SubItems(1).Text = "1"
+            frmSheet.LV基本.Items(0).SubItems(2).Text = "1"
+            frmSheet.LV基本.Items(0).SubItems(3).Text = "1"
+            frmSheet.Show()
         Else
             MessageBox.Show("現在開いているファイルを閉じてから新規ファイルを開いて下さい", "ＨＳ舗装温度管理図", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
         MessageBox.Show("「新規追加」ボタンよりデータ入力を始めて下さい" & vbCr & "  " & vbLf & "１行目のデータは見本ファイルです", "ＨＳ舗装温度管理図", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        frm.Show()
+        frm入力.Show()
         Exit Sub
-Error_Renamed:
+ErrorHandle:
         Exit Sub
     End Sub
 
     Private Sub TSB開く_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSB開く.Click
         ' This follows the same pattern as TSB新規_Click. The menu item is passed as sender so the
         ' handler runs as if the menu were clicked, and any error it raises is dropped.
-        On Error GoTo Error_Renamed
+        On Error GoTo ErrorHandle
         ファイルを開く1_Click(ファイルを開く1, New System.EventArgs())
-Error_Renamed:
+ErrorHandle:
         Exit Sub
     End Sub
 End Class

@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 Public Class frmサポート
 
-    Private Sub メールL_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles メール.MouseEnter
+    Private Sub メール_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles メール.MouseEnter
         メール.BackColor = Drawing.Color.FromArgb(181, 218, 255)
     End Sub
 

@@ -15,13 +15,13 @@ Partial Public Class frm温度シート
         End If
 
 
-        Dim site, site1, prevY, TeendX As Integer
+        Dim site, 最大台数, prevY, YY As Integer
 
-        Dim list As Integer
+        Dim 行 As Integer
         Dim i As Integer
-        ' list is the 1-based row of the job in ListView1, which is why every lookup uses list -
+        ' 行 is the 1-based row of the job in ListView1, which is why every lookup uses 行 -
         ' 1.
-        list = f温度.LV基本.Items(0).SubItems(2).Text
+        行 = f温度.LV基本.Items(0).SubItems(2).Text
 
         Dim page As Integer
         page = f温度.LV基本.Items(0).SubItems(3).Text
@@ -36,18 +36,18 @@ Partial Public Class frm温度シート
 
         Dim i1, i2 As Integer
         Dim myStringFormat As StringFormat
-        Dim n培率 As Single
+        Dim n倍率 As Single
         Dim Rate As Single
 
-        n培率 = f温度.LV基本.Items(0).SubItems(4).Text
+        n倍率 = f温度.LV基本.Items(0).SubItems(4).Text
         Rate = f温度.LV基本.Items(0).SubItems(5).Text
 
         myStringFormat = New StringFormat()
         myStringFormat.Alignment = StringAlignment.Center
 
 
-        ' Every coordinate below is in sheet units; X is scaled by n培率 and Y by Rate.
-        e.Graphics.ScaleTransform(n培率, Rate)
+        ' Every coordinate below is in sheet units; X is scaled by n倍率 and Y by Rate.
+        e.Graphics.ScaleTransform(n倍率, Rate)
         'グラフの外枠を描く
         e.Graphics.DrawRectangle(黒線2, 40, 80, 1060, 660)
         e.Graphics.DrawLine(黒線1, 40, 120, 1100, 120)
@@ -129,7 +129,7 @@ Partial Public Class frm温度シート
         '上の文字列表示
 
         e.Graphics.ResetTransform()
-        e.Graphics.ScaleTransform(n培率, Rate)
+        e.Graphics.ScaleTransform(n倍率, Rate)
 
         With e.Graphics
 
@@ -154,16 +154,16 @@ Partial Public Class frm温度シート
 
             ' Fields 256 to 258 are the three series names. They are reused as row labels in the
             ' target table, the count table, the legend and the statistics.
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(256).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 165)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(257).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 185)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(258).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 205)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(256).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 165)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(257).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 185)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(258).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 205)
 
             .DrawString("台　　　　　数", ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 245)
 
 
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(256).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 265)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(257).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 285)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(258).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 305)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(256).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 265)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(257).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 285)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(258).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 125, 305)
 
             .DrawString("190", ﾌｫﾝﾄ8MSPG, Brushes.Black, 205, 375)
             .DrawString("180", ﾌｫﾝﾄ8MSPG, Brushes.Black, 205, 405)
@@ -181,52 +181,52 @@ Partial Public Class frm温度シート
             .DrawString("（℃）", ﾌｫﾝﾄ14MSPG, Brushes.Black, 160, 560, myStringFormat)
 
             ' A legend entry is drawn only when that series has a first reading.
-            If (f温度.ListView1.Items(list - 1).SubItems(17).Text = "") Then
+            If (f温度.ListView1.Items(行 - 1).SubItems(17).Text = "") Then
             Else
-                .DrawString(f温度.ListView1.Items(list - 1).SubItems(256).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 375 + 70, 340 + 10)
+                .DrawString(f温度.ListView1.Items(行 - 1).SubItems(256).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 375 + 70, 340 + 10)
                 .DrawString("□", ﾌｫﾝﾄ6MSPG, Brushes.Red, 375 + 45, 340 + 10, myStringFormat)
                 .DrawLine(赤線1, 375 + 25, 340 + 10 + 4, 375 + 25 + 17, 340 + 10 + 4)
                 .DrawLine(赤線1, 375 + 25 + 23, 340 + 10 + 4, 375 + 25 + 23 + 17, 340 + 10 + 4)
             End If
 
-            If (f温度.ListView1.Items(list - 1).SubItems(18).Text = "") Then
+            If (f温度.ListView1.Items(行 - 1).SubItems(18).Text = "") Then
             Else
 
-                .DrawString(f温度.ListView1.Items(list - 1).SubItems(257).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 375 + 220, 340 + 10)
+                .DrawString(f温度.ListView1.Items(行 - 1).SubItems(257).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 375 + 220, 340 + 10)
                 .DrawString("▲", ﾌｫﾝﾄ6MSPG, Brushes.Blue, 375 + 195, 340 + 10, myStringFormat)
                 .DrawLine(青線1, 375 + 25 + 150, 340 + 10 + 4, 375 + 25 + 17 + 150, 340 + 10 + 4)
                 .DrawLine(青線1, 375 + 25 + 23 + 150, 340 + 10 + 4, 375 + 25 + 23 + 17 + 150, 340 + 10 + 4)
             End If
 
-            If (f温度.ListView1.Items(list - 1).SubItems(19).Text = "") Then
+            If (f温度.ListView1.Items(行 - 1).SubItems(19).Text = "") Then
             Else
 
-                .DrawString(f温度.ListView1.Items(list - 1).SubItems(258).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 375 + 370, 340 + 10)
+                .DrawString(f温度.ListView1.Items(行 - 1).SubItems(258).Text, ﾌｫﾝﾄ10MSPM, Brushes.Black, 375 + 370, 340 + 10)
                 .DrawString("○", ﾌｫﾝﾄ6MSPG, Brushes.Green, 375 + 345, 340 + 10, myStringFormat)
                 .DrawLine(緑線1, 375 + 25 + 300, 340 + 10 + 4, 375 + 25 + 17 + 300, 340 + 10 + 4)
                 .DrawLine(緑線1, 375 + 25 + 23 + 300, 340 + 10 + 4, 375 + 25 + 23 + 17 + 300, 340 + 10 + 4)
             End If
 
             .DrawString("工　  事　  名", ﾌｫﾝﾄ10MSPM, Brushes.Black, 350, 145)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(1).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 450, 145)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(2).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 450, 165)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(1).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 450, 145)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(2).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 450, 165)
             .DrawString("工　　　    種", ﾌｫﾝﾄ10MSPM, Brushes.Black, 350, 185)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(3).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 450, 185)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(3).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 450, 185)
             .DrawString("混合物の種類", ﾌｫﾝﾄ10MSPM, Brushes.Black, 350, 205)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 450, 205)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 450, 205)
 
             .DrawString("試験年月日　西暦", ﾌｫﾝﾄ10MSPM, Brushes.Black, 790, 165)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(5).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 900, 165)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(5).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 900, 165)
             .DrawString("年", ﾌｫﾝﾄ10MSPM, Brushes.Black, 936, 165)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(6).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 962, 165, myStringFormat)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(6).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 962, 165, myStringFormat)
             .DrawString("月", ﾌｫﾝﾄ10MSPM, Brushes.Black, 973, 165)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(7).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 1000, 165, myStringFormat)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(7).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 1000, 165, myStringFormat)
             .DrawString("日", ﾌｫﾝﾄ10MSPM, Brushes.Black, 1010, 165)
 
             .DrawString("請　 負　 者", ﾌｫﾝﾄ10MSPM, Brushes.Black, 790, 185)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(8).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 870, 185)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(8).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 870, 185)
             .DrawString("測　 定　 者", ﾌｫﾝﾄ10MSPM, Brushes.Black, 790, 205)
-            .DrawString(f温度.ListView1.Items(list - 1).SubItems(9).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 870, 205)
+            .DrawString(f温度.ListView1.Items(行 - 1).SubItems(9).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 870, 205)
 
         End With
 
@@ -237,9 +237,9 @@ Partial Public Class frm温度シート
 
             ' Fields 10 to 15 come in pairs, one pair per series row. Each pair is centred under
             ' 上限 (x 250) and 下限 (x 290).
-            e.Graphics.DrawString(f温度.ListView1.Items(list - 1).SubItems(10 + i2).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * i2, 163, myStringFormat)
-            e.Graphics.DrawString(f温度.ListView1.Items(list - 1).SubItems(12 + i2).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * i2, 183, myStringFormat)
-            e.Graphics.DrawString(f温度.ListView1.Items(list - 1).SubItems(14 + i2).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * i2, 203, myStringFormat)
+            e.Graphics.DrawString(f温度.ListView1.Items(行 - 1).SubItems(10 + i2).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * i2, 163, myStringFormat)
+            e.Graphics.DrawString(f温度.ListView1.Items(行 - 1).SubItems(12 + i2).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * i2, 183, myStringFormat)
+            e.Graphics.DrawString(f温度.ListView1.Items(行 - 1).SubItems(14 + i2).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * i2, 203, myStringFormat)
 
         Next
 
@@ -251,11 +251,11 @@ Partial Public Class frm温度シート
             ' row and also under the chart as the axis label. Fields 17 to 19 + 4k go in the three
             ' series rows. The last reading on page 3 (k = 59) uses fields 252 to 255, just below
             ' the series names at 256.
-            e.Graphics.DrawString(f温度.ListView1.Items(list - 1).SubItems(16 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 243, myStringFormat)
-            e.Graphics.DrawString(f温度.ListView1.Items(list - 1).SubItems(16 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 625, myStringFormat)
-            e.Graphics.DrawString(f温度.ListView1.Items(list - 1).SubItems(17 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 263, myStringFormat)
-            e.Graphics.DrawString(f温度.ListView1.Items(list - 1).SubItems(18 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 283, myStringFormat)
-            e.Graphics.DrawString(f温度.ListView1.Items(list - 1).SubItems(19 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 303, myStringFormat)
+            e.Graphics.DrawString(f温度.ListView1.Items(行 - 1).SubItems(16 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 243, myStringFormat)
+            e.Graphics.DrawString(f温度.ListView1.Items(行 - 1).SubItems(16 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 625, myStringFormat)
+            e.Graphics.DrawString(f温度.ListView1.Items(行 - 1).SubItems(17 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 263, myStringFormat)
+            e.Graphics.DrawString(f温度.ListView1.Items(行 - 1).SubItems(18 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 283, myStringFormat)
+            e.Graphics.DrawString(f温度.ListView1.Items(行 - 1).SubItems(19 + i2 * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 + 40 * (i2 - site), 303, myStringFormat)
 
         Next
 
@@ -265,12 +265,12 @@ Partial Public Class frm温度シート
 
 
             'ちょっと強引だが.....................................????
-            TeendX = f温度.LV到着座標.Items(list - 1).SubItems(i2 + 1).Text
-            If TeendX = 0 Then
+            YY = f温度.LV到着座標.Items(行 - 1).SubItems(i2 + 1).Text
+            If YY = 0 Then
             Else
                 ' The marker is centred on X by myStringFormat and raised by 4 units so it sits
                 ' over the line end.
-                e.Graphics.DrawString("□", ﾌｫﾝﾄ6MSPG, Brushes.Red, 250 + 40 * (i2 - site), TeendX - 4, myStringFormat)
+                e.Graphics.DrawString("□", ﾌｫﾝﾄ6MSPG, Brushes.Red, 250 + 40 * (i2 - site), YY - 4, myStringFormat)
             End If
 
 
@@ -281,12 +281,12 @@ Partial Public Class frm温度シート
             Else
 
 
-                prevY = f温度.LV到着座標.Items(list - 1).SubItems(i2).Text
+                prevY = f温度.LV到着座標.Items(行 - 1).SubItems(i2).Text
 
                 ' A zero at either end leaves a gap in the line instead of a drop to the top edge.
-                If TeendX = 0 Or prevY = 0 Then
+                If YY = 0 Or prevY = 0 Then
                 Else
-                    e.Graphics.DrawLine(赤線1, 250 + 40 * (i2 - (1 + site)), prevY, 250 + 40 * (i2 - site), TeendX)
+                    e.Graphics.DrawLine(赤線1, 250 + 40 * (i2 - (1 + site)), prevY, 250 + 40 * (i2 - site), YY)
                 End If
 
             End If
@@ -295,21 +295,21 @@ Partial Public Class frm温度シート
 
         For i2 = site To site + 19
 
-            TeendX = f温度.LV敷均座標.Items(list - 1).SubItems(i2 + 1).Text
-            If TeendX = 0 Then
+            YY = f温度.LV敷均座標.Items(行 - 1).SubItems(i2 + 1).Text
+            If YY = 0 Then
             Else
-                e.Graphics.DrawString("▲", ﾌｫﾝﾄ6MSPG, Brushes.Blue, 250 + 40 * (i2 - site), TeendX - 4, myStringFormat)
+                e.Graphics.DrawString("▲", ﾌｫﾝﾄ6MSPG, Brushes.Blue, 250 + 40 * (i2 - site), YY - 4, myStringFormat)
             End If
             If i2 = site Then
 
             Else
 
 
-                prevY = f温度.LV敷均座標.Items(list - 1).SubItems(i2).Text
+                prevY = f温度.LV敷均座標.Items(行 - 1).SubItems(i2).Text
 
-                If TeendX = 0 Or prevY = 0 Then
+                If YY = 0 Or prevY = 0 Then
                 Else
-                    e.Graphics.DrawLine(青線1, 250 + 40 * (i2 - (1 + site)), prevY, 250 + 40 * (i2 - site), TeendX)
+                    e.Graphics.DrawLine(青線1, 250 + 40 * (i2 - (1 + site)), prevY, 250 + 40 * (i2 - site), YY)
                 End If
 
             End If
@@ -317,33 +317,33 @@ Partial Public Class frm温度シート
 
         For i2 = site To site + 19
 
-            TeendX = f温度.LV転圧座標.Items(list - 1).SubItems(i2 + 1).Text
-            If TeendX = 0 Then
+            YY = f温度.LV転圧座標.Items(行 - 1).SubItems(i2 + 1).Text
+            If YY = 0 Then
             Else
-                e.Graphics.DrawString("○", ﾌｫﾝﾄ6MSPG, Brushes.Green, 250 + 40 * (i2 - site), TeendX - 4, myStringFormat)
+                e.Graphics.DrawString("○", ﾌｫﾝﾄ6MSPG, Brushes.Green, 250 + 40 * (i2 - site), YY - 4, myStringFormat)
             End If
             If i2 = site Then
 
             Else
 
 
-                prevY = f温度.LV転圧座標.Items(list - 1).SubItems(i2).Text
+                prevY = f温度.LV転圧座標.Items(行 - 1).SubItems(i2).Text
 
-                If TeendX = 0 Or prevY = 0 Then
+                If YY = 0 Or prevY = 0 Then
                 Else
-                    e.Graphics.DrawLine(緑線1, 250 + 40 * (i2 - (1 + site)), prevY, 250 + 40 * (i2 - site), TeendX)
+                    e.Graphics.DrawLine(緑線1, 250 + 40 * (i2 - (1 + site)), prevY, 250 + 40 * (i2 - site), YY)
                 End If
 
             End If
         Next
 
-        Dim site2, site3, site4 As Integer
+        Dim 最大値, 最小値, 合計値 As Integer
 
-        ' From this point list is zero-based.
-        list = CInt(f温度.LV基本.Items(0).SubItems(2).Text) - 1
+        ' From this point 行 is zero-based.
+        行 = CInt(f温度.LV基本.Items(0).SubItems(2).Text) - 1
 
 
-        If (f温度.ListView1.Items(list).SubItems(16).Text = "") Then
+        If (f温度.ListView1.Items(行).SubItems(16).Text = "") Then
         Else
 
             ' From here site is reused as a field index, not a page offset. N is the largest field
@@ -353,18 +353,18 @@ Partial Public Class frm温度シート
 
                 If site = 16 Then
 
-                    site1 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    最大台数 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    If site1 <= CInt(f温度.ListView1.Items(list).SubItems(site).Text) Then
-                        site1 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    If 最大台数 <= CInt(f温度.ListView1.Items(行).SubItems(site).Text) Then
+                        最大台数 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
                     End If
 
                 End If
@@ -374,7 +374,7 @@ Partial Public Class frm温度シート
         End If
 
 
-        If (f温度.ListView1.Items(list).SubItems(17).Text = "") Then
+        If (f温度.ListView1.Items(行).SubItems(17).Text = "") Then
         Else
 
             ' Each scan stops at the first empty field, so readings after a gap are left out of
@@ -384,18 +384,18 @@ Partial Public Class frm温度シート
 
                 If site = 17 Then
 
-                    site2 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    最大値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    If site2 <= CInt(f温度.ListView1.Items(list).SubItems(site).Text) Then
-                        site2 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    If 最大値 <= CInt(f温度.ListView1.Items(行).SubItems(site).Text) Then
+                        最大値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
                     End If
 
                 End If
@@ -406,18 +406,18 @@ Partial Public Class frm温度シート
 
                 If site = 17 Then
 
-                    site3 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    最小値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    If site3 >= CInt(f温度.ListView1.Items(list).SubItems(site).Text) Then
-                        site3 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    If 最小値 >= CInt(f温度.ListView1.Items(行).SubItems(site).Text) Then
+                        最小値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
                     End If
 
                 End If
@@ -428,17 +428,17 @@ Partial Public Class frm温度シート
 
                 If site = 17 Then
 
-                    site4 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    合計値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    site4 = site4 + CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    合計値 = 合計値 + CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
 
                 End If
@@ -446,16 +446,16 @@ Partial Public Class frm温度シート
 
             Next
 
-            e.Graphics.DrawString(f温度.ListView1.Items(list).SubItems(256).Text & "    N= " & site1, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 670)
-            e.Graphics.DrawString("Ｍax= " & site2 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 670)
-            e.Graphics.DrawString("Ｍin= " & site3 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 670)
+            e.Graphics.DrawString(f温度.ListView1.Items(行).SubItems(256).Text & "    N= " & 最大台数, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 670)
+            e.Graphics.DrawString("Ｍax= " & 最大値 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 670)
+            e.Graphics.DrawString("Ｍin= " & 最小値 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 670)
             ' The sum scan stops at the first empty field (site past the last field when none is
             ' empty), so (site - 17) \ 4 is how many values were summed; CInt rounds half to even.
             ' For example, 150, 160 and 171 give 481 / 3 = 160.33, shown as 160.
-            e.Graphics.DrawString("平均= " & CInt(site4 / ((site - 17) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 670)
+            e.Graphics.DrawString("平均= " & CInt(合計値 / ((site - 17) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 670)
         End If
 
-        If (f温度.ListView1.Items(list).SubItems(18).Text = "") Then
+        If (f温度.ListView1.Items(行).SubItems(18).Text = "") Then
         Else
 
 
@@ -463,17 +463,17 @@ Partial Public Class frm温度シート
 
                 If site = 18 Then
 
-                    site2 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    最大値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    If site2 <= CInt(f温度.ListView1.Items(list).SubItems(site).Text) Then
-                        site2 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    If 最大値 <= CInt(f温度.ListView1.Items(行).SubItems(site).Text) Then
+                        最大値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
                     End If
 
                 End If
@@ -484,17 +484,17 @@ Partial Public Class frm温度シート
 
                 If site = 18 Then
 
-                    site3 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    最小値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    If site3 >= CInt(f温度.ListView1.Items(list).SubItems(site).Text) Then
-                        site3 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    If 最小値 >= CInt(f温度.ListView1.Items(行).SubItems(site).Text) Then
+                        最小値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
                     End If
 
                 End If
@@ -505,48 +505,48 @@ Partial Public Class frm温度シート
 
                 If site = 18 Then
 
-                    site4 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    合計値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    site4 = site4 + CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    合計値 = 合計値 + CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 End If
 
 
             Next
 
-            ' site1 is set only in the field-16 block, so the second and third series print the
+            ' 最大台数 is set only in the field-16 block, so the second and third series print the
             ' same N as the first; each average divides by its own count of summed values.
-            e.Graphics.DrawString(f温度.ListView1.Items(list).SubItems(257).Text & "    N= " & site1, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 685)
-            e.Graphics.DrawString("Ｍax= " & site2 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 685)
-            e.Graphics.DrawString("Ｍin= " & site3 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 685)
-            e.Graphics.DrawString("平均= " & CInt(site4 / ((site - 18) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 685)
+            e.Graphics.DrawString(f温度.ListView1.Items(行).SubItems(257).Text & "    N= " & 最大台数, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 685)
+            e.Graphics.DrawString("Ｍax= " & 最大値 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 685)
+            e.Graphics.DrawString("Ｍin= " & 最小値 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 685)
+            e.Graphics.DrawString("平均= " & CInt(合計値 / ((site - 18) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 685)
         End If
 
-        If (f温度.ListView1.Items(list).SubItems(19).Text = "") Then
+        If (f温度.ListView1.Items(行).SubItems(19).Text = "") Then
         Else
 
             For site = 19 To 255 Step 4
 
                 If site = 19 Then
 
-                    site2 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    最大値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    If site2 <= CInt(f温度.ListView1.Items(list).SubItems(site).Text) Then
-                        site2 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    If 最大値 <= CInt(f温度.ListView1.Items(行).SubItems(site).Text) Then
+                        最大値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
                     End If
 
                 End If
@@ -557,17 +557,17 @@ Partial Public Class frm温度シート
 
                 If site = 19 Then
 
-                    site3 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    最小値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
 
-                    If site3 >= CInt(f温度.ListView1.Items(list).SubItems(site).Text) Then
-                        site3 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    If 最小値 >= CInt(f温度.ListView1.Items(行).SubItems(site).Text) Then
+                        最小値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
                     End If
 
                 End If
@@ -580,30 +580,30 @@ Partial Public Class frm温度シート
 
                 If site = 19 Then
 
-                    site4 = CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    合計値 = CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 Else
 
-                    If f温度.ListView1.Items(list).SubItems(site).Text = "" Then
+                    If f温度.ListView1.Items(行).SubItems(site).Text = "" Then
 
                         Exit For
                     End If
-                    site4 = site4 + CInt(f温度.ListView1.Items(list).SubItems(site).Text)
+                    合計値 = 合計値 + CInt(f温度.ListView1.Items(行).SubItems(site).Text)
 
                 End If
 
 
             Next
-            e.Graphics.DrawString(f温度.ListView1.Items(list).SubItems(258).Text & "    N= " & site1, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 700)
-            e.Graphics.DrawString("Ｍax= " & site2 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 700)
-            e.Graphics.DrawString("Ｍin= " & site3 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 700)
-            e.Graphics.DrawString("平均= " & CInt(site4 / ((site - 19) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 700)
+            e.Graphics.DrawString(f温度.ListView1.Items(行).SubItems(258).Text & "    N= " & 最大台数, ﾌｫﾝﾄ10MSPM, Brushes.Black, 230, 700)
+            e.Graphics.DrawString("Ｍax= " & 最大値 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 400, 700)
+            e.Graphics.DrawString("Ｍin= " & 最小値 & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 520, 700)
+            e.Graphics.DrawString("平均= " & CInt(合計値 / ((site - 19) \ 4)) & " ℃", ﾌｫﾝﾄ10MSPM, Brushes.Black, 640, 700)
         End If
 
 
         e.Graphics.ResetTransform()
 
-        e.Graphics.ScaleTransform(n培率, Rate)
+        e.Graphics.ScaleTransform(n倍率, Rate)
         myStringFormat.Dispose()
 
     End Sub

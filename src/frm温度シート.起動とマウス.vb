@@ -10,13 +10,13 @@ Partial Public Class frm温度シート
 
     Private Sub Panel1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
         Dim w2 As Double
-        Dim frm温度 As frm温度データ入力
+        Dim frm入力 As frm温度データ入力
 
         w2 = f温度.Height '高さを取得
-        frm温度 = New frm温度データ入力
+        frm入力 = New frm温度データ入力
 
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            frm温度.ShowDialog()
+            frm入力.ShowDialog()
         Else
             '左クリック時--------------------------------------------------
 
@@ -39,7 +39,7 @@ Partial Public Class frm温度シート
             Panel1.Visible = True
 
         End If
-        frm温度.Dispose()
+        frm入力.Dispose()
 
     End Sub
 End Class
