@@ -13,7 +13,7 @@ Partial Public Class frm温度データ入力
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             ' An empty box is stored as "0" in the coordinate list instead of a chart position.
             If 到着TBox13.Text = "" Then
                 f温度.LV到着座標.Items(a).SubItems(13 + H).Text = "0"
@@ -68,7 +68,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 敷均TBox13.Text = "" Then
                 f温度.LV敷均座標.Items(a).SubItems(13 + H).Text = "0"
                 If 到着TBox13.Text = "" And 敷均TBox13.Text = "" And 転圧TBox13.Text = "" Then
@@ -103,7 +103,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 転圧TBox13.Text = "" Then
                 f温度.LV転圧座標.Items(a).SubItems(13 + H).Text = "0"
                 If 到着TBox13.Text = "" And 敷均TBox13.Text = "" And 転圧TBox13.Text = "" Then
@@ -140,7 +140,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 到着TBox14.Text = "" Then
                 f温度.LV到着座標.Items(a).SubItems(14 + H).Text = "0"
                 If 到着TBox14.Text = "" And 敷均TBox14.Text = "" And 転圧TBox14.Text = "" Then
@@ -173,7 +173,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 敷均TBox14.Text = "" Then
                 f温度.LV敷均座標.Items(a).SubItems(14 + H).Text = "0"
                 If 到着TBox14.Text = "" And 敷均TBox14.Text = "" And 転圧TBox14.Text = "" Then
@@ -205,7 +205,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 転圧TBox14.Text = "" Then
                 f温度.LV転圧座標.Items(a).SubItems(14 + H).Text = "0"
                 If 到着TBox14.Text = "" And 敷均TBox14.Text = "" And 転圧TBox14.Text = "" Then
@@ -241,7 +241,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 到着TBox15.Text = "" Then
                 f温度.LV到着座標.Items(a).SubItems(15 + H).Text = "0"
                 If 到着TBox15.Text = "" And 敷均TBox15.Text = "" And 転圧TBox15.Text = "" Then
@@ -273,7 +273,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 敷均TBox15.Text = "" Then
                 f温度.LV敷均座標.Items(a).SubItems(15 + H).Text = "0"
                 If 到着TBox15.Text = "" And 敷均TBox15.Text = "" And 転圧TBox15.Text = "" Then
@@ -308,7 +308,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 転圧TBox15.Text = "" Then
                 f温度.LV転圧座標.Items(a).SubItems(15 + H).Text = "0"
                 If 到着TBox15.Text = "" And 敷均TBox15.Text = "" And 転圧TBox15.Text = "" Then
@@ -345,7 +345,7 @@ L1:
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If 到着TBox16.Text = "" Then
                 f温度.LV到着座標.Items(a).SubItems(16 + H).Text = "0"
                 If 到着TBox16.Text = "" And 敷均TBox16.Text = "" And 転圧TBox16.Text = "" Then

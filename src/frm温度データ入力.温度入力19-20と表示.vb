@@ -1,10 +1,7 @@
-Imports System.ComponentModel
-
 Partial Public Class frm温度データ入力
     Inherits System.Windows.Forms.Form
 
-    '管理項目１１から２０の M / T を算出した際に、正しく算出させるために必要なので
-    Dim i As Integer
+    Dim 図面No As Integer
 
     Dim 黒線1, 赤線1, 青線1, 鼠線1, 鼠線05, 緑線1 As Pen
     Dim ﾌｫﾝﾄ14MSPG, ﾌｫﾝﾄ10MSPG, ﾌｫﾝﾄ10MSPM, ﾌｫﾝﾄ6MSPG As Font
@@ -243,18 +240,18 @@ L1:
 
         ' The chart row comes from LV基本 SubItems(2), not from TB番号, so the two must agree for the
         ' key handlers and the chart to show the same drawing.
-        i = CInt(f温度.LV基本.Items(0).SubItems(2).Text)
+        図面No = CInt(f温度.LV基本.Items(0).SubItems(2).Text)
         Pn = CInt(f温度.LV基本.Items(0).SubItems(3).Text)   '  Pn = 1 のとき 1 ～ 20
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         鼠線05Dot.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
-        Dim k, n, j, y, Xa, Ya As Integer
-        Const x1 As Single = 0.7751938
-        Const y1 As Single = 0.8333333
-        Dim f As New StringFormat()
-        f.Alignment = StringAlignment.Center
-        ' Everything below is written in design units and scaled to the panel by x1 and y1.
-        e.Graphics.ScaleTransform(x1, y1)
+        Dim prevY, n, j, y, Xa, Ya As Integer
+        Const 横倍率 As Single = 0.7751938
+        Const 縦倍率 As Single = 0.8333333
+        Dim 中央揃え As New StringFormat()
+        中央揃え.Alignment = StringAlignment.Center
+        ' Everything below is written in design units and scaled to the panel by 横倍率 and 縦倍率.
+        e.Graphics.ScaleTransform(横倍率, 縦倍率)
         ' Xa and Ya shift the design origin, so the frame corner at (230, 380) draws at (40, 10)
         ' before scaling.
         Xa = 190
@@ -286,7 +283,7 @@ L1:
             e.Graphics.DrawLine(黒線1, 250 - Xa + n * 40, 616 - Ya, 250 - Xa + n * 40, 620 - Ya)
         Next n
         e.Graphics.ResetTransform()
-        e.Graphics.ScaleTransform(x1, y1)
+        e.Graphics.ScaleTransform(横倍率, 縦倍率)
 
         ' 温度目盛
         With e.Graphics
@@ -300,20 +297,20 @@ L1:
             .DrawString("130", ﾌｫﾝﾄ10MSPG, Brushes.Black, 205 - Xa, 555 - Ya)
             .DrawString("120", ﾌｫﾝﾄ10MSPG, Brushes.Black, 205 - Xa, 585 - Ya)
             .DrawString("110", ﾌｫﾝﾄ10MSPG, Brushes.Black, 205 - Xa, 615 - Ya)
-            .DrawString("温", ﾌｫﾝﾄ14MSPG, Brushes.Black, 160 - Xa, 440 - Ya, f)
-            .DrawString("度", ﾌｫﾝﾄ14MSPG, Brushes.Black, 160 - Xa, 500 - Ya, f)
-            .DrawString("（℃）", ﾌｫﾝﾄ14MSPG, Brushes.Black, 160 - Xa, 560 - Ya, f)
+            .DrawString("温", ﾌｫﾝﾄ14MSPG, Brushes.Black, 160 - Xa, 440 - Ya, 中央揃え)
+            .DrawString("度", ﾌｫﾝﾄ14MSPG, Brushes.Black, 160 - Xa, 500 - Ya, 中央揃え)
+            .DrawString("（℃）", ﾌｫﾝﾄ14MSPG, Brushes.Black, 160 - Xa, 560 - Ya, 中央揃え)
 
             .DrawString("到着温度", ﾌｫﾝﾄ10MSPM, Brushes.Black, 475 - Xa, 350 - Ya)
-            .DrawString("□", ﾌｫﾝﾄ6MSPG, Brushes.Red, 450 - Xa, 350 - Ya, f)
+            .DrawString("□", ﾌｫﾝﾄ6MSPG, Brushes.Red, 450 - Xa, 350 - Ya, 中央揃え)
             .DrawLine(赤線1, 430 - Xa, 354 - Ya, 447 - Xa, 354 - Ya)
             .DrawLine(赤線1, 453 - Xa, 354 - Ya, 470 - Xa, 354 - Ya)
             .DrawString("敷均温度", ﾌｫﾝﾄ10MSPM, Brushes.Black, 595 - Xa, 350 - Ya)
-            .DrawString("▲", ﾌｫﾝﾄ6MSPG, Brushes.Blue, 570 - Xa, 350 - Ya, f)
+            .DrawString("▲", ﾌｫﾝﾄ6MSPG, Brushes.Blue, 570 - Xa, 350 - Ya, 中央揃え)
             .DrawLine(青線1, 550 - Xa, 354 - Ya, 567 - Xa, 354 - Ya)
             .DrawLine(青線1, 573 - Xa, 354 - Ya, 590 - Xa, 354 - Ya)
             .DrawString("転圧温度", ﾌｫﾝﾄ10MSPM, Brushes.Black, 715 - Xa, 350 - Ya)
-            .DrawString("○", ﾌｫﾝﾄ6MSPG, Brushes.Green, 690 - Xa, 350 - Ya, f)
+            .DrawString("○", ﾌｫﾝﾄ6MSPG, Brushes.Green, 690 - Xa, 350 - Ya, 中央揃え)
             .DrawLine(緑線1, 670 - Xa, 354 - Ya, 687 - Xa, 354 - Ya)
             .DrawLine(緑線1, 693 - Xa, 354 - Ya, 710 - Xa, 354 - Ya)
         End With
@@ -322,81 +319,79 @@ L1:
         For j = H To 19 + H
             ' Column 16 + 4j is the label column of zero-based truck j, the value the key handlers
             ' write from Lbl19 and Lbl20.
-            e.Graphics.DrawString(f温度.ListView1.Items(i - 1).SubItems(16 + j * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 - Xa + 40 * (j - H), 625 - Ya, f)
+            e.Graphics.DrawString(f温度.ListView1.Items(図面No - 1).SubItems(16 + j * 4).Text, ﾌｫﾝﾄ10MSPG, Brushes.Black, 250 - Xa + 40 * (j - H), 625 - Ya, 中央揃え)
         Next j
 
         '赤を含めた表示
-
-        k = ListView1.Items.Count
 
         '到着温度を入力した時の処理　開始
         For j = H To 19 + H
             ' The stored text converts to Integer here, so a fractional coordinate is rounded. For
             ' example 152.5 °C is stored as 492.5 and plotted at 492.
-            y = f温度.LV到着座標.Items(i - 1).SubItems(j + 1).Text     '到着温度
+            y = f温度.LV到着座標.Items(図面No - 1).SubItems(j + 1).Text     '到着温度
             ' The marker is drawn 4 units above y and centred on the truck's column.
             If y <> 0 Then
                 ' 到着温度の時の□の位置変更
-                e.Graphics.DrawString("□", ﾌｫﾝﾄ6MSPG, Brushes.Red, 250 - Xa + 40 * (j - H), y - 4 - Ya, f)
+                e.Graphics.DrawString("□", ﾌｫﾝﾄ6MSPG, Brushes.Red, 250 - Xa + 40 * (j - H), y - 4 - Ya, 中央揃え)
             End If
 
             '起点となる１行目
             If j <> H Then
                 '　終点となる１行目
-                k = f温度.LV到着座標.Items(i - 1).SubItems(j).Text
+                prevY = f温度.LV到着座標.Items(図面No - 1).SubItems(j).Text
 
                 '実線結ぶ
-                If y <> 0 And k <> 0 Then
+                If y <> 0 And prevY <> 0 Then
                     ' Links the previous truck (SubItems(j)) to this one only when both are
                     ' non-zero. An empty truck breaks the line, and the first column of a page
                     ' never links back to the previous page.
-                    e.Graphics.DrawLine(赤線1, 250 - Xa + 40 * (j - (1 + H)), k - Ya, 250 - Xa + 40 * (j - H), y - Ya)
+                    e.Graphics.DrawLine(赤線1, 250 - Xa + 40 * (j - (1 + H)), prevY - Ya, 250 - Xa + 40 * (j - H), y - Ya)
                 End If
             End If
 
         Next j
         '敷均温度を入力した時の処理　開始
         For j = H To 19 + H
-            y = f温度.LV敷均座標.Items(i - 1).SubItems(j + 1).Text     '敷均温度
+            y = f温度.LV敷均座標.Items(図面No - 1).SubItems(j + 1).Text     '敷均温度
             If y <> 0 Then
                 ' 敷均温度の時の▲の位置変更
-                e.Graphics.DrawString("▲", ﾌｫﾝﾄ6MSPG, Brushes.Blue, 250 - Xa + 40 * (j - H), y - 4 - Ya, f)
+                e.Graphics.DrawString("▲", ﾌｫﾝﾄ6MSPG, Brushes.Blue, 250 - Xa + 40 * (j - H), y - 4 - Ya, 中央揃え)
             End If
 
             '起点となる１行目
             If j <> H Then
                 '　終点となる１行目
-                k = f温度.LV敷均座標.Items(i - 1).SubItems(j).Text
+                prevY = f温度.LV敷均座標.Items(図面No - 1).SubItems(j).Text
 
                 '実線結ぶ
-                If y <> 0 And k <> 0 Then
-                    e.Graphics.DrawLine(青線1, 250 - Xa + 40 * (j - (1 + H)), k - Ya, 250 - Xa + 40 * (j - H), y - Ya)
+                If y <> 0 And prevY <> 0 Then
+                    e.Graphics.DrawLine(青線1, 250 - Xa + 40 * (j - (1 + H)), prevY - Ya, 250 - Xa + 40 * (j - H), y - Ya)
                 End If
             End If
         Next j
 
         '転圧温度を入力した時の処理　開始
         For j = H To 19 + H
-            y = f温度.LV転圧座標.Items(i - 1).SubItems(j + 1).Text     '転圧温度
+            y = f温度.LV転圧座標.Items(図面No - 1).SubItems(j + 1).Text     '転圧温度
             If y <> 0 Then
                 ' 転圧温度の時の○の位置変更
-                e.Graphics.DrawString("○", ﾌｫﾝﾄ6MSPG, Brushes.Green, 250 - Xa + 40 * (j - H), y - 4 - Ya, f)
+                e.Graphics.DrawString("○", ﾌｫﾝﾄ6MSPG, Brushes.Green, 250 - Xa + 40 * (j - H), y - 4 - Ya, 中央揃え)
             End If
 
             '起点となる１行目
             If j <> H Then
                 '　終点となる１行目
-                k = f温度.LV転圧座標.Items(i - 1).SubItems(j).Text
+                prevY = f温度.LV転圧座標.Items(図面No - 1).SubItems(j).Text
 
                 '実線結ぶ
-                If y <> 0 And k <> 0 Then
-                    e.Graphics.DrawLine(緑線1, 250 - Xa + 40 * (j - (1 + H)), k - Ya, 250 - Xa + 40 * (j - H), y - Ya)
+                If y <> 0 And prevY <> 0 Then
+                    e.Graphics.DrawLine(緑線1, 250 - Xa + 40 * (j - (1 + H)), prevY - Ya, 250 - Xa + 40 * (j - H), y - Ya)
                 End If
             End If
 
         Next j
         e.Graphics.ResetTransform()
-        e.Graphics.ScaleTransform(x1, y1)
+        e.Graphics.ScaleTransform(横倍率, 縦倍率)
     End Sub
 #End Region
 
@@ -407,14 +402,12 @@ L1:
     Private Sub TB最前へ_Click(sender As Object, e As System.EventArgs) Handles TB最前へ.Click
         ' Any error jumps to L0 and the click is ignored without a message.
         On Error GoTo L0
-        Dim n As Integer
         ' TB番号 is 1-based; the list row is TB番号 − 1.
         If TB番号.Text = "1" Then
             MessageBox.Show("最前のページです", "メッセージ", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             TB番号.Text = 1
-            n = CInt(TB番号.Text) - 1
-            ListView1.Items(n).Selected = True
+            ListView1.Items(CInt(TB番号.Text) - 1).Selected = True
             ' Calls the ListView1 click handler directly to reload the entry boxes for the newly
             ' selected row.
             ListView1_Click(ListView1, New EventArgs())
@@ -427,13 +420,11 @@ L0:
     '--------------------------------------------------------------
     Private Sub TB前へ_Click(sender As Object, e As System.EventArgs) Handles TB前へ.Click
         On Error GoTo L0
-        Dim n As Integer
         If TB番号.Text = "1" Then
             MessageBox.Show("最前のページです", "メッセージ", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             TB番号.Text = CInt(TB番号.Text) - 1
-            n = CInt(TB番号.Text) - 1
-            ListView1.Items(n).Selected = True
+            ListView1.Items(CInt(TB番号.Text) - 1).Selected = True
             ListView1_Click(ListView1, New EventArgs())
         End If
 L0:
@@ -443,15 +434,12 @@ L0:
     '--------------------------------------------------------------
     Private Sub TB次へ_Click(sender As Object, e As System.EventArgs) Handles TB次へ.Click
         On Error GoTo L0
-        Dim ii, n As Integer
         ' L図面数 holds the number of drawings, the last valid page number.
-        ii = CInt(L図面数.Text)
-        If CInt(TB番号.Text) = ii Then
+        If CInt(TB番号.Text) = CInt(L図面数.Text) Then
             MessageBox.Show("最終のページです", "メッセージ", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             TB番号.Text = CInt(TB番号.Text) + 1
-            n = CInt(TB番号.Text) - 1
-            ListView1.Items(n).Selected = True
+            ListView1.Items(CInt(TB番号.Text) - 1).Selected = True
             ListView1_Click(ListView1, New EventArgs())
         End If
 
@@ -468,8 +456,7 @@ L0:
             MessageBox.Show("最終のページです", "メッセージ", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             TB番号.Text = i
-            i = CInt(TB番号.Text) - 1
-            ListView1.Items(i).Selected = True
+            ListView1.Items(CInt(TB番号.Text) - 1).Selected = True
             ListView1_Click(ListView1, New EventArgs())
         End If
 L0:

@@ -552,8 +552,8 @@ ERROR_P:
             End If
             ListView1.SelectedItems(0).SubItems(20 + M).Text = Lbl2.Text       '温度座標
             ListView1.SelectedItems(0).SubItems(23 + M).Text = Me.転圧TBox2.Text
-            f温度.ListView1.Items(グリッド行).SubItems(0 + 20 + M).Text = Lbl2.Text  '温度座標
-            f温度.ListView1.Items(グリッド行).SubItems(0 + 23 + M).Text = 転圧TBox2.Text
+            f温度.ListView1.Items(グリッド行).SubItems(20 + M).Text = Lbl2.Text  '温度座標
+            f温度.ListView1.Items(グリッド行).SubItems(23 + M).Text = 転圧TBox2.Text
             Me.到着TBox3.Focus()            '- 到着-温度
         End If
         Panel1.Visible = False
