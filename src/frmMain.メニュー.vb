@@ -298,7 +298,7 @@ ErrorHandle:
             End If
         Else
             TB番号1.Text = "1"
-            ' LV基本 row 0, sub-item 2 holds the current page number that the chart reads.
+            ' LV基本 row 0, sub-item 2 holds the current record number that the chart reads.
             f温度.LV基本.Items(0).SubItems.Item(2).Text = "1"
 
             TB工事名1.Text = f温度.ListView1.Items(0).SubItems.Item(1).Text

@@ -50,7 +50,7 @@ Partial Public Class frmMain
             敷均下限 = f温度.ListView1.Items.Item(i).SubItems.Item(13).Text
             転圧上限 = f温度.ListView1.Items.Item(i).SubItems.Item(14).Text
             転圧下限 = f温度.ListView1.Items.Item(i).SubItems.Item(15).Text
-            ' Readings are stored as 60 groups of four subitems: time, arrival, spreading,
+            ' Readings are stored as 60 groups of four subitems: truck number, arrival, spreading,
             ' rolling. Group k starts at index 16 + 4 × (k − 1). For example, group 2 starts at
             ' 20, group 30 at 132 and group 60 at 252.
             DT1 = f温度.ListView1.Items.Item(i).SubItems.Item(16).Text

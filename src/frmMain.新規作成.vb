@@ -487,7 +487,7 @@ ErrorHandle:
             item.SubItems.Add("0")
             item.SubItems.Add("0")
             ' This indexes Items(0), so LV基本 must already hold a row when the sheet is created.
-            ' This method adds none, and a missing row would fall into the error exit above.
+            ' This method adds none, and a missing row would fall into the error exit below.
             frmSheet.LV基本.Items(0).SubItems(1).Text = "1"
             frmSheet.LV基本.Items(0).SubItems(2).Text = "1"
             frmSheet.LV基本.Items(0).SubItems(3).Text = "1"

@@ -16,8 +16,7 @@ Partial Public Class frm温度シート
     Friend WithEvents ListView1 As ListView
     ''' <summary>
     ''' The order of these declarations does not set the column order. A ListView shows its columns
-    ''' in the order they sit in its Columns collection. The numbers in the names are not in
-    ''' sequence either; ColumnHeader5 is declared after ColumnHeader198.
+    ''' in the order they sit in its Columns collection.
     ''' </summary>
     Friend WithEvents ColumnHeader1 As ColumnHeader
     Friend WithEvents ColumnHeader2 As ColumnHeader

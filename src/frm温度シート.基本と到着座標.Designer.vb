@@ -90,16 +90,7 @@ Partial Public Class frm温度シート
     Friend WithEvents ColumnHeader254 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader255 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader256 As System.Windows.Forms.ColumnHeader
-    ''' <summary>
-    ''' WithEvents lets handlers bind to this list through Handles clauses. Assigning a different
-    ''' ListView to the field moves those handlers to the new instance. Setting it to Nothing
-    ''' detaches them, so events stop arriving without any error.
-    ''' </summary>
     Friend WithEvents LV基本 As System.Windows.Forms.ListView
-    ''' <summary>
-    ''' Handlers bound with Handles follow whatever instance this field holds, just as with LV基本.
-    ''' Swapping or clearing the field changes which list raises them.
-    ''' </summary>
     Friend WithEvents LV到着座標 As System.Windows.Forms.ListView
     ''' <summary>
     ''' A declaration only reserves the field. It stays Nothing until an instance is assigned, and

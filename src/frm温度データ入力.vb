@@ -5,7 +5,7 @@ Partial Public Class frm温度データ入力
     Dim n As Integer
 
     ''' <summary>
-    ''' Load mirrors the open temperature entry form. It copies every row of its ListView1, selects
+    ''' Load mirrors the open temperature sheet. It copies every row of its ListView1, selects
     ''' the drawing named in LV基本 row 0, and shows the chart option and counts. LV基本 must hold at
     ''' least one row with columns 1 to 3, or the reads below throw.
     ''' </summary>

@@ -8,7 +8,7 @@ Partial Public Class frm温度データ入力
         Pn = f温度.LV基本.Items(0).SubItems(3).Text
         ' Each Pn block shifts the coordinate columns by 20 and the record columns by 80. For
         ' example, Pn = 2 gives H = 20 and M = 80, so this box writes coordinate column 23 and
-        ' record columns 104 to 107.
+        ' record columns 104 and 105.
         H = 20 * (Pn - 1)
         M = 80 * (Pn - 1)
         On Error GoTo L1

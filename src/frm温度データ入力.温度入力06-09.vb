@@ -16,8 +16,8 @@ Partial Public Class frm温度データ入力
         M = 80 * (Pn - 1)
 
         ' From here on, a failed conversion, a row index out of range, or no selected row in
-        ' ListView1 jumps to the message. The field is then cleared and refocused, nothing below
-        ' is written, and the stored cells keep their previous values.
+        ' ListView1 jumps to the message. The field is then cleared and refocused; what was
+        ' written before the failing line is kept.
         On Error GoTo ERR4
         If e.KeyChar = ChrW(Keys.Return) Then
             ' An empty field stores 0 as the coordinate. The point marker is cleared only when

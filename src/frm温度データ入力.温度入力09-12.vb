@@ -525,7 +525,7 @@ L1:
             End If
 
             ListView1.SelectedItems(0).SubItems(60 + M).Text = Lbl12.Text
-            ' Rolling at point 12 goes to 63 + M, the last column this form writes for block Pn.
+            ' Rolling at point 12 goes to 63 + M.
             ListView1.SelectedItems(0).SubItems(63 + M).Text = 転圧TBox12.Text
 
             f温度.ListView1.Items(a).SubItems(60 + M).Text = Lbl12.Text

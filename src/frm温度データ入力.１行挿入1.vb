@@ -772,8 +772,7 @@ Partial Public Class frm温度データ入力
             f温度.LV基本.Items.Item(0).SubItems(1).Text = CStr(n + 1)
 
             ' n was counted before the insert, so n + 1 is the new total. This is the same value
-            ' written to column 1 of LV基本 just above, and it runs even if the insert branch was
-            ' skipped.
+            ' written to column 1 of LV基本 just above.
             L図面数.Text = CStr(n + 1)
             ' Index a is now the inserted row, because the row that was selected before moved down
             ' to a + 1.

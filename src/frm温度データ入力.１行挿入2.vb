@@ -28,7 +28,7 @@ Partial Public Class frm温度データ入力
         n = ListView1.Items.Count
 
         ' Index 0 is rejected without a message, so a row can never be inserted above the first
-        ' point. That also means the a + 1 reads below always land on an existing row.
+        ' point.
         If a < 1 Then
             Exit Sub
         End If
