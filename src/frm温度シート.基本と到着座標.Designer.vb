@@ -1,6 +1,3 @@
-Imports Microsoft.Win32
-Imports System.data.oleDb
-
 Partial Public Class frm温度シート
     Inherits System.Windows.Forms.Form
 
