@@ -19,8 +19,7 @@ Partial Public Class frm温度シート
 
         Dim 行 As Integer
         Dim i As Integer
-        ' 行 is the 1-based row of the job in ListView1, which is why every lookup uses 行 -
-        ' 1.
+        ' 行 is the 1-based row of the job in ListView1, which is why every lookup uses 行 - 1.
         行 = f温度.LV基本.Items(0).SubItems(2).Text
 
         Dim page As Integer
