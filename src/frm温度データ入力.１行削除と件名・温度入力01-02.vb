@@ -15,13 +15,13 @@ Partial Public Class frm温度データ入力
         グリッド行 = CInt(TB番号.Text)
         測点数 = Me.ListView1.Items.Count
         Dim i As Integer
-        Dim source As String
+        Dim 工事名 As String
         ' This is read before the selection check. A number past the last row raises here, because
         ' no error handler is active in this routine.
-        source = ListView1.Items.Item(グリッド行 - 1).SubItems(1).Text + "　" + ListView1.Items.Item(グリッド行 - 1).SubItems(2).Text
+        工事名 = ListView1.Items.Item(グリッド行 - 1).SubItems(1).Text + "　" + ListView1.Items.Item(グリッド行 - 1).SubItems(2).Text
 
         If ListView1.SelectedItems.Count > 0 Then
-            Select Case MessageBox.Show("工事名　" & source & "　のデータを消去しますか？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            Select Case MessageBox.Show("工事名　" & 工事名 & "　のデータを消去しますか？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 Case DialogResult.Yes
                 Case DialogResult.No
                     Exit Sub
